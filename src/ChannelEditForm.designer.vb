@@ -1,0 +1,53 @@
+Partial Class ChannelEditForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRxFreq As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxTxFreq As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxStep As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox亚音解码类型 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox亚音解码 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox耳语 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox尾音消除 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxSP不静音 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox亚音编码 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox亚音编码类型 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPTTID静音 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox发射禁止 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPTTID暂停 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox可选信令 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox繁忙信道锁定 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox脱网 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox倒频 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox两音系统参数 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox带宽 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPTTID As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox发射功率 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox呼叫 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox五音系统参数 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox信道名称 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxID代码 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSFT As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+End Class

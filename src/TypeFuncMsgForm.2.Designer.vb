@@ -1,0 +1,4 @@
+Partial Class TypeFuncMsgForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,631 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class TypeMsgForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TypeMsgForm))
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.ComboBox机型 = New System.Windows.Forms.ComboBox
+        Me.CheckBoxRxBand_7 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_7 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_6 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_6 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_5 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_5 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_4 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_4 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_3 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_3 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_2 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_2 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxRxBand_1 = New System.Windows.Forms.CheckBox
+        Me.CheckBoxTxBand_1 = New System.Windows.Forms.CheckBox
+        Me.TextBoxRxBand_7 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_7 = New System.Windows.Forms.TextBox
+        Me.TextBoxRxBand_6 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_6 = New System.Windows.Forms.TextBox
+        Me.TextBoxRxBand_5 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_5 = New System.Windows.Forms.TextBox
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.TextBoxRxBand_4 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_4 = New System.Windows.Forms.TextBox
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.TextBoxRxBand_3 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_3 = New System.Windows.Forms.TextBox
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.TextBoxRxBand_2 = New System.Windows.Forms.TextBox
+        Me.TextBoxTxBand_2 = New System.Windows.Forms.TextBox
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.TextBoxRxBand_1 = New System.Windows.Forms.TextBox
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.TextBoxTxBand_1 = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Button3
+        '
+        Me.Button3.AccessibleDescription = Nothing
+        Me.Button3.AccessibleName = Nothing
+        resources.ApplyResources(Me.Button3, "Button3")
+        Me.Button3.BackgroundImage = Nothing
+        Me.Button3.Font = Nothing
+        Me.Button3.Name = "Button3"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.AccessibleDescription = Nothing
+        Me.Button2.AccessibleName = Nothing
+        resources.ApplyResources(Me.Button2, "Button2")
+        Me.Button2.BackgroundImage = Nothing
+        Me.Button2.Font = Nothing
+        Me.Button2.Name = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.AccessibleDescription = Nothing
+        Me.Button1.AccessibleName = Nothing
+        resources.ApplyResources(Me.Button1, "Button1")
+        Me.Button1.BackgroundImage = Nothing
+        Me.Button1.Font = Nothing
+        Me.Button1.Name = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Panel1
+        '
+        Me.Panel1.AccessibleDescription = Nothing
+        Me.Panel1.AccessibleName = Nothing
+        resources.ApplyResources(Me.Panel1, "Panel1")
+        Me.Panel1.BackgroundImage = Nothing
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.ComboBox机型)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_7)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_7)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_6)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_6)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_5)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_5)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_4)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_4)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_3)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_3)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_2)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_2)
+        Me.Panel1.Controls.Add(Me.CheckBoxRxBand_1)
+        Me.Panel1.Controls.Add(Me.CheckBoxTxBand_1)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_7)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_7)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_6)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_6)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_5)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_5)
+        Me.Panel1.Controls.Add(Me.Label16)
+        Me.Panel1.Controls.Add(Me.Label9)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_4)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_4)
+        Me.Panel1.Controls.Add(Me.Label15)
+        Me.Panel1.Controls.Add(Me.Label8)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_3)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_3)
+        Me.Panel1.Controls.Add(Me.Label14)
+        Me.Panel1.Controls.Add(Me.Label7)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_2)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_2)
+        Me.Panel1.Controls.Add(Me.Label13)
+        Me.Panel1.Controls.Add(Me.Label6)
+        Me.Panel1.Controls.Add(Me.TextBoxRxBand_1)
+        Me.Panel1.Controls.Add(Me.Label12)
+        Me.Panel1.Controls.Add(Me.TextBoxTxBand_1)
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Controls.Add(Me.Label11)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.Label10)
+        Me.Panel1.Controls.Add(Me.Label3)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Font = Nothing
+        Me.Panel1.Name = "Panel1"
+        '
+        'ComboBox机型
+        '
+        Me.ComboBox机型.AccessibleDescription = Nothing
+        Me.ComboBox机型.AccessibleName = Nothing
+        resources.ApplyResources(Me.ComboBox机型, "ComboBox机型")
+        Me.ComboBox机型.BackgroundImage = Nothing
+        Me.ComboBox机型.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox机型.Font = Nothing
+        Me.ComboBox机型.FormattingEnabled = True
+        Me.ComboBox机型.Items.AddRange(New Object() {resources.GetString("ComboBox机型.Items")})
+        Me.ComboBox机型.Name = "ComboBox机型"
+        '
+        'CheckBoxRxBand_7
+        '
+        Me.CheckBoxRxBand_7.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_7.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_7, "CheckBoxRxBand_7")
+        Me.CheckBoxRxBand_7.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_7.Font = Nothing
+        Me.CheckBoxRxBand_7.Name = "CheckBoxRxBand_7"
+        Me.CheckBoxRxBand_7.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_7
+        '
+        Me.CheckBoxTxBand_7.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_7.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_7, "CheckBoxTxBand_7")
+        Me.CheckBoxTxBand_7.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_7.Font = Nothing
+        Me.CheckBoxTxBand_7.Name = "CheckBoxTxBand_7"
+        Me.CheckBoxTxBand_7.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_6
+        '
+        Me.CheckBoxRxBand_6.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_6.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_6, "CheckBoxRxBand_6")
+        Me.CheckBoxRxBand_6.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_6.Font = Nothing
+        Me.CheckBoxRxBand_6.Name = "CheckBoxRxBand_6"
+        Me.CheckBoxRxBand_6.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_6
+        '
+        Me.CheckBoxTxBand_6.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_6.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_6, "CheckBoxTxBand_6")
+        Me.CheckBoxTxBand_6.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_6.Font = Nothing
+        Me.CheckBoxTxBand_6.Name = "CheckBoxTxBand_6"
+        Me.CheckBoxTxBand_6.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_5
+        '
+        Me.CheckBoxRxBand_5.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_5.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_5, "CheckBoxRxBand_5")
+        Me.CheckBoxRxBand_5.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_5.Checked = True
+        Me.CheckBoxRxBand_5.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBoxRxBand_5.Font = Nothing
+        Me.CheckBoxRxBand_5.Name = "CheckBoxRxBand_5"
+        Me.CheckBoxRxBand_5.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_5
+        '
+        Me.CheckBoxTxBand_5.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_5.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_5, "CheckBoxTxBand_5")
+        Me.CheckBoxTxBand_5.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_5.Checked = True
+        Me.CheckBoxTxBand_5.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBoxTxBand_5.Font = Nothing
+        Me.CheckBoxTxBand_5.Name = "CheckBoxTxBand_5"
+        Me.CheckBoxTxBand_5.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_4
+        '
+        Me.CheckBoxRxBand_4.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_4.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_4, "CheckBoxRxBand_4")
+        Me.CheckBoxRxBand_4.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_4.Font = Nothing
+        Me.CheckBoxRxBand_4.Name = "CheckBoxRxBand_4"
+        Me.CheckBoxRxBand_4.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_4
+        '
+        Me.CheckBoxTxBand_4.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_4.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_4, "CheckBoxTxBand_4")
+        Me.CheckBoxTxBand_4.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_4.Font = Nothing
+        Me.CheckBoxTxBand_4.Name = "CheckBoxTxBand_4"
+        Me.CheckBoxTxBand_4.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_3
+        '
+        Me.CheckBoxRxBand_3.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_3.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_3, "CheckBoxRxBand_3")
+        Me.CheckBoxRxBand_3.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_3.Font = Nothing
+        Me.CheckBoxRxBand_3.Name = "CheckBoxRxBand_3"
+        Me.CheckBoxRxBand_3.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_3
+        '
+        Me.CheckBoxTxBand_3.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_3.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_3, "CheckBoxTxBand_3")
+        Me.CheckBoxTxBand_3.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_3.Font = Nothing
+        Me.CheckBoxTxBand_3.Name = "CheckBoxTxBand_3"
+        Me.CheckBoxTxBand_3.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_2
+        '
+        Me.CheckBoxRxBand_2.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_2.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_2, "CheckBoxRxBand_2")
+        Me.CheckBoxRxBand_2.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_2.Font = Nothing
+        Me.CheckBoxRxBand_2.Name = "CheckBoxRxBand_2"
+        Me.CheckBoxRxBand_2.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_2
+        '
+        Me.CheckBoxTxBand_2.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_2.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_2, "CheckBoxTxBand_2")
+        Me.CheckBoxTxBand_2.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_2.Font = Nothing
+        Me.CheckBoxTxBand_2.Name = "CheckBoxTxBand_2"
+        Me.CheckBoxTxBand_2.UseVisualStyleBackColor = True
+        '
+        'CheckBoxRxBand_1
+        '
+        Me.CheckBoxRxBand_1.AccessibleDescription = Nothing
+        Me.CheckBoxRxBand_1.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxRxBand_1, "CheckBoxRxBand_1")
+        Me.CheckBoxRxBand_1.BackgroundImage = Nothing
+        Me.CheckBoxRxBand_1.Checked = True
+        Me.CheckBoxRxBand_1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBoxRxBand_1.Font = Nothing
+        Me.CheckBoxRxBand_1.Name = "CheckBoxRxBand_1"
+        Me.CheckBoxRxBand_1.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTxBand_1
+        '
+        Me.CheckBoxTxBand_1.AccessibleDescription = Nothing
+        Me.CheckBoxTxBand_1.AccessibleName = Nothing
+        resources.ApplyResources(Me.CheckBoxTxBand_1, "CheckBoxTxBand_1")
+        Me.CheckBoxTxBand_1.BackgroundImage = Nothing
+        Me.CheckBoxTxBand_1.Checked = True
+        Me.CheckBoxTxBand_1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBoxTxBand_1.Font = Nothing
+        Me.CheckBoxTxBand_1.Name = "CheckBoxTxBand_1"
+        Me.CheckBoxTxBand_1.UseVisualStyleBackColor = True
+        '
+        'TextBoxRxBand_7
+        '
+        Me.TextBoxRxBand_7.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_7.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_7, "TextBoxRxBand_7")
+        Me.TextBoxRxBand_7.BackgroundImage = Nothing
+        Me.TextBoxRxBand_7.Font = Nothing
+        Me.TextBoxRxBand_7.Name = "TextBoxRxBand_7"
+        '
+        'TextBoxTxBand_7
+        '
+        Me.TextBoxTxBand_7.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_7.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_7, "TextBoxTxBand_7")
+        Me.TextBoxTxBand_7.BackgroundImage = Nothing
+        Me.TextBoxTxBand_7.Font = Nothing
+        Me.TextBoxTxBand_7.Name = "TextBoxTxBand_7"
+        '
+        'TextBoxRxBand_6
+        '
+        Me.TextBoxRxBand_6.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_6.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_6, "TextBoxRxBand_6")
+        Me.TextBoxRxBand_6.BackgroundImage = Nothing
+        Me.TextBoxRxBand_6.Font = Nothing
+        Me.TextBoxRxBand_6.Name = "TextBoxRxBand_6"
+        '
+        'TextBoxTxBand_6
+        '
+        Me.TextBoxTxBand_6.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_6.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_6, "TextBoxTxBand_6")
+        Me.TextBoxTxBand_6.BackgroundImage = Nothing
+        Me.TextBoxTxBand_6.Font = Nothing
+        Me.TextBoxTxBand_6.Name = "TextBoxTxBand_6"
+        '
+        'TextBoxRxBand_5
+        '
+        Me.TextBoxRxBand_5.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_5.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_5, "TextBoxRxBand_5")
+        Me.TextBoxRxBand_5.BackgroundImage = Nothing
+        Me.TextBoxRxBand_5.Font = Nothing
+        Me.TextBoxRxBand_5.Name = "TextBoxRxBand_5"
+        '
+        'TextBoxTxBand_5
+        '
+        Me.TextBoxTxBand_5.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_5.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_5, "TextBoxTxBand_5")
+        Me.TextBoxTxBand_5.BackgroundImage = Nothing
+        Me.TextBoxTxBand_5.Font = Nothing
+        Me.TextBoxTxBand_5.Name = "TextBoxTxBand_5"
+        '
+        'Label16
+        '
+        Me.Label16.AccessibleDescription = Nothing
+        Me.Label16.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label16, "Label16")
+        Me.Label16.Font = Nothing
+        Me.Label16.Name = "Label16"
+        '
+        'Label9
+        '
+        Me.Label9.AccessibleDescription = Nothing
+        Me.Label9.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label9, "Label9")
+        Me.Label9.Font = Nothing
+        Me.Label9.Name = "Label9"
+        '
+        'TextBoxRxBand_4
+        '
+        Me.TextBoxRxBand_4.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_4.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_4, "TextBoxRxBand_4")
+        Me.TextBoxRxBand_4.BackgroundImage = Nothing
+        Me.TextBoxRxBand_4.Font = Nothing
+        Me.TextBoxRxBand_4.Name = "TextBoxRxBand_4"
+        '
+        'TextBoxTxBand_4
+        '
+        Me.TextBoxTxBand_4.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_4.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_4, "TextBoxTxBand_4")
+        Me.TextBoxTxBand_4.BackgroundImage = Nothing
+        Me.TextBoxTxBand_4.Font = Nothing
+        Me.TextBoxTxBand_4.Name = "TextBoxTxBand_4"
+        '
+        'Label15
+        '
+        Me.Label15.AccessibleDescription = Nothing
+        Me.Label15.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label15, "Label15")
+        Me.Label15.Font = Nothing
+        Me.Label15.Name = "Label15"
+        '
+        'Label8
+        '
+        Me.Label8.AccessibleDescription = Nothing
+        Me.Label8.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label8, "Label8")
+        Me.Label8.Font = Nothing
+        Me.Label8.Name = "Label8"
+        '
+        'TextBoxRxBand_3
+        '
+        Me.TextBoxRxBand_3.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_3.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_3, "TextBoxRxBand_3")
+        Me.TextBoxRxBand_3.BackgroundImage = Nothing
+        Me.TextBoxRxBand_3.Font = Nothing
+        Me.TextBoxRxBand_3.Name = "TextBoxRxBand_3"
+        '
+        'TextBoxTxBand_3
+        '
+        Me.TextBoxTxBand_3.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_3.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_3, "TextBoxTxBand_3")
+        Me.TextBoxTxBand_3.BackgroundImage = Nothing
+        Me.TextBoxTxBand_3.Font = Nothing
+        Me.TextBoxTxBand_3.Name = "TextBoxTxBand_3"
+        '
+        'Label14
+        '
+        Me.Label14.AccessibleDescription = Nothing
+        Me.Label14.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label14, "Label14")
+        Me.Label14.Font = Nothing
+        Me.Label14.Name = "Label14"
+        '
+        'Label7
+        '
+        Me.Label7.AccessibleDescription = Nothing
+        Me.Label7.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label7, "Label7")
+        Me.Label7.Font = Nothing
+        Me.Label7.Name = "Label7"
+        '
+        'TextBoxRxBand_2
+        '
+        Me.TextBoxRxBand_2.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_2.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_2, "TextBoxRxBand_2")
+        Me.TextBoxRxBand_2.BackgroundImage = Nothing
+        Me.TextBoxRxBand_2.Font = Nothing
+        Me.TextBoxRxBand_2.Name = "TextBoxRxBand_2"
+        '
+        'TextBoxTxBand_2
+        '
+        Me.TextBoxTxBand_2.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_2.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_2, "TextBoxTxBand_2")
+        Me.TextBoxTxBand_2.BackgroundImage = Nothing
+        Me.TextBoxTxBand_2.Font = Nothing
+        Me.TextBoxTxBand_2.Name = "TextBoxTxBand_2"
+        '
+        'Label13
+        '
+        Me.Label13.AccessibleDescription = Nothing
+        Me.Label13.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label13, "Label13")
+        Me.Label13.Font = Nothing
+        Me.Label13.Name = "Label13"
+        '
+        'Label6
+        '
+        Me.Label6.AccessibleDescription = Nothing
+        Me.Label6.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label6, "Label6")
+        Me.Label6.Font = Nothing
+        Me.Label6.Name = "Label6"
+        '
+        'TextBoxRxBand_1
+        '
+        Me.TextBoxRxBand_1.AccessibleDescription = Nothing
+        Me.TextBoxRxBand_1.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxRxBand_1, "TextBoxRxBand_1")
+        Me.TextBoxRxBand_1.BackgroundImage = Nothing
+        Me.TextBoxRxBand_1.Font = Nothing
+        Me.TextBoxRxBand_1.Name = "TextBoxRxBand_1"
+        '
+        'Label12
+        '
+        Me.Label12.AccessibleDescription = Nothing
+        Me.Label12.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label12, "Label12")
+        Me.Label12.Font = Nothing
+        Me.Label12.Name = "Label12"
+        '
+        'TextBoxTxBand_1
+        '
+        Me.TextBoxTxBand_1.AccessibleDescription = Nothing
+        Me.TextBoxTxBand_1.AccessibleName = Nothing
+        resources.ApplyResources(Me.TextBoxTxBand_1, "TextBoxTxBand_1")
+        Me.TextBoxTxBand_1.BackgroundImage = Nothing
+        Me.TextBoxTxBand_1.Font = Nothing
+        Me.TextBoxTxBand_1.Name = "TextBoxTxBand_1"
+        '
+        'Label5
+        '
+        Me.Label5.AccessibleDescription = Nothing
+        Me.Label5.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.Font = Nothing
+        Me.Label5.Name = "Label5"
+        '
+        'Label11
+        '
+        Me.Label11.AccessibleDescription = Nothing
+        Me.Label11.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label11, "Label11")
+        Me.Label11.Font = Nothing
+        Me.Label11.Name = "Label11"
+        '
+        'Label4
+        '
+        Me.Label4.AccessibleDescription = Nothing
+        Me.Label4.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label4, "Label4")
+        Me.Label4.Font = Nothing
+        Me.Label4.Name = "Label4"
+        '
+        'Label10
+        '
+        Me.Label10.AccessibleDescription = Nothing
+        Me.Label10.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label10, "Label10")
+        Me.Label10.Font = Nothing
+        Me.Label10.Name = "Label10"
+        '
+        'Label3
+        '
+        Me.Label3.AccessibleDescription = Nothing
+        Me.Label3.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.Font = Nothing
+        Me.Label3.Name = "Label3"
+        '
+        'Label1
+        '
+        Me.Label1.AccessibleDescription = Nothing
+        Me.Label1.AccessibleName = Nothing
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Font = Nothing
+        Me.Label1.Name = "Label1"
+        '
+        'TypeMsgForm
+        '
+        Me.AccessibleDescription = Nothing
+        Me.AccessibleName = Nothing
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = Nothing
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Font = Nothing
+        Me.Icon = Nothing
+        Me.Name = "TypeMsgForm"
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox机型 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxRxBand_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxRxBand_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTxBand_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxRxBand_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRxBand_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRxBand_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRxBand_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRxBand_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRxBand_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTxBand_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRxBand_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxTxBand_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class
