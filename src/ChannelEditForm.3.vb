@@ -91,14 +91,14 @@ Partial Public Class ChannelEditForm
                 ComboBox亚音解码.SelectedIndex = 52
         End Select
         SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
-        str = ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
+        ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
     End Sub
 
     Private Sub ComboBox可选信令_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox可选信令.SelectionChangeCommitted
         Dim str As String
         ChangeSignal(ComboBox可选信令.SelectedIndex, True)
         SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
-        str = ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
+        ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
     End Sub
 
     Private Sub ComboBoxSP不静音_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxSP不静音.SelectionChangeCommitted
@@ -125,7 +125,7 @@ Partial Public Class ChannelEditForm
     Private Sub ComboBox发射功率_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox发射功率.SelectionChangeCommitted
         Dim str As String
         SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
-        str = ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
+        ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
     End Sub
 
     Private Sub ComboBoxPTTID_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxPTTID.SelectionChangeCommitted

@@ -88,7 +88,8 @@ Public Class LanguageHelper
         resources.ApplyResources(item, item.Name)
     End Sub
     Private Shared Sub ApplyResouce(ByVal combobox As ComboBox, ByVal resources As ComponentModel.ComponentResourceManager)
-        If combobox.Items.Count > 0 Then
+        ' A list that the code fills has no "Name.Items" key and keeps its items.
+        If combobox.Items.Count > 0 AndAlso resources.GetString(combobox.Name & ".Items") IsNot Nothing Then
             For i As Integer = 0 To combobox.Items.Count - 1
                 If i <> 0 Then
                     ' Designer keys are "Name.Items" for the first entry and "Name.Items1",

@@ -365,12 +365,12 @@ Partial Public Class _2ToneForm
                 Me.DataGridView1.Item("Column第二个音持续时间", temp).Value = Me.Column第二个音持续时间.Items(EEPROM_Byte(address + 5 + temp * 16) - 5)
                 ' The gap byte is used directly as the list index, with no offset.
                 Me.DataGridView1.Item("Column音频间隔时间", temp).Value = Me.Column音频间隔时间.Items(EEPROM_Byte(address + 6 + temp * 16))
-                ' A long-tone byte below 5 falls back to the first item, which keeps byte - 5 from
-                ' becoming a negative index.
+                ' A long-tone byte below 5 falls back to the first item (OFF); byte 5 and up is
+                ' stored as list index plus 4, so byte - 4 gives the item saved.
                 If EEPROM_Byte(address + 7 + temp * 16) < 5 Then
                     Me.DataGridView1.Item("Column长音持续时间", temp).Value = Me.Column长音持续时间.Items(0)
                 Else
-                    Me.DataGridView1.Item("Column长音持续时间", temp).Value = Me.Column长音持续时间.Items(EEPROM_Byte(address + 7 + temp * 16) - 5)
+                    Me.DataGridView1.Item("Column长音持续时间", temp).Value = Me.Column长音持续时间.Items(EEPROM_Byte(address + 7 + temp * 16) - 4)
                 End If
                 ' The alias is the last 8 bytes of the entry, +8 to +15. Decoding as ASCII turns
                 ' bytes above 0x7F into '?', and RTrim strips trailing spaces only.
