@@ -168,8 +168,11 @@ Partial Public Class ChannelEditForm
         Me.TextBoxID代码.Enabled = i
     End Sub
     Private Sub ComboBox编辑信道号_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox编辑信道号.SelectedIndexChanged
-        ' Selecting another channel reloads the shown values for that channel.
+        ' Selecting another channel reloads the shown values for that channel; the change
+        ' handlers must not store the half-loaded controls into it meanwhile.
+        ChannelEditFormLoader = False
         GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
+        ChannelEditFormLoader = True
 
     End Sub
 

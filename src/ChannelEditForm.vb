@@ -6,7 +6,7 @@ Partial Public Class ChannelEditForm
     Friend WithEvents ComboBox编辑信道号 As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox扫描添加 As System.Windows.Forms.CheckBox
 
-    Private Sub ChannelEditForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub ChannelEditForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ChannelEditFormLoader = False
     End Sub
 
@@ -88,7 +88,7 @@ Partial Public Class ChannelEditForm
                 ComboBox呼叫.Enabled = True
                 TextBoxID代码.Enabled = False
                 ComboBoxPTTID.Enabled = False
-                If (Language = "zh-CHS") Then
+                If (Language = "zh-CN") Then
                     Get_ComboBoxCallList(C1T32)
                 Else
                     Get_ComboBoxCallList(S1T32)

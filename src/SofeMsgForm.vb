@@ -10,7 +10,7 @@ Public Class SofeMsgForm
     ''' </summary>
     Private Sub SofeMsgForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        MDIParent1.扫描信息SToolStripMenuItem.Checked = False
+        MDIParent1.对讲机信息RToolStripMenuItem.Checked = False
 
     End Sub
 

@@ -1,0 +1,95 @@
+''' <summary>
+''' Each job run through the program's own windows on the UI thread (see Ui).
+''' </summary>
+Public Class ProgramTests
+
+    Private Shared Sub EditRx(ByVal row As Integer, ByVal text As String)
+        Dim g As DataGridView = F.ChannelMsg.ChannelMsgDataGridView
+        g.CurrentCell = g.Item("ColumnRxFreq", row)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+        F.ChannelMsg.ChannelMsg_Deactivate(Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub NewImage()
+        F.MDIParent1.NewToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsChannelWindowAndTheTreeTheFeatureByteAllows()
+        Ui.Run(Sub()
+                   NewImage()
+                   Assert.Contains(F.ChannelMsg, F.MDIParent1.MdiChildren)
+                   Dim root As TreeNode = F.MDIParent1.EditMenuListTreeView.Nodes(0)
+                   Assert.Equal("ZALRIDOR-68D", root.Text)
+                   Assert.Equal(11, root.Nodes.Count)
+                   Assert.Equal("146.00000", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 512).Value)
+                   EEPROM_Byte(10) = Bit0
+                   F.MDIParent1.FormTreeViewHide()
+                   Assert.Equal(8, F.MDIParent1.EditMenuListTreeView.Nodes(0).Nodes.Count)
+                   Assert.False(F.MDIParent1.两音TToolStripMenuItem.Visible)
+                   NewImage()
+                   Assert.Equal(11, F.MDIParent1.EditMenuListTreeView.Nodes(0).Nodes.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChannelInABandIsTakenAndOneOutsideEveryBandIsRefused()
+        Ui.Run(Sub()
+                   NewImage()
+                   EditRx(3, "145.500")
+                   Assert.Equal("145.50000", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 3).Value)
+                   Assert.True(F.ChannelMsg.CHStatus_Read(3, &H1F80))
+                   Dim shown = Ui.Answering(Sub() EditRx(4, "180.000"))
+                   Assert.NotEmpty(shown)
+                   Assert.Equal("", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 4).Value)
+                   Assert.False(F.ChannelMsg.CHStatus_Read(4, &H1F80))
+                   EEPROM_Byte(&H2000 + 3 * 32 + 13) = &H10
+                   NewImage()
+                   Assert.Equal("", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 3).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ViewTogglesHideAndShowTheirParts()
+        Ui.Run(Sub()
+                   Dim m = F.MDIParent1
+                   For Each pair In {Tuple.Create(Of ToolStripMenuItem, Control)(m.TreeViewToolStripMenuItem, m.Panel1),
+                                     Tuple.Create(Of ToolStripMenuItem, Control)(m.ToolBarToolStripMenuItem, m.ToolStrip),
+                                     Tuple.Create(Of ToolStripMenuItem, Control)(m.StatusBarToolStripMenuItem, m.StatusStrip)}
+                       pair.Item1.PerformClick()
+                       Assert.False(pair.Item2.Visible)
+                       pair.Item1.PerformClick()
+                       Assert.True(pair.Item2.Visible)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmbeddedMessageIsStoredAndShownAgain()
+        Ui.Run(Sub()
+                   NewImage()
+                   F.MDIParent1.嵌入信息IToolStripMenuItem.PerformClick()
+                   F.MsgForm.TextBox嵌入信息.Text = "HELLO"
+                   F.MsgForm.MsgForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal("HELLO ", Text.Encoding.ASCII.GetString(Ui.Bytes(&H1480, 6)))
+                   F.MsgForm.TextBox嵌入信息.Text = ""
+                   F.MDIParent1.AllForm_LoadData(Nothing, EventArgs.Empty)
+                   Assert.Equal("HELLO", F.MsgForm.TextBox嵌入信息.Text)
+                   F.MsgForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RadioInformationShowsTheBandTable()
+        Ui.Run(Sub()
+                   NewImage()
+                   F.MDIParent1.对讲机信息RToolStripMenuItem.PerformClick()
+                   Assert.Equal("136-174MHz", F.SofeMsgForm.TextBoxRxBand_1.Text)
+                   Assert.Equal("066-088MHz", F.SofeMsgForm.TextBoxTxBand_7.Text)
+                   F.SofeMsgForm.Close()
+                   Assert.False(F.MDIParent1.对讲机信息RToolStripMenuItem.Checked)
+               End Sub)
+    End Sub
+End Class

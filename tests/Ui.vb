@@ -1,0 +1,85 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+''' <summary>
+''' Runs every test step on one STA thread, as the program runs on its UI thread: the default form
+''' instances (My.Forms) belong to the thread that made them. The main window is created and shown
+''' once, as My.Application does it at start.
+''' </summary>
+Public Module Ui
+    Friend ReadOnly Property F As Global.ZENVERA.My.MyProject.MyForms
+        Get
+            Return Global.ZENVERA.My.MyProject.Forms
+        End Get
+    End Property
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    Public Sub Run(ByVal step_ As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each a As Action In Work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+            Run(Sub()
+                    ' The program reads its data beside the running executable, which here is the test host.
+                    Dim here As String = AppDomain.CurrentDomain.BaseDirectory
+                    If here <> Application.StartupPath Then IO.File.Copy(IO.Path.Combine(here, "default_data.zalridor"), IO.Path.Combine(Application.StartupPath, "default_data.zalridor"), True)
+                    F.MDIParent1.Show()
+                    Pump(300)
+                End Sub)
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                     Try
+                         step_()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.Wait()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Lets the message loop run for the given time, so timers and events fire.</summary>
+    Public Sub Pump(ByVal ms As Integer)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Runs action and closes every message box it opens, returning their texts.
+    ''' </summary>
+    Public Function Answering(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType.Name.Contains("MessageBox") Then
+                                       Dim fld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                       texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        Return texts
+    End Function
+
+    Public Function Bytes(ByVal address As Integer, ByVal count As Integer) As Byte()
+        Dim b(count - 1) As Byte
+        Array.Copy(EEPROM_Byte, address, b, 0, count)
+        Return b
+    End Function
+End Module
