@@ -24,7 +24,7 @@ Partial Public Class TypeFuncMsgForm
         ''''  0x0F06 TOT预警时间  
         MDIParent1.SetControl_U8_Data(ComboBoxTOT预警时间, EEPROM_Address + 6, publicva.AllBit, 0)
         ''''  0x0F07 噪声消除设置  
-        MDIParent1.SetControl_U8_Data(ComboBox噪声消除设置, EEPROM_Address + 7, publicva.Bit0 Or publicva.Bit1, 1)
+        MDIParent1.SetControl_U8_Data(ComboBox噪声消除设置, EEPROM_Address + 7, publicva.AllBit, 0)
         ''''  0x0F08 调谐旋钮启用  
         MDIParent1.SetControl_U8_Data(CheckBox调谐旋钮启用, EEPROM_Address + 8, publicva.Bit7, 0)
         ''''  0x0F08 气象告警  

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ProgramTests
 
-    Private Shared Sub EditRx(ByVal row As Integer, ByVal text As String)
+    Friend Shared Sub EditRx(ByVal row As Integer, ByVal text As String)
         Dim g As DataGridView = F.ChannelMsg.ChannelMsgDataGridView
         g.CurrentCell = g.Item("ColumnRxFreq", row)
         g.BeginEdit(True)

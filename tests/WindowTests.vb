@@ -1,0 +1,152 @@
+''' <summary>
+''' The settings windows: what each stores in the image and shows again after a reload.
+''' </summary>
+Public Class WindowTests
+
+    Private Shared Sub Reload()
+        F.MDIParent1.AllForm_LoadData(Nothing, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub DtmfCodeAndSpeedAreStoredAndShownAgain()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   F.MDIParent1.双音多频DToolStripMenuItem.PerformClick()
+                   Dim d = F.DtmfForm
+                   d.ComboBox双音多频速率.SelectedIndex = 3
+                   d.DataGridView1.CurrentCell = d.DataGridView1.Item("Column0", 2)
+                   d.DataGridView1.BeginEdit(True)
+                   d.DataGridView1.EditingControl.Text = "12*#"
+                   d.DataGridView1.EndEdit()
+                   d.DtmfForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(20, EEPROM_Byte(&HF30))
+                   Assert.Equal(New Byte() {&H12, &HEF, &HFF}, Ui.Bytes(&H1020, 3))
+                   Assert.Equal(4, EEPROM_Byte(&H102C))
+                   Reload()
+                   Assert.Equal("12*#", d.DataGridView1.Item("Column0", 2).Value)
+                   Assert.Equal(3, d.ComboBox双音多频速率.SelectedIndex)
+                   d.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoToneLongToneSurvivesReloadAndDecodeToneIsStoredTimesTen()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   F.MDIParent1.两音TToolStripMenuItem.PerformClick()
+                   Dim t = F._2ToneForm
+                   Dim g = t.DataGridView1
+                   g.Item("Column第一个音频率", 0).Value = "1000.0"
+                   g.Item("Column第二个音频率", 0).Value = "1500.0"
+                   g.Item("Column第一个音持续时间", 0).Value = t.Column第一个音持续时间.Items(5)
+                   g.Item("Column第二个音持续时间", 0).Value = t.Column第二个音持续时间.Items(5)
+                   g.Item("Column音频间隔时间", 0).Value = t.Column音频间隔时间.Items(0)
+                   g.Item("Column长音持续时间", 0).Value = "1.0 "
+                   g.Item("Column别名", 0).Value = "A"
+                   t.NumericUpDown1_A.Value = 1000.5D
+                   t._2ToneForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(10005, F.MDIParent1.Get_2ByteToU16_L_H(&H400))
+                   Reload()
+                   Assert.Equal("1.0 ", g.Item("Column长音持续时间", 0).Value)
+                   t.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoToneFrequencyBelowTheRangeIsRefused()
+        Ui.Run(Sub()
+                   F.MDIParent1.两音TToolStripMenuItem.PerformClick()
+                   Dim shown = Ui.Answering(Sub() F._2ToneForm.JudgeInputBeepFreq("200.0", 2885, 32000))
+                   Assert.NotEmpty(shown)
+                   F._2ToneForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OptionalFeaturesAreStoredAndTheRelayRuleHolds()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   F.MDIParent1.整机信息OToolStripMenuItem.PerformClick()
+                   Dim t = F.TypeFuncMsgForm
+                   t.ComboBox静噪等级_A.SelectedIndex = 5
+                   t.ComboBox噪声消除设置.SelectedIndex = 3
+                   t.CheckBoxPTT锁定.Checked = True
+                   t.NumericUpDownFM发射频率.Value = 101.5D
+                   t.TypeFuncMsgForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(5, EEPROM_Byte(&HF00))
+                   Assert.Equal(Bit0, EEPROM_Byte(&HF0B) And Bit0)
+                   Assert.Equal(New Byte() {&H3, &HF7}, Ui.Bytes(&HF1E, 2))
+                   t.ComboBox静噪等级_A.SelectedIndex = 0
+                   t.ComboBox噪声消除设置.SelectedIndex = 0
+                   Reload()
+                   Assert.Equal(5, t.ComboBox静噪等级_A.SelectedIndex)
+                   Assert.Equal(3, t.ComboBox噪声消除设置.SelectedIndex)
+                   Assert.True(t.CheckBoxPTT锁定.Checked)
+                   Assert.Equal(101.5D, t.NumericUpDownFM发射频率.Value)
+                   t.Close()
+                   ProgramTests.EditRx(0, "145.500")
+                   ProgramTests.EditRx(1, "435.000")
+                   EEPROM_Byte(&HF13) = &H44
+                   EEPROM_Byte(&HF70) = 0 : EEPROM_Byte(&HF72) = 1
+                   F.MDIParent1.整机信息OToolStripMenuItem.PerformClick()
+                   t = F.TypeFuncMsgForm
+                   t.ComboBox中继功能.SelectedIndex = 1
+                   GetType(TypeFuncMsgForm).GetMethod("ComboBox中继功能_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {Nothing, EventArgs.Empty})
+                   Assert.Equal(0, t.ComboBox中继功能.SelectedIndex)
+                   t.ComboBox中继功能.SelectedIndex = 2
+                   GetType(TypeFuncMsgForm).GetMethod("ComboBox中继功能_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {Nothing, EventArgs.Empty})
+                   Assert.Equal(2, t.ComboBox中继功能.SelectedIndex)
+                   t.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlertToneGroupIsStoredAndAClearedFirstStepEmptiesTheRest()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   F.MDIParent1.提示音AToolStripMenuItem.PerformClick()
+                   Dim b = F.BeepForm
+                   Dim g = b.DataGridView2
+                   For i As Integer = 0 To 2
+                       g.Item("Column1_2", i).Value = CStr(1000 + i * 100)
+                       g.Item("Column2_2", i).Value = "100"
+                   Next
+                   b.BeepForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(New Byte() {100, 10, 110, 10, 120, 10, 0, 0}, Ui.Bytes(&H1222, 8))
+                   Reload()
+                   Assert.Equal("1100", g.Item("Column1_2", 1).Value)
+                   b.TabControl1.SelectedIndex = 1
+                   g.CurrentCell = g.Item("Column1_2", 0)
+                   g.Item("Column1_2", 0).Value = b.Column1_2.Items(0)
+                   g.EndEdit()
+                   Dim m = GetType(BeepForm).GetMethod("DataGridView2_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   m.Invoke(b, {g, New DataGridViewCellEventArgs(0, 0)})
+                   Assert.Equal(b.Column1_2.Items(0), g.Item("Column1_2", 2).Value)
+                   b.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FiveToneStandardEncodeCodeAndAlertToneList()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   EEPROM_Byte(&H1200 + 32 + 3) = 10
+                   F.MDIParent1.五音FToolStripMenuItem.PerformClick()
+                   Dim t = F._5ToneForm
+                   t.ComboBox标准.SelectedIndex = 6
+                   Dim m = GetType(_5ToneForm).GetMethod("ComboBox标准_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   m.Invoke(t, {Nothing, EventArgs.Empty})
+                   t.DataGridView2.Item("Column编码", 2).Value = "12345"
+                   t._5ToneForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(6, EEPROM_Byte(&H1500))
+                   Assert.Equal(19810, F.MDIParent1.Get_2ByteToU16_L_H(&H1520))
+                   Assert.Equal(New Byte() {&H12, &H34, &H5F}, Ui.Bytes(&H1560, 3))
+                   Reload()
+                   Assert.Equal("12345", t.DataGridView2.Item("Column编码", 2).Value)
+                   Dim combo As New ComboBox
+                   t.SetComboBoxControl_Items_5Tone_EncodeList(combo, &H1200, 8, 251, 32, 3)
+                   Assert.Equal(New String() {"无", "2"}, combo.Items.Cast(Of String).ToArray())
+                   t.Close()
+               End Sub)
+    End Sub
+End Class
