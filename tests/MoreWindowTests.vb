@@ -81,6 +81,8 @@ Public Class MoreWindowTests
                    Assert.Equal(5, ed.ComboBox编辑信道号.SelectedIndex)
                    ed.ComboBox发射功率.SelectedIndex = 1
                    GetType(ChannelEditForm).GetMethod("ComboBox发射功率_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
+                   ed.ComboBox带宽.SelectedIndex = 2
+                   GetType(ChannelEditForm).GetMethod("ComboBox带宽_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
                    ed.CheckBox倒频.Checked = True
                    ed.CheckBox脱网.Checked = True
                    Assert.Equal(F.ChannelMsg.Column发射功率.Items(1), g.Item("Column发射功率", 5).Value)
