@@ -1,0 +1,66 @@
+Imports ZENVERA.Stubs
+
+''' <summary>
+''' Read and Write through the program's own dialogs against the radio stand-in on a
+''' pseudo-terminal, with the serial port fill-in installed in this process.
+''' </summary>
+Public Class RadioTests
+    Private Shared ReadOnly Link As String = "/dev/ttyUSB" & (90 + Process.GetCurrentProcess().Id Mod 9)
+    Private Shared Radio_ As Radio
+
+    Private Shared Function Radio() As Radio
+        If Radio_ Is Nothing Then
+            Launcher.Install()
+            Dim memory As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-radio.zalridor")
+            IO.File.Delete(memory)
+            Radio_ = New Radio(Link, memory, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default_data.zalridor"))
+        End If
+        Return Radio_
+    End Function
+
+    ''' <summary>Opens a transfer dialog, presses its start button and waits until the transfer ends.</summary>
+    Private Shared Function Transfer(ByVal dialog As Form, ByVal start As Button) As List(Of String)
+        F.MDIParent1.SerialPort1.PortName = Link
+        Return Ui.Answering(Sub()
+                                Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+                                AddHandler t.Tick, Sub()
+                                                       t.Stop()
+                                                       start.PerformClick()
+                                                   End Sub
+                                t.Start()
+                                dialog.ShowDialog()
+                            End Sub)
+    End Function
+
+    <Fact>
+    Public Sub ReadFillsTheImageFromTheRadioAndWriteStoresAnEditedChannel()
+        Dim r As Radio = Radio()
+        r.Silent = False
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   Text.Encoding.ASCII.GetBytes("FROM RADIO", 0, 10, r.Memory, &H1480)
+                   r.Memory(&HF00) = 6
+                   Assert.Empty(Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                   Assert.Equal(r.Memory.Take(&H6000), EEPROM_Byte.Take(&H6000))
+                   F.MDIParent1.嵌入信息IToolStripMenuItem.PerformClick()
+                   Assert.Equal("FROM RADIO", F.MsgForm.TextBox嵌入信息.Text)
+                   F.MsgForm.Close()
+                   ProgramTests.EditRx(9, "146.520")
+                   Transfer(F.MSCommWriteForm, F.MSCommWriteForm.Button写频)
+                   Dim a As Integer = F.ChannelMsg.Get_CHAddress(9)
+                   Assert.Equal(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
+                   Assert.False(F.MDIParent1.SerialPort1.IsOpen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReadWithNoRadioAnsweringGivesUp()
+        Dim r As Radio = Radio()
+        r.Silent = True
+        Ui.Run(Sub()
+                   Dim shown = Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频)
+                   Assert.Contains("连接对讲机失败!", shown)
+               End Sub)
+        r.Silent = False
+    End Sub
+End Class
