@@ -25,21 +25,15 @@ Public Module Launcher
         Return False
     End Function
 
-    ''' <summary>While the port is open, raises DataReceived whenever the count of waiting bytes is non-zero and has changed since the handler last ran.</summary>
+    ''' <summary>While the port is open, raises DataReceived whenever bytes are waiting; a reply that arrives while the handler runs is not missed.</summary>
     Public Sub Opened(ByVal __instance As SerialPort)
         Dim port As SerialPort = __instance
         Dim raise As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing)
         Dim args As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Object() {SerialData.Chars}, Nothing)
         Dim t As New Thread(Sub()
-                                Dim last As Integer = 0
                                 Do While port.IsOpen
                                     Try
-                                        Dim n As Integer = port.BytesToRead
-                                        If n <> 0 And n <> last Then
-                                            raise.Invoke(port, New Object() {args})
-                                            n = port.BytesToRead
-                                        End If
-                                        last = n
+                                        If port.BytesToRead <> 0 Then raise.Invoke(port, New Object() {args})
                                     Catch ex As Exception
                                     End Try
                                     Thread.Sleep(5)
