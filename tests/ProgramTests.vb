@@ -52,6 +52,30 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub SaveStoresOpenWindowsEditsAndOpenBringsThemBackAfterNew()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Ui.Run(Sub()
+                   NewImage()
+                   EditRx(5, "145.500")
+                   F.MDIParent1.嵌入信息IToolStripMenuItem.PerformClick()
+                   F.MsgForm.TextBox嵌入信息.Text = "SAVED"
+                   Ui.Choosing(path, Sub() F.MDIParent1.SaveToolStripMenuItem.PerformClick())
+                   Dim saved() As Byte = Ui.Bytes(0, 32768)
+                   Assert.Equal(32768, IO.File.ReadAllLines(path).Length)
+                   Assert.Equal("SAVED ", Text.Encoding.ASCII.GetString(Ui.Bytes(&H1480, 6)))
+                   NewImage()
+                   Assert.Equal("", F.MsgForm.TextBox嵌入信息.Text)
+                   Assert.Equal("", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 5).Value)
+                   Ui.Choosing(path, Sub() F.MDIParent1.OpenToolStripMenuItem.PerformClick())
+                   Assert.Equal(saved, Ui.Bytes(0, 32768))
+                   Assert.Equal("SAVED", F.MsgForm.TextBox嵌入信息.Text)
+                   Assert.Equal("145.50000", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 5).Value)
+                   F.MsgForm.Close()
+               End Sub)
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
     Public Sub ViewTogglesHideAndShowTheirParts()
         Ui.Run(Sub()
                    Dim m = F.MDIParent1

@@ -77,6 +77,26 @@ Public Module Ui
         Return texts
     End Function
 
+    ''' <summary>
+    ''' Runs action and answers the file dialog it opens by entering path and pressing its Open/Save button.
+    ''' </summary>
+    Public Sub Choosing(ByVal path As String, ByVal action As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType.Name = "DialogForm" Then
+                                       Dim dialog As Object = f.GetType.GetField("owner", flags).GetValue(f)
+                                       CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+                                       CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+    End Sub
+
     Public Function Bytes(ByVal address As Integer, ByVal count As Integer) As Byte()
         Dim b(count - 1) As Byte
         Array.Copy(EEPROM_Byte, address, b, 0, count)
