@@ -54,6 +54,44 @@ Public Class RadioTests
     End Sub
 
     <Fact>
+    Public Sub PasswordSetInPasswordFormGuardsTheRadioAgainstAWrongOne()
+        Dim r As Radio = Radio()
+        r.Silent = False
+        Dim before() As Byte = r.Memory.Skip(&H40).Take(32).ToArray()
+        Ui.Run(Sub()
+                   Try
+                       F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                       F.MDIParent1.SerialPort1.PortName = Link
+                       Dim shown = Ui.Answering(Sub()
+                                                    Ui.Once(F.PasswordForm, Sub()
+                                                                                F.PasswordForm.TextBox读密码.Text = "1234"
+                                                                                F.PasswordForm.OK_Button.PerformClick()
+                                                                            End Sub)
+                                                    F.MDIParent1.更改密码CToolStripMenuItem.PerformClick()
+                                                    Ui.PumpUntilStopped()
+                                                End Sub)
+                       Assert.Equal({"密码更改成功!"}, shown)
+                       Assert.Equal(Text.Encoding.ASCII.GetBytes("1234".PadRight(16)), r.Memory.Skip(&H40).Take(16))
+                       Dim image() As Byte = Ui.Bytes(0, 32768)
+                       Ui.Once(F.InputPasswordForm, Sub()
+                                                        F.InputPasswordForm.TextBox1.Text = "9999"
+                                                        F.InputPasswordForm.OK_Button.PerformClick()
+                                                    End Sub)
+                       Assert.Contains("密码错误", Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                       Assert.Equal(image, Ui.Bytes(0, 32768))
+                       Ui.Once(F.InputPasswordForm, Sub()
+                                                        F.InputPasswordForm.TextBox1.Text = "1234"
+                                                        F.InputPasswordForm.OK_Button.PerformClick()
+                                                    End Sub)
+                       Assert.Empty(Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                       Assert.Equal(r.Memory.Take(&H6000), EEPROM_Byte.Take(&H6000))
+                   Finally
+                       before.CopyTo(r.Memory, &H40)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReadWithNoRadioAnsweringGivesUp()
         Dim r As Radio = Radio()
         r.Silent = True

@@ -97,6 +97,26 @@ Public Module Ui
         t.Stop()
     End Sub
 
+    ''' <summary>Runs answer on dialog the first time it shows.</summary>
+    Public Sub Once(ByVal dialog As Form, ByVal answer As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If dialog.Visible Then
+                                   t.Stop()
+                                   answer()
+                               End If
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Lets the message loop run until the transfer in progress has stopped.</summary>
+    Public Sub PumpUntilStopped()
+        Dim until As Date = Now.AddSeconds(30)
+        Do Until F_MSCommStop OrElse Now > until
+            Pump(50)
+        Loop
+    End Sub
+
     Public Function Bytes(ByVal address As Integer, ByVal count As Integer) As Byte()
         Dim b(count - 1) As Byte
         Array.Copy(EEPROM_Byte, address, b, 0, count)
