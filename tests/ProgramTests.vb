@@ -76,6 +76,22 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub ExitEndsTheProgram()
+        Ui.Run(Sub()
+                   ' The main window holds the exit back, so the test host goes on.
+                   Dim reason As CloseReason = CloseReason.None
+                   Dim hold As FormClosingEventHandler = Sub(s, e)
+                                                             reason = e.CloseReason
+                                                             e.Cancel = True
+                                                         End Sub
+                   AddHandler F.MDIParent1.FormClosing, hold
+                   F.MDIParent1.ExitToolStripMenuItem.PerformClick()
+                   RemoveHandler F.MDIParent1.FormClosing, hold
+                   Assert.Equal(CloseReason.ApplicationExitCall, reason)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ViewTogglesHideAndShowTheirParts()
         Ui.Run(Sub()
                    Dim m = F.MDIParent1
