@@ -54,7 +54,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub PasswordSetInPasswordFormGuardsTheRadioAgainstAWrongOne()
+    Public Sub PasswordsSetInPasswordFormGuardTheRadioAgainstAWrongOneOrCancel()
         Dim r As Radio = Radio()
         r.Silent = False
         Dim before() As Byte = r.Memory.Skip(&H40).Take(32).ToArray()
@@ -65,13 +65,14 @@ Public Class RadioTests
                        Dim shown = Ui.Answering(Sub()
                                                     Ui.Once(F.PasswordForm, Sub()
                                                                                 F.PasswordForm.TextBox读密码.Text = "1234"
+                                                                                F.PasswordForm.TextBox写密码.Text = "5678"
                                                                                 F.PasswordForm.OK_Button.PerformClick()
                                                                             End Sub)
                                                     F.MDIParent1.更改密码CToolStripMenuItem.PerformClick()
                                                     Ui.PumpUntilStopped()
                                                 End Sub)
                        Assert.Equal({"密码更改成功!"}, shown)
-                       Assert.Equal(Text.Encoding.ASCII.GetBytes("1234".PadRight(16)), r.Memory.Skip(&H40).Take(16))
+                       Assert.Equal(Text.Encoding.ASCII.GetBytes("1234".PadRight(16) & "5678".PadRight(16)), r.Memory.Skip(&H40).Take(32))
                        Dim image() As Byte = Ui.Bytes(0, 32768)
                        Ui.Once(F.InputPasswordForm, Sub()
                                                         F.InputPasswordForm.TextBox1.Text = "9999"
@@ -85,6 +86,11 @@ Public Class RadioTests
                                                     End Sub)
                        Assert.Empty(Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
                        Assert.Equal(r.Memory.Take(&H6000), EEPROM_Byte.Take(&H6000))
+                       ProgramTests.EditRx(9, "145.250")
+                       Ui.Once(F.InputPasswordForm, Sub() F.InputPasswordForm.Cancel_Button.PerformClick())
+                       Assert.Empty(Transfer(F.MSCommWriteForm, F.MSCommWriteForm.Button写频))
+                       Dim a As Integer = F.ChannelMsg.Get_CHAddress(9)
+                       Assert.NotEqual(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
                    Finally
                        before.CopyTo(r.Memory, &H40)
                    End Try
