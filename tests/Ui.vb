@@ -56,24 +56,31 @@ Public Module Ui
         Loop
     End Sub
 
-    ''' <summary>
-    ''' Runs action and closes every message box it opens, returning their texts.
-    ''' </summary>
-    Public Function Answering(ByVal action As Action) As List(Of String)
-        Dim texts As New List(Of String)
+    ''' <summary>Runs action while each open form is passed to look every 50 ms.</summary>
+    Private Sub Watching(ByVal look As Action(Of Form), ByVal action As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.GetType.Name.Contains("MessageBox") Then
-                                       Dim fld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
-                                       f.Close()
-                                   End If
+                                   look(f)
                                Next
                            End Sub
         t.Start()
         action()
         t.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' Runs action and closes every message box it opens, returning their texts.
+    ''' </summary>
+    Public Function Answering(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Watching(Sub(f)
+                     If f.GetType.Name.Contains("MessageBox") Then
+                         Dim fld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                         texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
+                         f.Close()
+                     End If
+                 End Sub, action)
         Return texts
     End Function
 
@@ -81,20 +88,14 @@ Public Module Ui
     ''' Runs action and answers the file dialog it opens by entering path and pressing its Open/Save button.
     ''' </summary>
     Public Sub Choosing(ByVal path As String, ByVal action As Action)
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.GetType.Name = "DialogForm" Then
-                                       Dim dialog As Object = f.GetType.GetField("owner", flags).GetValue(f)
-                                       CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
-                                       CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Stop()
+        Watching(Sub(f)
+                     If f.GetType.Name = "DialogForm" Then
+                         Dim dialog As Object = f.GetType.GetField("owner", flags).GetValue(f)
+                         CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+                         CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                     End If
+                 End Sub, action)
     End Sub
 
     ''' <summary>Runs answer on dialog the first time it shows.</summary>
