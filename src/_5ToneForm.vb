@@ -82,9 +82,7 @@ Public Class _5ToneForm
 
     Sub Set_5ToneCode(ByVal address As Integer, ByVal code As Object)
         Dim text As String = CStr(code) & ""
-        For i As Integer = 0 To 11
-            EEPROM_Byte(address + i) = CByte("&h" & text.PadRight(24, "F"c).Substring(i * 2, 2))
-        Next
+        DtmfForm.GetDTMF_Code(address, text)
         EEPROM_Byte(address + 12) = text.Length
     End Sub
 
