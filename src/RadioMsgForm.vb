@@ -4,11 +4,11 @@
 ''' </summary>
 Public Class RadioMsgForm
 
+    ''' <summary>
+    ''' Commits a cell still being edited; CellEndEdit stores every entry.
+    ''' </summary>
     Public Sub RadioMsgForm_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         DataGridView1.EndEdit()
-        For i As Integer = 0 To 63
-            MDIParent1.Set_U32To4Byte_L_H(Get_Freq(DataGridView1.Item("Column频率", i).Value), &H1300 + i * 4)
-        Next
     End Sub
 
     Private Sub RadioMsgForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
