@@ -53,14 +53,11 @@ Public Class MoreWindowTests
     Public Sub PortChosenInThePortWindowBecomesTheSerialPort()
         Ui.Run(Sub()
                    Dim c = F.ComForm
-                   Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-                   AddHandler t.Tick, Sub()
-                                          t.Stop()
-                                          c.ComboBox1.Items.Add("/dev/ttyTEST")
-                                          c.ComboBox1.SelectedIndex = c.ComboBox1.Items.Count - 1
-                                          c.OK_Button.PerformClick()
-                                      End Sub
-                   t.Start()
+                   Ui.Once(c, Sub()
+                                  c.ComboBox1.Items.Add("/dev/ttyTEST")
+                                  c.ComboBox1.SelectedIndex = c.ComboBox1.Items.Count - 1
+                                  c.OK_Button.PerformClick()
+                              End Sub)
                    c.ShowDialog()
                    Assert.Equal("/dev/ttyTEST", F.MDIParent1.SerialPort1.PortName)
                    F.MDIParent1.SerialPort1.PortName = "/dev/ttyS0"

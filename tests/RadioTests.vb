@@ -22,12 +22,7 @@ Public Class RadioTests
     Private Shared Function Transfer(ByVal dialog As Form, ByVal start As Button) As List(Of String)
         F.MDIParent1.SerialPort1.PortName = Link
         Return Ui.Answering(Sub()
-                                Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-                                AddHandler t.Tick, Sub()
-                                                       t.Stop()
-                                                       start.PerformClick()
-                                                   End Sub
-                                t.Start()
+                                Ui.Once(dialog, Sub() start.PerformClick())
                                 dialog.ShowDialog()
                             End Sub)
     End Function
