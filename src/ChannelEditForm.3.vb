@@ -182,7 +182,10 @@ Partial Public Class ChannelEditForm
     End Sub
 
     Private Sub CheckBox扫描添加_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox扫描添加.CheckedChanged
-        If ChannelEditFormLoader = True Then SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
+        If ChannelEditFormLoader = True Then
+            SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
+            ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
+        End If
     End Sub
 
     Private Sub ComboBox两音系统参数_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox两音系统参数.SelectionChangeCommitted

@@ -46,9 +46,9 @@ Public Class LanguageHelper
             If TypeOf c Is DataGridView Then
                 ApplyResouce(CType(c, DataGridView), res)  '递归查找DataGridView
             End If
-            ' Only types derived from ToolStrip match here; their items are not in Controls, so
-            ' they need their own walk.
-            If c.GetType.IsSubclassOf(GetType(ToolStrip)) Then
+            ' A ToolStrip and the types derived from it match here; their items are not in
+            ' Controls, so they need their own walk.
+            If TypeOf c Is ToolStrip Then
                 ApplyResouce(CType(c, ToolStrip), res) '递归查找ToolStrip
             End If
             If TypeOf c Is ComboBox Then

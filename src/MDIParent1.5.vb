@@ -173,8 +173,8 @@ Partial Public Class MDIParent1
                             End Select
 
                         Case JudgeArrayDataIsSame(Rx_Password_Error, ReceivedDataBuf)
-                            ChannelMsg.Msgbox_Msg("密码错误", "Parrword Error")
                             MSCommStatus = 6
+                            ChannelMsg.Msgbox_Msg("密码错误", "Parrword Error")
                         Case Else
                     End Select
                 Case 3
