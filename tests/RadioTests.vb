@@ -1,10 +1,18 @@
-Imports ZENVERA.Stubs
-
 ''' <summary>
 ''' Read and Write through the program's own dialogs against the radio stand-in on a
 ''' pseudo-terminal, with the serial port fill-in installed in this process.
 ''' </summary>
 Public Class RadioTests
+    Implements IClassFixture(Of RadioTests.Closing)
+
+    ''' <summary>Stops the stand-in when the class is done, so its link does not stay behind.</summary>
+    Public Class Closing
+        Implements IDisposable
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Radio_ IsNot Nothing Then Radio_.Stop_()
+        End Sub
+    End Class
+
     Private Shared ReadOnly Link As String = "/dev/ttyUSB" & (90 + Process.GetCurrentProcess().Id Mod 9)
     Private Shared Radio_ As Radio
 
@@ -24,7 +32,7 @@ Public Class RadioTests
         Return Ui.Answering(Sub()
                                 Ui.Once(dialog, Sub() start.PerformClick())
                                 dialog.ShowDialog()
-                            End Sub)
+                            End Sub, 1000)
     End Function
 
     <Fact>
@@ -73,7 +81,9 @@ Public Class RadioTests
                                                         F.InputPasswordForm.TextBox1.Text = "9999"
                                                         F.InputPasswordForm.OK_Button.PerformClick()
                                                     End Sub)
-                       Assert.Contains("密码错误", Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                       Assert.Equal({"密码错误"}, Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                       Assert.Equal("*"c, F.InputPasswordForm.TextBox1.PasswordChar)
+                       Assert.False(F.MSCommReadForm.Visible)
                        Assert.Equal(image, Ui.Bytes(0, 32768))
                        Ui.Once(F.InputPasswordForm, Sub()
                                                         F.InputPasswordForm.TextBox1.Text = "1234"
@@ -86,9 +96,39 @@ Public Class RadioTests
                        Assert.Empty(Transfer(F.MSCommWriteForm, F.MSCommWriteForm.Button写频))
                        Dim a As Integer = F.ChannelMsg.Get_CHAddress(9)
                        Assert.NotEqual(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
+                       ' The read password does not open the radio for a Write.
+                       Ui.Once(F.InputPasswordForm, Sub()
+                                                        F.InputPasswordForm.TextBox1.Text = "1234"
+                                                        F.InputPasswordForm.OK_Button.PerformClick()
+                                                    End Sub)
+                       Transfer(F.MSCommWriteForm, F.MSCommWriteForm.Button写频)
+                       Assert.NotEqual(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
                    Finally
                        before.CopyTo(r.Memory, &H40)
                    End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReadAfterACancelledReadSucceeds()
+        Dim r As Radio = Radio()
+        r.Silent = False
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   r.Memory(&H5FFF) = EEPROM_Byte(&H5FFF) Xor &HFF
+                   Dim d = F.MSCommReadForm
+                   F.MDIParent1.SerialPort1.PortName = Link
+                   Ui.Once(d, Sub()
+                                  d.Button读频.PerformClick()
+                                  Do Until Rw_EEPROM_Add_Length_ListIndex > 100
+                                      Ui.Pump(5)
+                                  Loop
+                                  d.Button取消.PerformClick()
+                              End Sub)
+                   d.ShowDialog()
+                   Assert.NotEqual(r.Memory(&H5FFF), EEPROM_Byte(&H5FFF))
+                   Assert.Empty(Transfer(d, d.Button读频))
+                   Assert.Equal(r.Memory.Take(&H6000), EEPROM_Byte.Take(&H6000))
                End Sub)
     End Sub
 

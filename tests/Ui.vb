@@ -1,6 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Threading
-
 ''' <summary>
 ''' Runs every test step on one STA thread, as the program runs on its UI thread: the default form
 ''' instances (My.Forms) belong to the thread that made them. The main window is created and shown
@@ -70,12 +67,16 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action and closes every message box it opens, returning their texts.
+    ''' Runs action and closes every message box it opens once it has been shown for readFor ms, as
+    ''' a user who reads it; returns their texts.
     ''' </summary>
-    Public Function Answering(ByVal action As Action) As List(Of String)
+    Public Function Answering(ByVal action As Action, Optional ByVal readFor As Integer = 0) As List(Of String)
         Dim texts As New List(Of String)
+        Dim shown As New Dictionary(Of Form, Date)
         Watching(Sub(f)
                      If f.GetType.Name.Contains("MessageBox") Then
+                         If Not shown.ContainsKey(f) Then shown(f) = Now
+                         If Now < shown(f).AddMilliseconds(readFor) Then Return
                          Dim fld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                          texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
                          f.Close()

@@ -2,11 +2,6 @@
 ' on Windows: Mono throws on SerialPort.DiscardNull, fails to set DTR/RTS on a pseudo-terminal and
 ' never raises SerialPort.DataReceived. Install patches those three places (Lib.Harmony); Main then
 ' runs ZENVERA.exe's own entry point from the same folder. The program's code is not changed.
-Imports System.IO
-Imports System.IO.Ports
-Imports System.Reflection
-Imports System.Threading
-Imports HarmonyLib
 
 Public Module Launcher
     Private Installed As Boolean
@@ -25,9 +20,14 @@ Public Module Launcher
         Return False
     End Function
 
-    ''' <summary>While the port is open, raises DataReceived whenever bytes are waiting; a reply that arrives while the handler runs is not missed.</summary>
+    ''' <summary>
+    ''' Drops what waited on the pseudo-terminal while the port was closed, as a real port never
+    ''' receives it; then, while the port is open, raises DataReceived whenever bytes are waiting,
+    ''' so a reply that arrives while the handler runs is not missed.
+    ''' </summary>
     Public Sub Opened(ByVal __instance As SerialPort)
         Dim port As SerialPort = __instance
+        port.DiscardInBuffer()
         Dim raise As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing)
         Dim args As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Object() {SerialData.Chars}, Nothing)
         Dim t As New Thread(Sub()

@@ -2,11 +2,10 @@
 ' pseudo-terminal, links its slave as a serial port name (default /dev/ttyUSB9) and answers the
 ' program's frames from a 32 KB memory kept in radio_memory.zalridor, which it makes from
 ' default_data.zalridor on first start. Reads return its memory with a checksum, writes are
-' checksum-checked and stored (NAK on a bad one), and the band reply carries Bit5 / Bit6 of byte 15
-' when its read / write password (&H40 / &H50, 16 bytes) is set.
-Imports System.IO
-Imports System.Runtime.InteropServices
-Imports System.Threading
+' checksum-checked and stored (NAK on a bad one) and saved to the file at the finish frame, and
+' the band reply carries Bit5 / Bit6 of byte 15 when its read / write password (&H40 / &H50,
+' 16 bytes) is set. Replies to frames heard while nobody has the port open are dropped, as a
+' real line loses them.
 
 Public Class Radio
     Private Declare Function posix_openpt Lib "libc" (ByVal flags As Integer) As Integer
@@ -16,6 +15,8 @@ Public Class Radio
     Private Declare Function read Lib "libc" (ByVal fd As Integer, ByVal buf As Byte(), ByVal count As IntPtr) As IntPtr
     Private Declare Function write Lib "libc" (ByVal fd As Integer, ByVal buf As Byte(), ByVal count As IntPtr) As IntPtr
     Private Declare Function symlink Lib "libc" (ByVal target As String, ByVal path As String) As Integer
+    Private Declare Function unlink Lib "libc" (ByVal path As String) As Integer
+    Private Declare Function poll Lib "libc" (ByVal fds As Integer(), ByVal count As IntPtr, ByVal timeout As Integer) As Integer
     Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
     Private Declare Function tcgetattr Lib "libc" (ByVal fd As Integer, ByVal termios As Byte()) As Integer
     Private Declare Sub cfmakeraw Lib "libc" (ByVal termios As Byte())
@@ -27,6 +28,8 @@ Public Class Radio
     Public ReadOnly MemoryFile As String
     Private ReadOnly Fd As Integer
     Private ReadOnly Link As String
+    ''' <summary>Which password this session's password frame matched; the connect frame starts a session.</summary>
+    Private ReadGiven, WriteGiven, PasswordGiven As Boolean
 
     Public Sub New(ByVal link As String, ByVal memoryFile As String, ByVal defaultFile As String)
         Me.Link = link
@@ -44,7 +47,8 @@ Public Class Radio
         tcgetattr(Fd, termios)
         cfmakeraw(termios)
         tcsetattr(Fd, 0, termios)
-        If File.Exists(link) Or Directory.Exists(link) Then File.Delete(link)
+        ' A link left by an earlier run may point at a pty that no longer exists or is another's.
+        unlink(link)
         symlink(Marshal.PtrToStringAnsi(ptsname(Fd)), link)
         Dim t As New Thread(AddressOf Serve) With {.IsBackground = True}
         t.Start()
@@ -73,10 +77,24 @@ Public Class Radio
         Return CByte((sum - 25) And &HFF)
     End Function
 
+    ''' <summary>True while the program has the port open: poll reports no hang-up (POLLHUP, &amp;H10) on the master.</summary>
+    Private Function PortOpen() As Boolean
+        Dim fds() As Integer = {Fd, 0}
+        poll(fds, New IntPtr(1), 0)
+        Return (fds(1) >> 16 And &H10) = 0
+    End Function
+
     Private Sub Send(ByVal bytes As IEnumerable(Of Byte))
         Dim b() As Byte = bytes.ToArray()
-        write(Fd, b, New IntPtr(b.Length))
+        If PortOpen() Then write(Fd, b, New IntPtr(b.Length))
     End Sub
+
+    ''' <summary>A block is served when its password is not set, or was given in this session; the
+    ''' password blocks (&amp;H0000–&amp;H007F) also to a session that sent no password frame, as the
+    ''' program's password change reads and writes them.</summary>
+    Private Function Serves(ByVal address As Integer, ByVal password As Integer, ByVal given As Boolean) As Boolean
+        Return Not PasswordSet(password) OrElse given OrElse (address < &H80 AndAlso Not PasswordGiven)
+    End Function
 
     Private Sub Serve()
         Dim buf(511) As Byte
@@ -84,6 +102,8 @@ Public Class Radio
         Do
             Dim n As Integer = read(Fd, buf, New IntPtr(buf.Length)).ToInt32()
             If n <= 0 Then
+                ' Nobody has the port open: what was heard before is not answered.
+                pending.Clear()
                 Thread.Sleep(20)
                 Continue Do
             End If
@@ -112,7 +132,11 @@ Public Class Radio
         pending.RemoveRange(0, length)
         Dim address As Integer = If(length >= 7, frame(4) * 256 + frame(5), 0)
         Select Case frame(2)
-            Case &HE0, &HE7
+            Case &HE0
+                ReadGiven = False : WriteGiven = False : PasswordGiven = False
+                Send(Ack)
+            Case &HE7
+                Save()
                 Send(Ack)
             Case &HE1
                 Dim reply(20) As Byte
@@ -122,19 +146,21 @@ Public Class Radio
                 Send(reply)
             Case &HE3
                 Dim given As List(Of Byte) = frame.GetRange(4, 16)
-                Dim ok As Boolean = (PasswordSet(&H40) AndAlso given.SequenceEqual(Memory.Skip(&H40).Take(16))) OrElse
-                                    (PasswordSet(&H50) AndAlso given.SequenceEqual(Memory.Skip(&H50).Take(16)))
-                Send(If(ok, Ack, Nak))
+                PasswordGiven = True
+                ReadGiven = PasswordSet(&H40) AndAlso given.SequenceEqual(Memory.Skip(&H40).Take(16))
+                WriteGiven = PasswordSet(&H50) AndAlso given.SequenceEqual(Memory.Skip(&H50).Take(16))
+                Send(If(ReadGiven Or WriteGiven, Ack, Nak))
             Case &HE5
+                If Not Serves(address, &H40, ReadGiven) Then Return True
                 Dim reply As New List(Of Byte)(frame.Take(7))
                 reply.AddRange(Memory.Skip(address).Take(frame(6)))
                 reply.Add(Checksum(reply))
                 reply.Add(&H3)
                 Send(reply)
             Case &HE6
+                If Not Serves(address, &H50, WriteGiven) Then Return True
                 If Checksum(frame) = frame(7 + frame(6)) Then
                     frame.GetRange(7, frame(6)).CopyTo(Memory, address)
-                    Save()
                     Send(Ack)
                 Else
                     Send(Nak)
@@ -143,9 +169,10 @@ Public Class Radio
         Return True
     End Function
 
+    ''' <summary>Closes the pseudo-terminal and removes the link, so no later run reaches another pty through it.</summary>
     Public Sub Stop_()
         close(Fd)
-        If File.Exists(Link) Then File.Delete(Link)
+        unlink(Link)
     End Sub
 End Class
 
@@ -157,6 +184,7 @@ Module RadioStandIn
                                If(args.Length > 1, args(1), Path.Combine(here, "radio_memory.zalridor")),
                                If(args.Length > 2, args(2), Path.Combine(here, "default_data.zalridor")))
         Console.WriteLine("Radio stand-in answering on " & If(args.Length > 0, args(0), "/dev/ttyUSB9") & "; memory in " & radio.MemoryFile)
-        Thread.Sleep(Timeout.Infinite)
+        Mono.Unix.UnixSignal.WaitAny({New Mono.Unix.UnixSignal(Mono.Unix.Native.Signum.SIGTERM), New Mono.Unix.UnixSignal(Mono.Unix.Native.Signum.SIGINT)})
+        radio.Stop_()
     End Sub
 End Module
