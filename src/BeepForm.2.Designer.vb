@@ -102,19 +102,20 @@ Partial Class BeepForm
         'TabControl1
         '
         resources.ApplyResources(Me.TabControl1, "TabControl1")
-        Me.TabControl1.Controls.Add(Me.TabPage8)
-        Me.TabControl1.Controls.Add(Me.TabPage7)
-        Me.TabControl1.Controls.Add(Me.TabPage6)
-        Me.TabControl1.Controls.Add(Me.TabPage5)
-        Me.TabControl1.Controls.Add(Me.TabPage4)
-        Me.TabControl1.Controls.Add(Me.TabPage3)
-        Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Controls.Add(Me.TabPage7)
+        Me.TabControl1.Controls.Add(Me.TabPage8)
         Me.TabControl1.Name = "TabControl1"
         '
         'TabPage1
         '
         resources.ApplyResources(Me.TabPage1, "TabPage1")
+        Me.TabPage1.Controls.Add(Me.DataGridView1)
         Me.TabPage1.Controls.Add(Me.NumericUpDown1)
         Me.TabPage1.Controls.Add(Me.Label2)
         Me.TabPage1.Controls.Add(Me.ComboBox1)
@@ -124,6 +125,7 @@ Partial Class BeepForm
         'TabPage2
         '
         resources.ApplyResources(Me.TabPage2, "TabPage2")
+        Me.TabPage2.Controls.Add(Me.DataGridView2)
         Me.TabPage2.Controls.Add(Me.NumericUpDown2)
         Me.TabPage2.Controls.Add(Me.Label4)
         Me.TabPage2.Controls.Add(Me.ComboBox2)
@@ -133,6 +135,7 @@ Partial Class BeepForm
         'TabPage3
         '
         resources.ApplyResources(Me.TabPage3, "TabPage3")
+        Me.TabPage3.Controls.Add(Me.DataGridView3)
         Me.TabPage3.Controls.Add(Me.NumericUpDown3)
         Me.TabPage3.Controls.Add(Me.Label6)
         Me.TabPage3.Controls.Add(Me.ComboBox3)
@@ -142,6 +145,7 @@ Partial Class BeepForm
         'TabPage4
         '
         resources.ApplyResources(Me.TabPage4, "TabPage4")
+        Me.TabPage4.Controls.Add(Me.DataGridView4)
         Me.TabPage4.Controls.Add(Me.NumericUpDown4)
         Me.TabPage4.Controls.Add(Me.Label8)
         Me.TabPage4.Controls.Add(Me.ComboBox4)
@@ -151,6 +155,7 @@ Partial Class BeepForm
         'TabPage5
         '
         resources.ApplyResources(Me.TabPage5, "TabPage5")
+        Me.TabPage5.Controls.Add(Me.DataGridView5)
         Me.TabPage5.Controls.Add(Me.NumericUpDown5)
         Me.TabPage5.Controls.Add(Me.Label10)
         Me.TabPage5.Controls.Add(Me.ComboBox5)
@@ -160,6 +165,7 @@ Partial Class BeepForm
         'TabPage6
         '
         resources.ApplyResources(Me.TabPage6, "TabPage6")
+        Me.TabPage6.Controls.Add(Me.DataGridView6)
         Me.TabPage6.Controls.Add(Me.NumericUpDown6)
         Me.TabPage6.Controls.Add(Me.Label12)
         Me.TabPage6.Controls.Add(Me.ComboBox6)
@@ -169,6 +175,7 @@ Partial Class BeepForm
         'TabPage7
         '
         resources.ApplyResources(Me.TabPage7, "TabPage7")
+        Me.TabPage7.Controls.Add(Me.DataGridView7)
         Me.TabPage7.Controls.Add(Me.NumericUpDown7)
         Me.TabPage7.Controls.Add(Me.Label14)
         Me.TabPage7.Controls.Add(Me.ComboBox7)
@@ -178,6 +185,7 @@ Partial Class BeepForm
         'TabPage8
         '
         resources.ApplyResources(Me.TabPage8, "TabPage8")
+        Me.TabPage8.Controls.Add(Me.DataGridView8)
         Me.TabPage8.Controls.Add(Me.NumericUpDown8)
         Me.TabPage8.Controls.Add(Me.Label16)
         Me.TabPage8.Controls.Add(Me.ComboBox8)

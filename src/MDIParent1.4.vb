@@ -186,9 +186,9 @@ Partial Public Class MDIParent1
         If JudgeIsFormLoaded(SofeMsgForm) Then SofeMsgForm.SofeMsgForm_Load(sender, e)
     End Sub
     Sub AllForm_SaveData(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If JudgeIsFormLoaded(BeepForm) Then BeepForm.BeepForm_Deactivate(sender, e)
         If JudgeIsFormLoaded(_2ToneForm) Then _2ToneForm._2ToneForm_Deactivate(sender, e)
         If JudgeIsFormLoaded(_5ToneForm) Then _5ToneForm._5ToneForm_Deactivate(sender, e)
+        If JudgeIsFormLoaded(BeepForm) Then BeepForm.BeepForm_Deactivate(sender, e)
         If JudgeIsFormLoaded(DtmfForm) Then DtmfForm.DtmfForm_Deactivate(sender, e)
         If JudgeIsFormLoaded(RadioMsgForm) Then RadioMsgForm.RadioMsgForm_Deactivate(sender, e)
         If JudgeIsFormLoaded(ChannelMsg) Then ChannelMsg.ChannelMsg_Deactivate(sender, e)

@@ -19,11 +19,9 @@ Public Class _5ToneForm
         Next
         For i As Integer = 0 To 31
             Set_5ToneCode(&H1540 + i * 16, DataGridView2.Item("Column编码", i).Value)
-            _5ToneEncodeListFlag(i) = EEPROM_Byte(&H1540 + i * 16 + 12)
         Next
         For i As Integer = 0 To 15
             Set_5ToneCode(&H1740 + i * 16, DataGridView3.Item("Column解码", i).Value)
-            _5ToneDecodeListFlag(i) = EEPROM_Byte(&H1740 + i * 16 + 12)
             If Column提示音.Items.IndexOf(DataGridView3.Item("Column提示音", i).Value) > 0 Then
                 EEPROM_Byte(&H1740 + i * 16 + 13) = CInt(DataGridView3.Item("Column提示音", i).Value)
             Else
@@ -64,14 +62,16 @@ Public Class _5ToneForm
 
     ''' <summary>
     ''' Fills object_x (a ComboBox or a grid's combo column) with "无"/"None" and then the number k of
-    ''' every record k = 1..count whose byte at base + (k − 1)·stride + offset lies in 1..limit − 1.
+    ''' each record k = 1..count in order while its byte at base + (k − 1)·stride + offset lies in
+    ''' 1..limit − 1, stopping at the first that does not, so item k names record k.
     ''' </summary>
     Public Sub SetComboBoxControl_Items_5Tone_EncodeList(ByVal object_x As Object, ByVal base As Integer, ByVal count As Integer, ByVal limit As Integer, ByVal stride As Integer, ByVal offset As Integer)
         object_x.Items.Clear()
         If Language = "zh-CN" Then object_x.Items.Add("无") Else object_x.Items.Add("None")
         For k As Integer = 1 To count
             Dim value As Byte = EEPROM_Byte(base + (k - 1) * stride + offset)
-            If value >= 1 And value < limit Then object_x.Items.Add(k.ToString)
+            If value < 1 Or value >= limit Then Exit For
+            object_x.Items.Add(k.ToString)
         Next
     End Sub
 

@@ -111,6 +111,12 @@ Public Module Ui
         t.Start()
     End Sub
 
+    ''' <summary>Returns control after checking that page shows it, as a user reaches it.</summary>
+    Public Function Through(Of T As Control)(ByVal page As Control, ByVal control As T) As T
+        Assert.True(page.Contains(control), control.Name & " is not on " & page.Name)
+        Return control
+    End Function
+
     ''' <summary>Lets the message loop run until the transfer in progress has stopped.</summary>
     Public Sub PumpUntilStopped()
         Dim until As Date = Now.AddSeconds(30)

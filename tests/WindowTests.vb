@@ -106,7 +106,7 @@ Public Class WindowTests
                    F.MDIParent1.NewToolStripMenuItem.PerformClick()
                    F.MDIParent1.提示音AToolStripMenuItem.PerformClick()
                    Dim b = F.BeepForm
-                   Dim g = b.DataGridView2
+                   Dim g = Ui.Through(b.TabPage2, b.DataGridView2)
                    For i As Integer = 0 To 2
                        g.Item("Column1_2", i).Value = CStr(1000 + i * 100)
                        g.Item("Column2_2", i).Value = "100"
@@ -127,26 +127,58 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub FiveToneStandardEncodeCodeAndAlertToneList()
+    Public Sub FiveToneStandardEncodeCodeAndDecodeAlertTone()
         Ui.Run(Sub()
                    F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   EEPROM_Byte(&H1200 + 3) = 10
                    EEPROM_Byte(&H1200 + 32 + 3) = 10
                    F.MDIParent1.五音FToolStripMenuItem.PerformClick()
                    Dim t = F._5ToneForm
+                   Dim symbols = Ui.Through(t.TabPage1, t.DataGridView1)
+                   Dim encode = Ui.Through(t.TabPage2, t.DataGridView2)
+                   Dim decode = Ui.Through(t.TabPage3, t.DataGridView3)
                    t.ComboBox标准.SelectedIndex = 6
                    Dim m = GetType(_5ToneForm).GetMethod("ComboBox标准_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                    m.Invoke(t, {Nothing, EventArgs.Empty})
-                   t.DataGridView2.Item("Column编码", 2).Value = "12345"
+                   Assert.Equal("1981.0", symbols.Item("Column频率", 0).Value)
+                   encode.Item("Column编码", 2).Value = "12345"
+                   decode.Item("Column提示音", 0).Value = "2"
                    t._5ToneForm_Deactivate(Nothing, EventArgs.Empty)
                    Assert.Equal(6, EEPROM_Byte(&H1500))
                    Assert.Equal(19810, F.MDIParent1.Get_2ByteToU16_L_H(&H1520))
                    Assert.Equal(New Byte() {&H12, &H34, &H5F}, Ui.Bytes(&H1560, 3))
+                   Assert.Equal(2, EEPROM_Byte(&H1740 + 13))
                    Reload()
-                   Assert.Equal("12345", t.DataGridView2.Item("Column编码", 2).Value)
-                   Dim combo As New ComboBox
-                   t.SetComboBoxControl_Items_5Tone_EncodeList(combo, &H1200, 8, 251, 32, 3)
-                   Assert.Equal(New String() {"无", "2"}, combo.Items.Cast(Of String).ToArray())
+                   Assert.Equal("12345", encode.Item("Column编码", 2).Value)
+                   Assert.Equal("2", decode.Item("Column提示音", 0).Value)
                    t.Close()
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoToneAlertToneChoiceSurvivesASaveWithTheAlertToneWindowOpenAndOpen()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   F.MDIParent1.提示音AToolStripMenuItem.PerformClick()
+                   Dim b = F.BeepForm
+                   ' Groups 1, 2 and 5 get a tone; group 3 stays empty, so the list stops at 2.
+                   For Each page As TabPage In {b.TabPage1, b.TabPage2, b.TabPage5}
+                       page.Controls.OfType(Of DataGridView).Single().Item(1, 0).Value = "100"
+                   Next
+                   b.BeepForm_Deactivate(Nothing, EventArgs.Empty)
+                   F.MDIParent1.两音TToolStripMenuItem.PerformClick()
+                   Dim tone = Ui.Through(F._2ToneForm.TabPage3, F._2ToneForm.ComboBox提示音1_1)
+                   Assert.Equal({"无", "1", "2"}, tone.Items.Cast(Of String))
+                   tone.SelectedIndex = 2
+                   Ui.Choosing(path, Sub() F.MDIParent1.SaveToolStripMenuItem.PerformClick())
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   Assert.Equal("无", tone.Text)
+                   Ui.Choosing(path, Sub() F.MDIParent1.OpenToolStripMenuItem.PerformClick())
+                   Assert.Equal("2", tone.Text)
+                   F._2ToneForm.Close()
+                   b.Close()
+               End Sub)
+        IO.File.Delete(path)
     End Sub
 End Class
