@@ -27,12 +27,12 @@ Public Class RadioTests
     End Function
 
     ''' <summary>Opens a transfer dialog, presses its start button and waits until the transfer ends.</summary>
-    Private Shared Function Transfer(ByVal dialog As Form, ByVal start As Button) As List(Of String)
+    Private Shared Function Transfer(ByVal dialog As Form, ByVal start As Button, Optional ByVal seen As Action = Nothing) As List(Of String)
         F.MDIParent1.SerialPort1.PortName = Link
         Return Ui.Answering(Sub()
                                 Ui.Once(dialog, Sub() start.PerformClick())
                                 dialog.ShowDialog()
-                            End Sub, 1000)
+                            End Sub, seen)
     End Function
 
     <Fact>
@@ -81,7 +81,10 @@ Public Class RadioTests
                                                         F.InputPasswordForm.TextBox1.Text = "9999"
                                                         F.InputPasswordForm.OK_Button.PerformClick()
                                                     End Sub)
-                       Assert.Equal({"密码错误"}, Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
+                       ' The session has ended (state 6) when the message shows, so no time-out follows it.
+                       Dim status As Integer
+                       Assert.Equal({"密码错误"}, Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频, Sub() status = MSCommStatus))
+                       Assert.Equal(6, status)
                        Assert.Equal("*"c, F.InputPasswordForm.TextBox1.PasswordChar)
                        Assert.False(F.MSCommReadForm.Visible)
                        Assert.Equal(image, Ui.Bytes(0, 32768))
@@ -120,7 +123,7 @@ Public Class RadioTests
                    F.MDIParent1.SerialPort1.PortName = Link
                    Ui.Once(d, Sub()
                                   d.Button读频.PerformClick()
-                                  Do Until Rw_EEPROM_Add_Length_ListIndex > 100
+                                  Do Until Rw_EEPROM_Add_Length_ListIndex > 100 OrElse F_MSCommStop
                                       Ui.Pump(5)
                                   Loop
                                   d.Button取消.PerformClick()

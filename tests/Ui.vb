@@ -67,16 +67,14 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action and closes every message box it opens once it has been shown for readFor ms, as
-    ''' a user who reads it; returns their texts.
+    ''' Runs action and closes every message box it opens, returning their texts; seen runs as
+    ''' each box is found, before it is closed.
     ''' </summary>
-    Public Function Answering(ByVal action As Action, Optional ByVal readFor As Integer = 0) As List(Of String)
+    Public Function Answering(ByVal action As Action, Optional ByVal seen As Action = Nothing) As List(Of String)
         Dim texts As New List(Of String)
-        Dim shown As New Dictionary(Of Form, Date)
         Watching(Sub(f)
                      If f.GetType.Name.Contains("MessageBox") Then
-                         If Not shown.ContainsKey(f) Then shown(f) = Now
-                         If Now < shown(f).AddMilliseconds(readFor) Then Return
+                         If seen IsNot Nothing Then seen()
                          Dim fld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                          texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
                          f.Close()
