@@ -1,5 +1,3 @@
-Imports System.Text
-
 Public Class PasswordForm
 
     ''' <summary>

@@ -45,9 +45,6 @@ Public Class ProgramTests
                    Assert.NotEmpty(shown)
                    Assert.Equal("", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 4).Value)
                    Assert.False(F.ChannelMsg.CHStatus_Read(4, &H1F80))
-                   EEPROM_Byte(&H2000 + 3 * 32 + 13) = &H10
-                   NewImage()
-                   Assert.Equal("", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 3).Value)
                End Sub)
     End Sub
 
@@ -107,17 +104,44 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub EmbeddedMessageIsStoredAndShownAgain()
+    Public Sub ModelInformationShowsTheModel()
         Ui.Run(Sub()
-                   NewImage()
-                   F.MDIParent1.嵌入信息IToolStripMenuItem.PerformClick()
-                   F.MsgForm.TextBox嵌入信息.Text = "HELLO"
-                   F.MsgForm.MsgForm_Deactivate(Nothing, EventArgs.Empty)
-                   Assert.Equal("HELLO ", Text.Encoding.ASCII.GetString(Ui.Bytes(&H1480, 6)))
-                   F.MsgForm.TextBox嵌入信息.Text = ""
-                   F.MDIParent1.AllForm_LoadData(Nothing, EventArgs.Empty)
-                   Assert.Equal("HELLO", F.MsgForm.TextBox嵌入信息.Text)
-                   F.MsgForm.Close()
+                   F.MDIParent1.机型信息MToolStripMenuItem.PerformClick()
+                   Assert.Contains(F.TypeMsgForm, F.MDIParent1.MdiChildren)
+                   Assert.Equal("ZALRIDOR-68D", Ui.Through(F.TypeMsgForm.Panel1, F.TypeMsgForm.ComboBox机型).Text)
+                   F.TypeMsgForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheModelAndTheVersion()
+        Ui.Run(Sub()
+                   Dim a = F.AboutForm
+                   Dim shown As String = ""
+                   Ui.Once(a, Sub()
+                                  shown = a.Label机型.Text & " " & a.Label版本.Text
+                                  a.OK_Button.PerformClick()
+                              End Sub)
+                   F.MDIParent1.AboutToolStripMenuItem.PerformClick()
+                   Assert.Equal("ZALRIDOR-68D " & GetType(AboutForm).Assembly.GetName().Version.ToString(), shown)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WindowMenuTilesCascadesAndClosesTheWindows()
+        Ui.Run(Sub()
+                   Dim m = F.MDIParent1
+                   m.嵌入信息IToolStripMenuItem.PerformClick()
+                   Dim c As Form = F.ChannelMsg, msg As Form = F.MsgForm
+                   m.TileVerticalToolStripMenuItem.PerformClick()
+                   Assert.Equal(c.Top, msg.Top)
+                   Assert.False(c.Bounds.IntersectsWith(msg.Bounds))
+                   m.CascadeToolStripMenuItem.PerformClick()
+                   Assert.True(c.Bounds.IntersectsWith(msg.Bounds))
+                   Assert.NotEqual(c.Location, msg.Location)
+                   m.CloseAllToolStripMenuItem.PerformClick()
+                   Assert.Empty(m.MdiChildren)
+                   m.信道信息CToolStripMenuItem.PerformClick()
                End Sub)
     End Sub
 

@@ -55,9 +55,15 @@ Public Class WindowTests
     <Fact>
     Public Sub TwoToneFrequencyBelowTheRangeIsRefused()
         Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
                    F.MDIParent1.两音TToolStripMenuItem.PerformClick()
-                   Dim shown = Ui.Answering(Sub() F._2ToneForm.JudgeInputBeepFreq("200.0", 2885, 32000))
-                   Assert.NotEmpty(shown)
+                   Dim g = Ui.Through(F._2ToneForm.TabPage1, F._2ToneForm.DataGridView1)
+                   g.CurrentCell = g.Item("Column第一个音频率", 0)
+                   g.BeginEdit(True)
+                   g.EditingControl.Text = "200.0"
+                   Dim shown = Ui.Answering(Sub() g.EndEdit())
+                   Assert.Equal({"频率超出范围"}, shown)
+                   Assert.Equal("", g.Item("Column第一个音频率", 0).Value)
                    F._2ToneForm.Close()
                End Sub)
     End Sub
