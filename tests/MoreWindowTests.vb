@@ -91,6 +91,25 @@ Public Class MoreWindowTests
     End Sub
 
     <Fact>
+    Public Sub ScanFlagTickedInTheEditWindowSurvivesASaveWithTheWindowOpen()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   ProgramTests.EditRx(0, "145.500")
+                   Dim before As Boolean = F.ChannelMsg.CHStatus_Read(0, &H1FC0)
+                   Dim g = F.ChannelMsg.ChannelMsgDataGridView
+                   g.CurrentCell = g.Item("ColumnRxFreq", 0)
+                   F.ChannelMsg.Button信道编辑.PerformClick()
+                   Dim scan = Ui.Through(F.ChannelEditForm.GroupBox2, F.ChannelEditForm.CheckBox扫描添加)
+                   scan.Checked = Not scan.Checked
+                   Ui.Choosing(path, Sub() F.MDIParent1.SaveToolStripMenuItem.PerformClick())
+                   Assert.Equal(Not before, F.ChannelMsg.CHStatus_Read(0, &H1FC0))
+                   F.ChannelEditForm.Close()
+               End Sub)
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
     Public Sub LanguageSwitchChangesTextsKeepsEditsAndIsRemembered()
         Ui.Run(Sub()
                    Dim m = F.MDIParent1
@@ -99,6 +118,7 @@ Public Class MoreWindowTests
                    EEPROM_Byte(&HF00) = 4
                    m.英文ToolStripMenuItem.PerformClick()
                    Assert.Equal("&File", m.FileMenu.Text)
+                   Assert.Equal("New", m.NewToolStripButton.ToolTipText)
                    Assert.Equal("Channel Information", m.EditMenuListTreeView.Nodes(0).Nodes(0).Text)
                    Assert.Equal("Close", F.ChannelMsg.Button1.Text)
                    Assert.Equal("146.50000", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 7).Value)
