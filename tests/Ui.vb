@@ -12,24 +12,13 @@ Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
 
+    Private ReadOnly Starting As New Object
+
     Public Sub Run(ByVal step_ As Action)
-        If UiThread Is Nothing Then
-            UiThread = New Thread(Sub()
-                                      For Each a As Action In Work.GetConsumingEnumerable()
-                                          a()
-                                      Next
-                                  End Sub)
-            UiThread.SetApartmentState(ApartmentState.STA)
-            UiThread.IsBackground = True
-            UiThread.Start()
-            Run(Sub()
-                    ' The program reads its data beside the running executable, which here is the test host.
-                    Dim here As String = AppDomain.CurrentDomain.BaseDirectory
-                    If here <> Application.StartupPath Then IO.File.Copy(IO.Path.Combine(here, "default_data.zalridor"), IO.Path.Combine(Application.StartupPath, "default_data.zalridor"), True)
-                    F.MDIParent1.Show()
-                    Pump(300)
-                End Sub)
-        End If
+        ' Test classes run in parallel: only one of them may start the UI thread.
+        SyncLock Starting
+            If UiThread Is Nothing Then StartUiThread()
+        End SyncLock
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
         Work.Add(Sub()
@@ -42,6 +31,24 @@ Public Module Ui
                  End Sub)
         done.Wait()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub StartUiThread()
+        UiThread = New Thread(Sub()
+                                  For Each a As Action In Work.GetConsumingEnumerable()
+                                      a()
+                                  Next
+                              End Sub)
+        UiThread.SetApartmentState(ApartmentState.STA)
+        UiThread.IsBackground = True
+        UiThread.Start()
+        Run(Sub()
+                ' The program reads its data beside the running executable, which here is the test host.
+                Dim here As String = AppDomain.CurrentDomain.BaseDirectory
+                If here <> Application.StartupPath Then IO.File.Copy(IO.Path.Combine(here, "default_data.zalridor"), IO.Path.Combine(Application.StartupPath, "default_data.zalridor"), True)
+                F.MDIParent1.Show()
+                Pump(300)
+            End Sub)
     End Sub
 
     ''' <summary>Lets the message loop run for the given time, so timers and events fire.</summary>
