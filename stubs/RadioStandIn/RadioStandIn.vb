@@ -28,6 +28,8 @@ Public Class Radio
     Public ReadOnly MemoryFile As String
     Private ReadOnly Fd As Integer
     Private ReadOnly Link As String
+    Private Server As Thread
+    Private Stopping As Boolean
     ''' <summary>Which password this session's password frame matched; the connect frame starts a session.</summary>
     Private ReadGiven, WriteGiven, PasswordGiven As Boolean
 
@@ -50,8 +52,8 @@ Public Class Radio
         ' A link left by an earlier run may point at a pty that no longer exists or is another's.
         unlink(link)
         symlink(Marshal.PtrToStringAnsi(ptsname(Fd)), link)
-        Dim t As New Thread(AddressOf Serve) With {.IsBackground = True}
-        t.Start()
+        Server = New Thread(AddressOf Serve) With {.IsBackground = True}
+        Server.Start()
     End Sub
 
     Public Sub Save()
@@ -99,7 +101,7 @@ Public Class Radio
     Private Sub Serve()
         Dim buf(511) As Byte
         Dim pending As New List(Of Byte)
-        Do
+        Do Until Stopping
             Dim n As Integer = read(Fd, buf, New IntPtr(buf.Length)).ToInt32()
             If n <= 0 Then
                 ' Nobody has the port open: what was heard before is not answered.
@@ -169,8 +171,13 @@ Public Class Radio
         Return True
     End Function
 
-    ''' <summary>Closes the pseudo-terminal and removes the link, so no later run reaches another pty through it.</summary>
+    ''' <summary>
+    ''' Ends the serving thread before it closes the pseudo-terminal (a file opened later may get
+    ''' the same descriptor), and removes the link, so no later run reaches another pty through it.
+    ''' </summary>
     Public Sub Stop_()
+        Stopping = True
+        Server.Join(1000)
         close(Fd)
         unlink(Link)
     End Sub
