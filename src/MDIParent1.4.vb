@@ -179,6 +179,13 @@ Partial Public Class MDIParent1
         If JudgeIsFormLoaded(DtmfForm) Then DtmfForm.DtmfForm_Load(sender, e)
         If JudgeIsFormLoaded(RadioMsgForm) Then RadioMsgForm.RadioMsgForm_Load(sender, e)
         If JudgeIsFormLoaded(ChannelMsg) Then ChannelMsg.ChannelMsg_Load(sender, e)
+        If JudgeIsFormLoaded(ChannelEditForm) Then
+            ' The edit window shows its channel from the loaded image; its handlers store nothing
+            ' while the boxes are filled.
+            ChannelEditFormLoader = False
+            ChannelEditForm.GetStr_CHMsg(ChannelEditForm.ComboBox编辑信道号.SelectedIndex)
+            ChannelEditFormLoader = True
+        End If
         If JudgeIsFormLoaded(ScanFuncMsgForm) Then ScanFuncMsgForm.ScanFuncMsgForm_Load(sender, e)
         If JudgeIsFormLoaded(SOSMsgForm) Then SOSMsgForm.SOSMsgForm_Load(sender, e)
         If JudgeIsFormLoaded(TypeFuncMsgForm) Then TypeFuncMsgForm.TypeFuncMsgForm_Load(sender, e)

@@ -110,6 +110,50 @@ Public Class MoreWindowTests
     End Sub
 
     <Fact>
+    Public Sub EditWindowShowsTheOpenedChannelAndTouchingItStoresNothingOld()
+        Dim opened As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim edited As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Ui.Run(Sub()
+                   Dim m = F.MDIParent1
+                   m.NewToolStripMenuItem.PerformClick()
+                   ProgramTests.EditRx(0, "145.500")
+                   Dim g = F.ChannelMsg.ChannelMsgDataGridView
+                   g.CurrentCell = g.Item("ColumnRxFreq", 0)
+                   F.ChannelMsg.Button信道编辑.PerformClick()
+                   Dim ed = F.ChannelEditForm
+                   Dim touch = Sub(handler As String) GetType(ChannelEditForm).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
+                   Dim power = Ui.Through(ed.GroupBox1, ed.ComboBox发射功率)
+                   Dim name = Ui.Through(ed.GroupBox1, ed.TextBox信道名称)
+                   Dim scan = Ui.Through(ed.GroupBox2, ed.CheckBox扫描添加)
+                   Dim tail = Ui.Through(ed.GroupBox2, ed.CheckBox尾音消除)
+                   Dim setPower = Sub(index As Integer)
+                                      power.SelectedIndex = index
+                                      touch("ComboBox发射功率_SelectionChangeCommitted")
+                                  End Sub
+                   ' The opened file's channel differs from a new channel in a box filled before the power.
+                   setPower(2)
+                   tail.Checked = Not tail.Checked
+                   Ui.Choosing(opened, Sub() m.SaveToolStripMenuItem.PerformClick())
+                   Dim shown = {power.SelectedIndex, scan.Checked, name.Text, tail.Checked}
+                   setPower(1)
+                   scan.Checked = Not scan.Checked
+                   name.Text = "TEST1"
+                   touch("TextBox信道名称_LostFocus")
+                   Ui.Choosing(edited, Sub() m.SaveToolStripMenuItem.PerformClick())
+                   m.NewToolStripMenuItem.PerformClick()
+                   Ui.Choosing(opened, Sub() m.OpenToolStripMenuItem.PerformClick())
+                   Assert.Equal(shown, {power.SelectedIndex, scan.Checked, name.Text, tail.Checked})
+                   touch("TextBox信道名称_LostFocus")
+                   IO.File.Delete(edited)
+                   Ui.Choosing(edited, Sub() m.SaveToolStripMenuItem.PerformClick())
+                   Assert.Equal(IO.File.ReadAllBytes(opened), IO.File.ReadAllBytes(edited))
+                   ed.Close()
+               End Sub)
+        IO.File.Delete(opened)
+        IO.File.Delete(edited)
+    End Sub
+
+    <Fact>
     Public Sub LanguageSwitchChangesTextsKeepsEditsAndIsRemembered()
         Ui.Run(Sub()
                    Dim m = F.MDIParent1
