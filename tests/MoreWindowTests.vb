@@ -77,9 +77,9 @@ Public Class MoreWindowTests
                    Dim ed = F.ChannelEditForm
                    Assert.Equal(5, ed.ComboBox编辑信道号.SelectedIndex)
                    ed.ComboBox发射功率.SelectedIndex = 1
-                   GetType(ChannelEditForm).GetMethod("ComboBox发射功率_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
+                   Ui.Raise(ed, "ComboBox发射功率_SelectionChangeCommitted")
                    ed.ComboBox带宽.SelectedIndex = 2
-                   GetType(ChannelEditForm).GetMethod("ComboBox带宽_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
+                   Ui.Raise(ed, "ComboBox带宽_SelectionChangeCommitted")
                    ed.CheckBox倒频.Checked = True
                    ed.CheckBox脱网.Checked = True
                    Assert.Equal(F.ChannelMsg.Column发射功率.Items(1), g.Item("Column发射功率", 5).Value)
@@ -121,14 +121,13 @@ Public Class MoreWindowTests
                    g.CurrentCell = g.Item("ColumnRxFreq", 0)
                    F.ChannelMsg.Button信道编辑.PerformClick()
                    Dim ed = F.ChannelEditForm
-                   Dim touch = Sub(handler As String) GetType(ChannelEditForm).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {Nothing, EventArgs.Empty})
                    Dim power = Ui.Through(ed.GroupBox1, ed.ComboBox发射功率)
                    Dim name = Ui.Through(ed.GroupBox1, ed.TextBox信道名称)
                    Dim scan = Ui.Through(ed.GroupBox2, ed.CheckBox扫描添加)
                    Dim tail = Ui.Through(ed.GroupBox2, ed.CheckBox尾音消除)
                    Dim setPower = Sub(index As Integer)
                                       power.SelectedIndex = index
-                                      touch("ComboBox发射功率_SelectionChangeCommitted")
+                                      Ui.Raise(ed, "ComboBox发射功率_SelectionChangeCommitted")
                                   End Sub
                    ' The opened file's channel differs from a new channel in a box filled before the power.
                    setPower(2)
@@ -138,12 +137,12 @@ Public Class MoreWindowTests
                    setPower(1)
                    scan.Checked = Not scan.Checked
                    name.Text = "TEST1"
-                   touch("TextBox信道名称_LostFocus")
+                   Ui.Raise(ed, "TextBox信道名称_LostFocus")
                    Ui.Choosing(edited, Sub() m.SaveToolStripMenuItem.PerformClick())
                    m.NewToolStripMenuItem.PerformClick()
                    Ui.Choosing(opened, Sub() m.OpenToolStripMenuItem.PerformClick())
                    Assert.Equal(shown, {power.SelectedIndex, scan.Checked, name.Text, tail.Checked})
-                   touch("TextBox信道名称_LostFocus")
+                   Ui.Raise(ed, "TextBox信道名称_LostFocus")
                    IO.File.Delete(edited)
                    Ui.Choosing(edited, Sub() m.SaveToolStripMenuItem.PerformClick())
                    Assert.Equal(IO.File.ReadAllBytes(opened), IO.File.ReadAllBytes(edited))

@@ -77,10 +77,11 @@ Public Class RadioTests
                        Assert.Equal({"密码更改成功!"}, shown)
                        Assert.Equal(Text.Encoding.ASCII.GetBytes("1234".PadRight(16) & "5678".PadRight(16)), r.Memory.Skip(&H40).Take(32))
                        Dim image() As Byte = Ui.Bytes(0, 32768)
-                       Ui.Once(F.InputPasswordForm, Sub()
-                                                        F.InputPasswordForm.TextBox1.Text = "9999"
-                                                        F.InputPasswordForm.OK_Button.PerformClick()
-                                                    End Sub)
+                       Dim answer = Sub(password As String) Ui.Once(F.InputPasswordForm, Sub()
+                                                                                              F.InputPasswordForm.TextBox1.Text = password
+                                                                                              F.InputPasswordForm.OK_Button.PerformClick()
+                                                                                          End Sub)
+                       answer("9999")
                        ' The session has ended (state 6) when the message shows, so no time-out follows it.
                        Dim status As Integer
                        Assert.Equal({"密码错误"}, Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频, Sub() status = MSCommStatus))
@@ -88,10 +89,7 @@ Public Class RadioTests
                        Assert.Equal("*"c, F.InputPasswordForm.TextBox1.PasswordChar)
                        Assert.False(F.MSCommReadForm.Visible)
                        Assert.Equal(image, Ui.Bytes(0, 32768))
-                       Ui.Once(F.InputPasswordForm, Sub()
-                                                        F.InputPasswordForm.TextBox1.Text = "1234"
-                                                        F.InputPasswordForm.OK_Button.PerformClick()
-                                                    End Sub)
+                       answer("1234")
                        Assert.Empty(Transfer(F.MSCommReadForm, F.MSCommReadForm.Button读频))
                        Assert.Equal(r.Memory.Take(&H6000), EEPROM_Byte.Take(&H6000))
                        ProgramTests.EditRx(9, "145.250")
@@ -100,10 +98,7 @@ Public Class RadioTests
                        Dim a As Integer = F.ChannelMsg.Get_CHAddress(9)
                        Assert.NotEqual(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
                        ' The read password does not open the radio for a Write.
-                       Ui.Once(F.InputPasswordForm, Sub()
-                                                        F.InputPasswordForm.TextBox1.Text = "1234"
-                                                        F.InputPasswordForm.OK_Button.PerformClick()
-                                                    End Sub)
+                       answer("1234")
                        Transfer(F.MSCommWriteForm, F.MSCommWriteForm.Button写频)
                        Assert.NotEqual(Ui.Bytes(a, 32), r.Memory.Skip(a).Take(32))
                    Finally

@@ -116,6 +116,11 @@ Public Module Ui
         t.Start()
     End Sub
 
+    ''' <summary>Runs the form's own event handler of that name, as its event does.</summary>
+    Public Sub Raise(ByVal form As Form, ByVal handler As String)
+        form.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
+    End Sub
+
     ''' <summary>Returns control after checking that page shows it, as a user reaches it.</summary>
     Public Function Through(Of T As Control)(ByVal page As Control, ByVal control As T) As T
         Assert.True(page.Contains(control), control.Name & " is not on " & page.Name)

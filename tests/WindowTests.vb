@@ -97,10 +97,10 @@ Public Class WindowTests
                    F.MDIParent1.整机信息OToolStripMenuItem.PerformClick()
                    t = F.TypeFuncMsgForm
                    t.ComboBox中继功能.SelectedIndex = 1
-                   GetType(TypeFuncMsgForm).GetMethod("ComboBox中继功能_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {Nothing, EventArgs.Empty})
+                   Ui.Raise(t, "ComboBox中继功能_SelectionChangeCommitted")
                    Assert.Equal(0, t.ComboBox中继功能.SelectedIndex)
                    t.ComboBox中继功能.SelectedIndex = 2
-                   GetType(TypeFuncMsgForm).GetMethod("ComboBox中继功能_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {Nothing, EventArgs.Empty})
+                   Ui.Raise(t, "ComboBox中继功能_SelectionChangeCommitted")
                    Assert.Equal(2, t.ComboBox中继功能.SelectedIndex)
                    t.Close()
                End Sub)
@@ -144,8 +144,7 @@ Public Class WindowTests
                    Dim encode = Ui.Through(t.TabPage2, t.DataGridView2)
                    Dim decode = Ui.Through(t.TabPage3, t.DataGridView3)
                    t.ComboBox标准.SelectedIndex = 6
-                   Dim m = GetType(_5ToneForm).GetMethod("ComboBox标准_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                   m.Invoke(t, {Nothing, EventArgs.Empty})
+                   Ui.Raise(t, "ComboBox标准_SelectionChangeCommitted")
                    Assert.Equal("1981.0", symbols.Item("Column频率", 0).Value)
                    encode.Item("Column编码", 2).Value = "12345"
                    decode.Item("Column提示音", 0).Value = "2"
