@@ -510,6 +510,7 @@ Partial Public Class BeepForm
         ' falls in the row header area. The font comes from the grid's default cell style.
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView1.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
 
     End Sub
 
@@ -521,6 +522,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView2.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -531,6 +533,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView3.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
 
@@ -542,6 +545,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView4.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -552,6 +556,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView5.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -562,6 +567,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView6.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -572,6 +578,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView7.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -582,6 +589,7 @@ Partial Public Class BeepForm
 
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView8.DefaultCellStyle.Font, _
             brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        brush.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

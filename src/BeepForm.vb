@@ -33,7 +33,7 @@ Partial Public Class BeepForm
             ' value divided by 10 with integer division, not as its list index. IndexOf returns -1
             ' for a value not in the list, and -1 also counts as true here.
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView1.Item("Column1_1", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(0) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(0) = 1
             ' Durations, unlike tones, are stored as the plain list index.
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_1.Items.IndexOf(Me.DataGridView1.Item("Column2_1", i).Value)
         Next
@@ -47,7 +47,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_2.Items.IndexOf(Me.DataGridView2.Item("Column1_2", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView2.Item("Column1_2", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(1) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(1) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_2.Items.IndexOf(Me.DataGridView2.Item("Column2_2", i).Value)
         Next
 
@@ -58,7 +58,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_3.Items.IndexOf(Me.DataGridView3.Item("Column1_3", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView3.Item("Column1_3", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(2) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(2) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_3.Items.IndexOf(Me.DataGridView3.Item("Column2_3", i).Value)
         Next
 
@@ -69,7 +69,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_4.Items.IndexOf(Me.DataGridView4.Item("Column1_4", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView4.Item("Column1_4", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(3) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(3) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_4.Items.IndexOf(Me.DataGridView4.Item("Column2_4", i).Value)
         Next
 
@@ -80,7 +80,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_5.Items.IndexOf(Me.DataGridView5.Item("Column1_5", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView5.Item("Column1_5", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(4) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(4) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_5.Items.IndexOf(Me.DataGridView5.Item("Column2_5", i).Value)
         Next
 
@@ -91,7 +91,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_6.Items.IndexOf(Me.DataGridView6.Item("Column1_6", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView6.Item("Column1_6", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(5) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(5) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_6.Items.IndexOf(Me.DataGridView6.Item("Column2_6", i).Value)
         Next
 
@@ -102,7 +102,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_7.Items.IndexOf(Me.DataGridView7.Item("Column1_7", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView7.Item("Column1_7", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(6) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(6) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_7.Items.IndexOf(Me.DataGridView7.Item("Column2_7", i).Value)
         Next
 
@@ -113,7 +113,7 @@ Partial Public Class BeepForm
         For i = 0 To 13
             EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.Column1_8.Items.IndexOf(Me.DataGridView8.Item("Column1_8", i).Value)
             If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then EEPROM_Byte(EEPROMaddr + 2 + i * 2) = Me.DataGridView8.Item("Column1_8", i).Value \ 10
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(7) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(7) = 1
             EEPROM_Byte(EEPROMaddr + 3 + i * 2) = Me.Column2_8.Items.IndexOf(Me.DataGridView8.Item("Column2_8", i).Value)
         Next
 
@@ -241,7 +241,7 @@ Partial Public Class BeepForm
                 ' value is divided by 10 on save.
                 Me.DataGridView1.Item("Column1_1", i).Value = Column1_1.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(0) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(0) = 1
             ' The duration byte is used directly as the item index, matching how it is saved.
             Me.DataGridView1.Item("Column2_1", i).Value = Column2_1.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
@@ -256,7 +256,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView2.Item("Column1_2", i).Value = Column1_2.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(1) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(1) = 1
             Me.DataGridView2.Item("Column2_2", i).Value = Column2_2.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -270,7 +270,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView3.Item("Column1_3", i).Value = Column1_3.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(2) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(2) = 1
             Me.DataGridView3.Item("Column2_3", i).Value = Column2_3.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -285,7 +285,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView4.Item("Column1_4", i).Value = Column1_4.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(3) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(3) = 1
             Me.DataGridView4.Item("Column2_4", i).Value = Column2_4.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -299,7 +299,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView5.Item("Column1_5", i).Value = Column1_5.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(4) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(4) = 1
             Me.DataGridView5.Item("Column2_5", i).Value = Column2_5.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -313,7 +313,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView6.Item("Column1_6", i).Value = Column1_6.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(5) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(5) = 1
             Me.DataGridView6.Item("Column2_6", i).Value = Column2_6.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -327,7 +327,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView7.Item("Column1_7", i).Value = Column1_7.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(6) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(6) = 1
             Me.DataGridView7.Item("Column2_7", i).Value = Column2_7.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
 
@@ -341,7 +341,7 @@ Partial Public Class BeepForm
             Else
                 Me.DataGridView8.Item("Column1_8", i).Value = Column1_8.Items(EEPROM_Byte(EEPROMaddr + 2 + i * 2) - 40 + 1)
             End If
-            If EEPROM_Byte(EEPROMaddr + 2 + i) Then BeepFlag(7) = 1
+            If EEPROM_Byte(EEPROMaddr + 2 + i * 2) Then BeepFlag(7) = 1
             Me.DataGridView8.Item("Column2_8", i).Value = Column2_8.Items(EEPROM_Byte(EEPROMaddr + 3 + i * 2))
         Next
     End Sub

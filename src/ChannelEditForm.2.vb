@@ -323,13 +323,13 @@ Partial Public Class ChannelEditForm
         ' The length check keeps Substring from failing on empty text. Empty text goes to CDbl,
         ' throws, and restores the stored tone.
         If s.Length > 0 AndAlso s.ToString.Substring(0, 1) = "D" Then
-            ' A "D" code must be exactly five characters ending in "N" or "I". Anything else is
+            ' A "D" code must be "D", three octal digits, then "N" or "I". Anything else is
             ' replaced by the tone stored at byte m+9, and validation is not cancelled.
             If s.ToString.Length <> 5 Then
                 ComboBox亚音编码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + 9)
                 Exit Sub
             Else
-                If s.ToString.Substring(4, 1) <> "N" And s.ToString.Substring(4, 1) <> "I" Then
+                If s.ToString.Substring(4, 1) <> "N" And s.ToString.Substring(4, 1) <> "I" Or Not s.Substring(1, 3) Like "[0-7][0-7][0-7]" Then
                     ComboBox亚音编码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + 9)
                     Exit Sub
                 Else

@@ -13,11 +13,11 @@ Partial Public Class ChannelEditForm
         Dim ErrorStr As Exception
         NbrStr = ComboBox亚音解码.Text
         If ComboBox亚音解码.Text.ToString.StartsWith("D", StringComparison.Ordinal) Then
-            ' A coded entry must be exactly five characters: "D", three more characters, then "N"
-            ' or "I". Only the length and the last character are checked.
+            ' A coded entry must be exactly five characters: "D", three octal digits, then "N"
+            ' or "I".
             If ComboBox亚音解码.Text.ToString.Length <> 5 Then
                 ComboBox亚音解码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + &H7)
-            ElseIf ComboBox亚音解码.Text.ToString.Substring(4, 1) = "N" Or ComboBox亚音解码.Text.ToString.Substring(4, 1) = "I" Then
+            ElseIf (ComboBox亚音解码.Text.ToString.Substring(4, 1) = "N" Or ComboBox亚音解码.Text.ToString.Substring(4, 1) = "I") And NbrStr.Substring(1, 3) Like "[0-7][0-7][0-7]" Then
                 ComboBox亚音解码.Text = NbrStr
                 ' Typed text need not select a list item, so the change handler is called directly
                 ' to run the type check and save the channel.

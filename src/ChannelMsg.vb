@@ -121,7 +121,7 @@ Public Class ChannelMsg
                             ChannelMsgDataGridView.Item("Column亚音解码", RowNo).Value = Get_CTC_DCS_Str(Get_CHAddress(RowNo) + 7)
                         End If
                     Case 3
-                        If Not "D" = Me.ChannelMsgDataGridView.Item("Column亚音解码", RowNo).Value.ToString.Substring(0, 1) Or publicva.ToneValueValidatingDIS Then
+                        If Not "D" = Mid(Me.ChannelMsgDataGridView.Item("Column亚音解码", RowNo).Value & "", 1, 1) Or publicva.ToneValueValidatingDIS Then
                             publicva.ToneValueValidatingDIS = False
                             ChannelMsgDataGridView.Item("Column亚音解码", RowNo).Value = Get_CTC_DCS_Str(Get_CHAddress(RowNo) + 7)
                         End If
@@ -152,7 +152,7 @@ Public Class ChannelMsg
                             ChannelMsgDataGridView.Item("Column亚音编码", RowNo).Value = Get_CTC_DCS_Str(Get_CHAddress(RowNo) + 9)
                         End If
                     Case 3
-                        If Not "D" = Me.ChannelMsgDataGridView.Item("Column亚音编码", RowNo).Value.ToString.Substring(0, 1) Or publicva.ToneValueValidatingDIS Then
+                        If Not "D" = Mid(Me.ChannelMsgDataGridView.Item("Column亚音编码", RowNo).Value & "", 1, 1) Or publicva.ToneValueValidatingDIS Then
                             publicva.ToneValueValidatingDIS = False
                             ChannelMsgDataGridView.Item("Column亚音编码", RowNo).Value = Get_CTC_DCS_Str(Get_CHAddress(RowNo) + 9)
                         End If
@@ -182,6 +182,9 @@ Public Class ChannelMsg
     Private Sub ChannelMsgDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ChannelMsgDataGridView.EditingControlShowing
         Dim Co1 As DataGridViewTextBoxEditingControl
         Dim Co2 As DataGridViewComboBoxEditingControl
+        ' The grid reuses its editing controls, so a filter added for one column is taken off first.
+        RemoveHandler e.Control.KeyPress, AddressOf Cells_KeyPress
+        RemoveHandler e.Control.KeyPress, AddressOf ComboBoxCells_KeyPress
         If Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("ColumnRxFreq", 0).ColumnIndex Or Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("ColumnTxFreq", 0).ColumnIndex Then
             Co1 = New DataGridViewTextBoxEditingControl
             Co1 = e.Control
@@ -236,7 +239,7 @@ Public Class ChannelMsg
         RowNo = Me.ChannelMsgDataGridView.CurrentCell.RowIndex
         If (Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("Column亚音解码", 0).ColumnIndex Or Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("Column亚音编码", 0).ColumnIndex) Then
             publicva.ToneValueValidatingDIS = False
-            ' DCS input must be five characters ending in N or I. Numeric input must lie between
+            ' DCS input must be D, three octal digits, then N or I. Numeric input must lie between
             ' 63 and 254.1 and is reformatted to one decimal, so "100" becomes "100.0".
             If e.FormattedValue <> "" And Column亚音解码.Items.IndexOf(e.FormattedValue) <> 0 Then
                 If e.FormattedValue.ToString.Substring(0, 1) = "D" Then
@@ -244,7 +247,7 @@ Public Class ChannelMsg
                         publicva.ToneValueValidatingDIS = True
                         Exit Sub
                     Else
-                        If Not (e.FormattedValue.ToString.Substring(4, 1) = "N" Or e.FormattedValue.ToString.Substring(4, 1) = "I") Then
+                        If Not (e.FormattedValue.ToString.Substring(4, 1) = "N" Or e.FormattedValue.ToString.Substring(4, 1) = "I") Or Not e.FormattedValue.ToString.Substring(1, 3) Like "[0-7][0-7][0-7]" Then
                             publicva.ToneValueValidatingDIS = True
                             Exit Sub
                         Else
@@ -295,6 +298,7 @@ Public Class ChannelMsg
         drawBrush = New System.Drawing.SolidBrush(Me.ChannelMsgDataGridView.RowHeadersDefaultCellStyle.ForeColor)
         fonts = New System.Drawing.Font("Arial", 9, System.Drawing.FontStyle.Bold)
         If e.RowIndex > 511 Then
+            drawBrush.Dispose()
             If e.RowIndex = 512 Then
                 drawBrush = System.Drawing.Brushes.Red
             ElseIf e.RowIndex = 513 Then
@@ -305,9 +309,12 @@ Public Class ChannelMsg
                 drawBrush = System.Drawing.Brushes.Green
             End If
             e.Graphics.DrawString(RowName(e.RowIndex - 512).ToString(), fonts, drawBrush, e.RowBounds.Location.X + 2, e.RowBounds.Location.Y + 5)
+            fonts.Dispose()
             Exit Sub
         End If
         e.Graphics.DrawString((e.RowIndex + 0).ToString(), Me.ChannelMsgDataGridView.DefaultCellStyle.Font, drawBrush, CSng(e.RowBounds.Location.X + (Me.ChannelMsgDataGridView.RowHeadersWidth - (e.RowIndex + 0).ToString().Length * 8) / 2), e.RowBounds.Location.Y + 5)
+        drawBrush.Dispose()
+        fonts.Dispose()
     End Sub
 
     ''' <summary>

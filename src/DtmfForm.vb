@@ -115,6 +115,8 @@ Public Class DtmfForm
 
         address = &H1000
 
+        ' A cleared cell holds no string, and pasted text passes no key filter.
+        DataGridView1.Item("Column0", index).Value = Get_DTMF_Chars(DataGridView1.Item("Column0", index).Value & "")
         GetDTMF_Code(address + index * 16, DataGridView1.Item("Column0", index).Value)
         Try
             ' If the value cannot be read, length 0 is stored and the entry reads back empty.
@@ -133,6 +135,8 @@ Public Class DtmfForm
 
             Textbox = e.Control
 
+            ' The grid reuses its editing control, so the filter is taken off before it is added.
+            RemoveHandler Textbox.KeyPress, AddressOf Cells_KeyPress
             AddHandler Textbox.KeyPress, New KeyPressEventHandler(AddressOf Cells_KeyPress)
 
         End If
@@ -155,6 +159,7 @@ Public Class DtmfForm
 
         ' Draws the row number, 1 to 16, into the row header.
         e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView1.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 35, e.RowBounds.Location.Y + 5)
+        b.Dispose()
     End Sub
     ''' <summary>
     ''' Rebuilds a code from packed digits. Each byte gives two hex digits, with E shown as * and F
@@ -194,12 +199,19 @@ Public Class DtmfForm
         For i = 0 To 11
             Str3 = text.Substring(i * 2, 2)
             ' The pair is read as a hex literal, so only 0-9 and A-F may reach here. The key
-            ' filters keep input to that set.
+            ' filters keep typed input to that set, and Get_DTMF_Chars pasted input.
             EEPROM_Byte(address + i) = "&h" & (Str3)
         Next
 
     End Sub
 
+    ''' <summary>
+    ''' Keeps only the characters the key filters let through, raising a to d, for text pasted into a
+    ''' code, which no key filter sees. "12-ab" gives "12AB".
+    ''' </summary>
+    Public Function Get_DTMF_Chars(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(UCase(text), "[^0-9A-D*#]", "")
+    End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
@@ -227,6 +239,7 @@ Public Class DtmfForm
         address = &HFC0
 
 
+        TextBox1.Text = Get_DTMF_Chars(TextBox1.Text)
         GetDTMF_Code(address, TextBox1.Text)
 
         EEPROM_Byte(address + 12) = TextBox1.Text.ToString.Length
@@ -252,6 +265,7 @@ Public Class DtmfForm
         address = &HFD0
 
 
+        TextBox2.Text = Get_DTMF_Chars(TextBox2.Text)
         GetDTMF_Code(address, TextBox2.Text)
 
         EEPROM_Byte(address + 12) = TextBox2.Text.ToString.Length
@@ -276,6 +290,7 @@ Public Class DtmfForm
         address = &HFE0
 
 
+        TextBox3.Text = Get_DTMF_Chars(TextBox3.Text)
         GetDTMF_Code(address, TextBox3.Text)
 
         EEPROM_Byte(address + 12) = TextBox3.Text.ToString.Length
@@ -300,6 +315,7 @@ Public Class DtmfForm
         address = &HFF0
 
 
+        TextBox4.Text = Get_DTMF_Chars(TextBox4.Text)
         GetDTMF_Code(address, TextBox4.Text)
 
         EEPROM_Byte(address + 12) = TextBox4.Text.ToString.Length

@@ -5,25 +5,25 @@ Partial Public Class MDIParent1
         '将程序目录下default_data.hpg中的默认数据恢复到EEPROM数组中
 
         Try
-            Dim dat_file As System.IO.StreamReader
+            Dim Data(&H7FFF) As Byte
             ' This opens default_data.zalridor in the program folder, which has the same
             ' one-hex-byte-per-line format as saved data files.
-            dat_file = System.IO.File.OpenText(Application.StartupPath + "\default_data.zalridor")
-            ' Reads 32768 lines (0 to &H7FFF, the 32 KB image), one byte per line as hex text. The
-            ' file must hold at least that many lines.
-            For i As Integer = 0 To &H7FFF
-                ' The "&h" prefix makes CByte parse the line as hex, e.g. "7F" gives 127. A
-                ' missing line, non-hex text or a value above FF throws.
-                EEPROM_Byte(i) = CByte("&h" & dat_file.ReadLine())
-            Next
-
-            dat_file.Close()
+            Using dat_file As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath + "\default_data.zalridor")
+                ' Reads 32768 lines (0 to &H7FFF, the 32 KB image), one byte per line as hex text. The
+                ' file must hold at least that many lines.
+                For i As Integer = 0 To &H7FFF
+                    ' The "&h" prefix makes CByte parse the line as hex, e.g. "7F" gives 127. A
+                    ' missing line, non-hex text or a value above FF throws.
+                    Data(i) = CByte("&h" & dat_file.ReadLine())
+                Next
+            End Using
             ' Runs only after every byte has been read. On any exception the Catch skips this and
-            ' the tree-view step, and bytes read before the failure stay in EEPROM_Byte.
+            ' the tree-view step, and the image keeps its bytes.
+            Data.CopyTo(EEPROM_Byte, 0)
             AllForm_LoadData(sender, e)
             FormTreeViewHide()
         Catch ex As Exception
-
+            ChannelMsg.Msgbox_Msg("文件读取失败!", "File read failed!")
         End Try
         ' Cleared after the Try block, so this runs whether or not the default load succeeded.
         Rw_PasswordStr = ""
@@ -38,13 +38,20 @@ Partial Public Class MDIParent1
         ' On Cancel the array and forms are left as they were.
         If OpenFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim FileName As String = OpenFileDialog.FileName
-            Dim DatFile As New IO.StreamReader(FileName)
-            ' Same format and count as the default load. There is no Try here, so a short or
-            ' malformed file raises to the caller after earlier bytes are overwritten.
-            For i As Integer = 0 To &H7FFF
-                EEPROM_Byte(i) = CByte("&h" & DatFile.ReadLine())
-            Next
-            DatFile.Close()
+            Dim Data(&H7FFF) As Byte
+            ' Same format and count as the default load. A short or malformed file is reported
+            ' and leaves the image as it was.
+            Try
+                Using DatFile As New IO.StreamReader(FileName)
+                    For i As Integer = 0 To &H7FFF
+                        Data(i) = CByte("&h" & DatFile.ReadLine())
+                    Next
+                End Using
+            Catch ex As Exception
+                ChannelMsg.Msgbox_Msg("文件读取失败!", "File read failed!")
+                Exit Sub
+            End Try
+            Data.CopyTo(EEPROM_Byte, 0)
             AllForm_LoadData(sender, e)
             FormTreeViewHide()
         End If

@@ -5,8 +5,10 @@ Partial Public Class MDIParent1
         ComForm.GetSerialPortNames()    '获取计算机上所有可用的COM端口名
         ChangeCOM_Count = 0
         COM_SelectIndex = 0
-        ComForm.ComboBox1.SelectedIndex = COM_SelectIndex   '默认选择第一个端口
-        SerialPort1.PortName = ComForm.ComboBox1.Items(COM_SelectIndex)
+        If ComForm.ComboBox1.Items.Count > 0 Then
+            ComForm.ComboBox1.SelectedIndex = COM_SelectIndex   '默认选择第一个端口
+            SerialPort1.PortName = ComForm.ComboBox1.Items(COM_SelectIndex)
+        End If
 
         TypeMsgForm.ComboBox机型.SelectedIndex = 0
 

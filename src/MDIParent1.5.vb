@@ -295,7 +295,8 @@ Partial Public Class MDIParent1
         ' allows 60 ticks per attempt and 5 attempts. Any later phase allows 40 ticks per step and
         ' aborts when that runs out.
         If MSCommTimeOut Then
-            MSCommTimeOut -= 1
+            ' The receive thread resets the count, so the decrement must not overwrite its reset.
+            Interlocked.Decrement(MSCommTimeOut)
             If MSCommTimeOut = 0 Then
                 If MSCommStatus = 0 Then
                     MSCommReconnectionCount += 1

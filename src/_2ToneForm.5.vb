@@ -235,8 +235,8 @@ Partial Class _2ToneForm
                     ' these columns changes every stored code.
                     EEPROM_Byte(add2TDataGridView + 4 + (i * 16)) = (Me.Column第一个音持续时间.Items.IndexOf(DataGridView1.Item("Column第一个音持续时间", i).Value) + 5)
                     EEPROM_Byte(add2TDataGridView + 5 + (i * 16)) = (Me.Column第二个音持续时间.Items.IndexOf(DataGridView1.Item("Column第二个音持续时间", i).Value) + 5)
-                    ' The gap is stored as the bare list index, with no offset.
-                    EEPROM_Byte(add2TDataGridView + 6 + (i * 16)) = (Me.Column音频间隔时间.Items.IndexOf(DataGridView1.Item("Column音频间隔时间", i).Value))
+                    ' The gap is stored as the bare list index, with no offset; a blank gap as 0.
+                    EEPROM_Byte(add2TDataGridView + 6 + (i * 16)) = Math.Max(Me.Column音频间隔时间.Items.IndexOf(DataGridView1.Item("Column音频间隔时间", i).Value), 0)
                     If (Me.Column长音持续时间.Items.IndexOf(DataGridView1.Item("Column长音持续时间", i).Value)) = 0 Then
                         EEPROM_Byte(add2TDataGridView + 7 + (i * 16)) = (Me.Column长音持续时间.Items.IndexOf(DataGridView1.Item("Column长音持续时间", i).Value))
 
@@ -249,10 +249,9 @@ Partial Class _2ToneForm
 
                     ' The alias takes bytes +8 to +15. PadRight(8) makes the string at least eight
                     ' characters long, so GetBytes always has eight to read. Longer names are cut
-                    ' to eight, and characters outside ASCII are written as '?'. If the alias cell
-                    ' is Nothing, this call fails, and the alias bytes keep their old values while
-                    ' bytes +0 to +7 are already written.
-                    System.Text.Encoding.ASCII.GetBytes(DataGridView1.Item("Column别名", i).Value.PadRight(8), 0, 8, EEPROM_Byte, add2TDataGridView + 8 + (i * 16))
+                    ' to eight, and characters outside ASCII are written as '?'. A blank alias cell
+                    ' is written as eight spaces.
+                    System.Text.Encoding.ASCII.GetBytes((DataGridView1.Item("Column别名", i).Value & "").PadRight(8), 0, 8, EEPROM_Byte, add2TDataGridView + 8 + (i * 16))
 
                 Catch ex As Exception
                 End Try

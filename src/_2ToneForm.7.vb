@@ -360,9 +360,9 @@ Partial Public Class _2ToneForm
                 ' The second frequency uses the same tenths scale, read at +2.
                 Me.DataGridView1.Item("Column第二个音频率", temp).Value = String.Format("{0:#000.0}", MDIParent1.Get_2ByteToU16_L_H(address + 2 + temp * 16) / 10)
                 ' Duration bytes are stored 5 above the list index, so byte 5 selects Items(0) and
-                ' byte 8 selects Items(3).
-                Me.DataGridView1.Item("Column第一个音持续时间", temp).Value = Me.Column第一个音持续时间.Items(EEPROM_Byte(address + 4 + temp * 16) - 5)
-                Me.DataGridView1.Item("Column第二个音持续时间", temp).Value = Me.Column第二个音持续时间.Items(EEPROM_Byte(address + 5 + temp * 16) - 5)
+                ' byte 8 selects Items(3); a byte below 5 also selects Items(0).
+                Me.DataGridView1.Item("Column第一个音持续时间", temp).Value = Me.Column第一个音持续时间.Items(Math.Max(EEPROM_Byte(address + 4 + temp * 16) - 5, 0))
+                Me.DataGridView1.Item("Column第二个音持续时间", temp).Value = Me.Column第二个音持续时间.Items(Math.Max(EEPROM_Byte(address + 5 + temp * 16) - 5, 0))
                 ' The gap byte is used directly as the list index, with no offset.
                 Me.DataGridView1.Item("Column音频间隔时间", temp).Value = Me.Column音频间隔时间.Items(EEPROM_Byte(address + 6 + temp * 16))
                 ' A long-tone byte below 5 falls back to the first item (OFF); byte 5 and up is

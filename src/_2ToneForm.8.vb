@@ -46,6 +46,9 @@ Partial Public Class _2ToneForm
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         ' Row 0 is only used to find column indexes, so the grid needs at least one row.
+        ' The grid reuses its editing control, so the other column's filter is taken off first.
+        RemoveHandler e.Control.KeyPress, AddressOf Cells_KeyPress
+        RemoveHandler e.Control.KeyPress, AddressOf Text_Cells_KeyPress
         If DataGridView1.CurrentCell.ColumnIndex = DataGridView1.Item("Column第一个音频率", 0).ColumnIndex Or DataGridView1.CurrentCell.ColumnIndex = DataGridView1.Item("Column第二个音频率", 0).ColumnIndex Then
             Dim blubberbox As New DataGridViewTextBoxEditingControl
             blubberbox = CType(e.Control, DataGridViewTextBoxEditingControl)
@@ -108,6 +111,7 @@ Partial Public Class _2ToneForm
         Dim b As New SolidBrush(DataGridView1.RowHeadersDefaultCellStyle.ForeColor)
         ' Draws a 1-based row number in the row header.
         e.Graphics.DrawString((e.RowIndex + 1).ToString(), DataGridView1.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        b.Dispose()
     End Sub
 
     Sub SetControl_BeepItems(ByVal object_x As Control)

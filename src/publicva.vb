@@ -987,7 +987,7 @@ Module publicva
     ''' Separate from the two C_MSCommTimeOut constants above. The constants are not changed by
     ''' assigning this variable.
     ''' </summary>
-    Public MSCommTimeOut As UInteger
+    Public MSCommTimeOut As Integer
     Public MSCommReconnectionCount As UInteger
     Public MscommCom As String
     Public Rw_PasswordStr As String = ""
