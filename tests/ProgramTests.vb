@@ -73,6 +73,67 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub OpenOfAShortFileAndNewWithAShortDefaultFileAreReportedAndKeepTheImage()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        IO.File.WriteAllLines(path, Enumerable.Repeat("00", 100))
+        Ui.Run(Sub()
+                   Dim defaults As String = IO.Path.Combine(Application.StartupPath, "default_data.zalridor")
+                   NewImage()
+                   EditRx(5, "145.500")
+                   Dim before() As Byte = Ui.Bytes(0, 32768)
+                   Dim shown = Ui.Answering(Sub() Ui.Choosing(path, Sub() F.MDIParent1.OpenToolStripMenuItem.PerformClick()))
+                   Assert.Equal({"文件读取失败!"}, shown)
+                   Assert.Equal(before, Ui.Bytes(0, 32768))
+                   IO.File.Move(defaults, path & ".default")
+                   IO.File.Copy(path, defaults)
+                   Try
+                       shown = Ui.Answering(Sub() NewImage())
+                   Finally
+                       IO.File.Delete(defaults)
+                       IO.File.Move(path & ".default", defaults)
+                   End Try
+                   Assert.Equal({"文件读取失败!"}, shown)
+                   Assert.Equal(before, Ui.Bytes(0, 32768))
+                   Assert.Equal("145.50000", F.ChannelMsg.ChannelMsgDataGridView.Item("ColumnRxFreq", 5).Value)
+               End Sub)
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub DcsToneThatIsNotThreeOctalDigitsOrIsClearedKeepsTheStoredTone()
+        Ui.Run(Sub()
+                   NewImage()
+                   EditRx(3, "145.500")
+                   Dim m = F.ChannelMsg
+                   Dim g = m.ChannelMsgDataGridView
+                   Dim enter = Sub(column As String, text As String)
+                                   g.CurrentCell = g.Item(column, 3)
+                                   g.BeginEdit(True)
+                                   g.EditingControl.Text = text
+                                   g.EndEdit()
+                               End Sub
+                   enter("Column亚音解码类型", "DCS")
+                   Dim stored As Object = g.Item("Column亚音解码", 3).Value
+                   Dim bytes() As Byte = Ui.Bytes(m.Get_CHAddress(3) + 7, 2)
+                   Assert.StartsWith("D", CStr(stored))
+                   For Each text As String In {"D089N", ""}
+                       enter("Column亚音解码", text)
+                       Assert.Equal(stored, g.Item("Column亚音解码", 3).Value)
+                       Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 2))
+                   Next
+                   ' The same tone typed in the channel edit window.
+                   m.Button信道编辑.PerformClick()
+                   Dim ed = F.ChannelEditForm
+                   Dim tone = Ui.Through(ed.GroupBox1, ed.ComboBox亚音解码)
+                   tone.Text = "D089N"
+                   GetType(ChannelEditForm).GetMethod("ComboBox亚音解码_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {tone, New ComponentModel.CancelEventArgs()})
+                   Assert.Equal(stored, tone.Text)
+                   Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 2))
+                   ed.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExitEndsTheProgram()
         Ui.Run(Sub()
                    ' The main window holds the exit back, so the test host goes on.

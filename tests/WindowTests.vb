@@ -25,6 +25,17 @@ Public Class WindowTests
                    Reload()
                    Assert.Equal("12*#", d.DataGridView1.Item("Column0", 2).Value)
                    Assert.Equal(3, d.ComboBox双音多频速率.SelectedIndex)
+                   ' Pasted text, which no key filter sees, keeps only its code characters.
+                   Dim g = Ui.Through(d.TabPage3, d.DataGridView1)
+                   g.CurrentCell = g.Item("Column0", 2)
+                   g.BeginEdit(True)
+                   CType(g.EditingControl, TextBox).Paste("1-2a")
+                   g.EndEdit()
+                   Assert.Equal("12A", g.Item("Column0", 2).Value)
+                   Assert.Equal(New Byte() {&H12, &HAF, 3}, {EEPROM_Byte(&H1020), EEPROM_Byte(&H1021), EEPROM_Byte(&H102C)})
+                   Ui.Through(d.GroupBox1, d.TextBox2).Paste("1-2a")
+                   Assert.Equal("12A", d.TextBox2.Text)
+                   Assert.Equal(New Byte() {&H12, &HAF, &HFF, 3}, {EEPROM_Byte(&HFD0), EEPROM_Byte(&HFD1), EEPROM_Byte(&HFD2), EEPROM_Byte(&HFDC)})
                    d.Close()
                End Sub)
     End Sub
@@ -48,6 +59,31 @@ Public Class WindowTests
                    Assert.Equal(10005, F.MDIParent1.Get_2ByteToU16_L_H(&H400))
                    Reload()
                    Assert.Equal("1.0 ", g.Item("Column长音持续时间", 0).Value)
+                   t.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoToneRowWithBlankCellsIsStoredWholeAndReloads()
+        Ui.Run(Sub()
+                   F.MDIParent1.NewToolStripMenuItem.PerformClick()
+                   Text.Encoding.ASCII.GetBytes("OLDNAME ", 0, 8, EEPROM_Byte, &H518)
+                   F.MDIParent1.两音TToolStripMenuItem.PerformClick()
+                   Dim t = F._2ToneForm
+                   Dim g = Ui.Through(t.TabPage1, t.DataGridView1)
+                   ' The second frequency typed before the first leaves the row's other cells blank.
+                   For Each column As String In {"Column第二个音频率", "Column第一个音频率"}
+                       g.CurrentCell = g.Item(column, 1)
+                       g.BeginEdit(True)
+                       g.EditingControl.Text = "1000.0"
+                       g.EndEdit()
+                   Next
+                   t._2ToneForm_Deactivate(Nothing, EventArgs.Empty)
+                   Assert.Equal(0, EEPROM_Byte(&H516))
+                   Assert.Equal("        ", Text.Encoding.ASCII.GetString(Ui.Bytes(&H518, 8)))
+                   Reload()
+                   Assert.Equal("1000.0", g.Item("Column第一个音频率", 1).Value)
+                   Assert.Equal(t.Column第一个音持续时间.Items(0), g.Item("Column第一个音持续时间", 1).Value)
                    t.Close()
                End Sub)
     End Sub
@@ -117,10 +153,14 @@ Public Class WindowTests
                        g.Item("Column1_2", i).Value = CStr(1000 + i * 100)
                        g.Item("Column2_2", i).Value = "100"
                    Next
+                   ' A group with durations but no tone has no beep.
+                   Ui.Through(b.TabPage3, b.DataGridView3).Item("Column2_3", 0).Value = "100"
                    b.BeepForm_Deactivate(Nothing, EventArgs.Empty)
                    Assert.Equal(New Byte() {100, 10, 110, 10, 120, 10, 0, 0}, Ui.Bytes(&H1222, 8))
+                   Assert.Equal(New Byte() {0, 1, 0}, BeepFlag.Take(3))
                    Reload()
                    Assert.Equal("1100", g.Item("Column1_2", 1).Value)
+                   Assert.Equal(New Byte() {0, 1, 0}, BeepFlag.Take(3))
                    b.TabControl1.SelectedIndex = 1
                    g.CurrentCell = g.Item("Column1_2", 0)
                    g.Item("Column1_2", 0).Value = b.Column1_2.Items(0)
