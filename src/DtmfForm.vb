@@ -213,6 +213,17 @@ Public Class DtmfForm
         Return System.Text.RegularExpressions.Regex.Replace(UCase(text), "[^0-9A-D*#]", "")
     End Function
 
+    ''' <summary>
+    ''' Drops from a code box what Get_DTMF_Chars drops, leaving the caret after the text.
+    ''' </summary>
+    Private Sub Keep_DTMF_Chars(ByVal box As TextBox)
+        Dim text As String = Get_DTMF_Chars(box.Text)
+        If text <> box.Text Then
+            box.Text = text
+            box.SelectionStart = text.Length
+        End If
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
@@ -239,7 +250,7 @@ Public Class DtmfForm
         address = &HFC0
 
 
-        TextBox1.Text = Get_DTMF_Chars(TextBox1.Text)
+        Keep_DTMF_Chars(TextBox1)
         GetDTMF_Code(address, TextBox1.Text)
 
         EEPROM_Byte(address + 12) = TextBox1.Text.ToString.Length
@@ -265,7 +276,7 @@ Public Class DtmfForm
         address = &HFD0
 
 
-        TextBox2.Text = Get_DTMF_Chars(TextBox2.Text)
+        Keep_DTMF_Chars(TextBox2)
         GetDTMF_Code(address, TextBox2.Text)
 
         EEPROM_Byte(address + 12) = TextBox2.Text.ToString.Length
@@ -290,7 +301,7 @@ Public Class DtmfForm
         address = &HFE0
 
 
-        TextBox3.Text = Get_DTMF_Chars(TextBox3.Text)
+        Keep_DTMF_Chars(TextBox3)
         GetDTMF_Code(address, TextBox3.Text)
 
         EEPROM_Byte(address + 12) = TextBox3.Text.ToString.Length
@@ -315,7 +326,7 @@ Public Class DtmfForm
         address = &HFF0
 
 
-        TextBox4.Text = Get_DTMF_Chars(TextBox4.Text)
+        Keep_DTMF_Chars(TextBox4)
         GetDTMF_Code(address, TextBox4.Text)
 
         EEPROM_Byte(address + 12) = TextBox4.Text.ToString.Length
