@@ -81,7 +81,8 @@ Public Class _5ToneForm
     End Function
 
     Sub Set_5ToneCode(ByVal address As Integer, ByVal code As Object)
-        Dim text As String = CStr(code) & ""
+        ' Pasted text passes no key filter, so only the symbols 0–9 and A–F are kept.
+        Dim text As String = System.Text.RegularExpressions.Regex.Replace(UCase(CStr(code) & ""), "[^0-9A-F]", "")
         DtmfForm.GetDTMF_Code(address, text)
         EEPROM_Byte(address + 12) = text.Length
     End Sub

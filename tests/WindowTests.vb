@@ -187,11 +187,16 @@ Public Class WindowTests
                    Ui.Raise(t, "ComboBox标准_SelectionChangeCommitted")
                    Assert.Equal("1981.0", symbols.Item("Column频率", 0).Value)
                    encode.Item("Column编码", 2).Value = "12345"
+                   encode.CurrentCell = encode.Item("Column编码", 3)
+                   encode.BeginEdit(True)
+                   CType(encode.EditingControl, TextBox).Paste("1-2a")
+                   encode.EndEdit()
                    decode.Item("Column提示音", 0).Value = "2"
                    t._5ToneForm_Deactivate(Nothing, EventArgs.Empty)
                    Assert.Equal(6, EEPROM_Byte(&H1500))
                    Assert.Equal(19810, F.MDIParent1.Get_2ByteToU16_L_H(&H1520))
                    Assert.Equal(New Byte() {&H12, &H34, &H5F}, Ui.Bytes(&H1560, 3))
+                   Assert.Equal(New Byte() {&H12, &HAF, 3}, {EEPROM_Byte(&H1570), EEPROM_Byte(&H1571), EEPROM_Byte(&H157C)})
                    Assert.Equal(2, EEPROM_Byte(&H1740 + 13))
                    Reload()
                    Assert.Equal("12345", encode.Item("Column编码", 2).Value)
