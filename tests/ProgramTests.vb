@@ -113,22 +113,26 @@ Public Class ProgramTests
                                    g.EndEdit()
                                End Sub
                    enter("Column亚音解码类型", "DCS")
+                   enter("Column亚音编码类型", "DCS")
                    Dim stored As Object = g.Item("Column亚音解码", 3).Value
-                   Dim bytes() As Byte = Ui.Bytes(m.Get_CHAddress(3) + 7, 2)
+                   Dim bytes() As Byte = Ui.Bytes(m.Get_CHAddress(3) + 7, 4)
                    Assert.StartsWith("D", CStr(stored))
-                   For Each text As String In {"D089N", ""}
-                       enter("Column亚音解码", text)
-                       Assert.Equal(stored, g.Item("Column亚音解码", 3).Value)
-                       Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 2))
+                   For Each column As String In {"Column亚音解码", "Column亚音编码"}
+                       For Each text As String In {"D089N", ""}
+                           enter(column, text)
+                           Assert.Equal(stored, g.Item(column, 3).Value)
+                           Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 4))
+                       Next
                    Next
                    ' The same tone typed in the channel edit window.
                    m.Button信道编辑.PerformClick()
                    Dim ed = F.ChannelEditForm
-                   Dim tone = Ui.Through(ed.GroupBox1, ed.ComboBox亚音解码)
-                   tone.Text = "D089N"
-                   GetType(ChannelEditForm).GetMethod("ComboBox亚音解码_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {tone, New ComponentModel.CancelEventArgs()})
-                   Assert.Equal(stored, tone.Text)
-                   Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 2))
+                   For Each box As ComboBox In {ed.ComboBox亚音解码, ed.ComboBox亚音编码}
+                       Ui.Through(ed.GroupBox1, box).Text = "D089N"
+                       GetType(ChannelEditForm).GetMethod(box.Name & "_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {box, New ComponentModel.CancelEventArgs()})
+                       Assert.Equal(stored, box.Text)
+                   Next
+                   Assert.Equal(bytes, Ui.Bytes(m.Get_CHAddress(3) + 7, 4))
                    ed.Close()
                End Sub)
     End Sub
