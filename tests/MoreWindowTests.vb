@@ -92,7 +92,7 @@ Public Class MoreWindowTests
 
     <Fact>
     Public Sub ScanFlagTickedInTheEditWindowSurvivesASaveWithTheWindowOpen()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim path As String = Ui.TempFile()
         Ui.Run(Sub()
                    F.MDIParent1.NewToolStripMenuItem.PerformClick()
                    ProgramTests.EditRx(0, "145.500")
@@ -111,8 +111,8 @@ Public Class MoreWindowTests
 
     <Fact>
     Public Sub EditWindowShowsTheOpenedChannelAndTouchingItStoresNothingOld()
-        Dim opened As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
-        Dim edited As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim opened As String = Ui.TempFile()
+        Dim edited As String = Ui.TempFile()
         Ui.Run(Sub()
                    Dim m = F.MDIParent1
                    m.NewToolStripMenuItem.PerformClick()

@@ -50,7 +50,7 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub SaveStoresOpenWindowsEditsAndOpenBringsThemBackAfterNew()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim path As String = Ui.TempFile()
         Ui.Run(Sub()
                    NewImage()
                    EditRx(5, "145.500")
@@ -74,7 +74,7 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub OpenOfAShortFileAndNewWithAShortDefaultFileAreReportedAndKeepTheImage()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim path As String = Ui.TempFile()
         IO.File.WriteAllLines(path, Enumerable.Repeat("00", 100))
         Ui.Run(Sub()
                    Dim defaults As String = IO.Path.Combine(Application.StartupPath, "default_data.zalridor")

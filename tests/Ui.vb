@@ -135,6 +135,11 @@ Public Module Ui
         Loop
     End Sub
 
+    ''' <summary>A new data file name in the temporary folder, for a test to save to or open.</summary>
+    Public Function TempFile() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+    End Function
+
     Public Function Bytes(ByVal address As Integer, ByVal count As Integer) As Byte()
         Dim b(count - 1) As Byte
         Array.Copy(EEPROM_Byte, address, b, 0, count)

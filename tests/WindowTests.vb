@@ -207,7 +207,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub TwoToneAlertToneChoiceSurvivesASaveWithTheAlertToneWindowOpenAndOpen()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvera-" & Guid.NewGuid().ToString("N") & ".zalridor")
+        Dim path As String = Ui.TempFile()
         Ui.Run(Sub()
                    F.MDIParent1.NewToolStripMenuItem.PerformClick()
                    F.MDIParent1.提示音AToolStripMenuItem.PerformClick()
