@@ -821,9 +821,9 @@ Dim resources As System.ComponentModel.ComponentResourceManager = New System.Com
         Me.ComboBox两音的组合方式1_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox两音的组合方式1_3.Font = Nothing
         Me.ComboBox两音的组合方式1_3.FormattingEnabled = True
-        Call InitializeComponentPart2()
-        Call InitializeComponentPart3()
-        Call InitializeComponentPart4()
-        Call InitializeComponentPart5()
+        Call InitializeDecodeSets1To3()
+        Call InitializeDecodeSets3To5()
+        Call InitializeDecodeSets5To8()
+        Call InitializeDecodeSet8()
     End Sub
 End Class

@@ -2,7 +2,7 @@ Partial Public Class _2ToneForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeDecodeSets1To3()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(_2ToneForm))
         Me.ComboBox两音的组合方式1_3.Items.AddRange(New Object() {resources.GetString("ComboBox两音的组合方式1_3.Items"), resources.GetString("ComboBox两音的组合方式1_3.Items1"), resources.GetString("ComboBox两音的组合方式1_3.Items2"), resources.GetString("ComboBox两音的组合方式1_3.Items3"), resources.GetString("ComboBox两音的组合方式1_3.Items4"), resources.GetString("ComboBox两音的组合方式1_3.Items5"), resources.GetString("ComboBox两音的组合方式1_3.Items6"), resources.GetString("ComboBox两音的组合方式1_3.Items7"), resources.GetString("ComboBox两音的组合方式1_3.Items8"), resources.GetString("ComboBox两音的组合方式1_3.Items9"), resources.GetString("ComboBox两音的组合方式1_3.Items10"), resources.GetString("ComboBox两音的组合方式1_3.Items11"), resources.GetString("ComboBox两音的组合方式1_3.Items12"), resources.GetString("ComboBox两音的组合方式1_3.Items13"), resources.GetString("ComboBox两音的组合方式1_3.Items14"), resources.GetString("ComboBox两音的组合方式1_3.Items15")})
         Me.ComboBox两音的组合方式1_3.Name = "ComboBox两音的组合方式1_3"

@@ -5,7 +5,7 @@ Partial Class _2ToneForm
     '可以使用 Windows 窗体设计器修改它。  
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeDecodeSets3To5()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(_2ToneForm))
         Me.ComboBox两音的组合方式3_2.Items.AddRange(New Object() {resources.GetString("ComboBox两音的组合方式3_2.Items"), resources.GetString("ComboBox两音的组合方式3_2.Items1"), resources.GetString("ComboBox两音的组合方式3_2.Items2"), resources.GetString("ComboBox两音的组合方式3_2.Items3"), resources.GetString("ComboBox两音的组合方式3_2.Items4"), resources.GetString("ComboBox两音的组合方式3_2.Items5"), resources.GetString("ComboBox两音的组合方式3_2.Items6"), resources.GetString("ComboBox两音的组合方式3_2.Items7"), resources.GetString("ComboBox两音的组合方式3_2.Items8"), resources.GetString("ComboBox两音的组合方式3_2.Items9"), resources.GetString("ComboBox两音的组合方式3_2.Items10"), resources.GetString("ComboBox两音的组合方式3_2.Items11"), resources.GetString("ComboBox两音的组合方式3_2.Items12"), resources.GetString("ComboBox两音的组合方式3_2.Items13"), resources.GetString("ComboBox两音的组合方式3_2.Items14"), resources.GetString("ComboBox两音的组合方式3_2.Items15")})
         Me.ComboBox两音的组合方式3_2.Name = "ComboBox两音的组合方式3_2"

@@ -3,7 +3,7 @@ Partial Public Class _2ToneForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeDecodeSet8()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(_2ToneForm))
         Me.ComboBox解开两音后的响应方式8_4.Items.AddRange(New Object() {resources.GetString("ComboBox解开两音后的响应方式8_4.Items"), resources.GetString("ComboBox解开两音后的响应方式8_4.Items1"), resources.GetString("ComboBox解开两音后的响应方式8_4.Items2"), resources.GetString("ComboBox解开两音后的响应方式8_4.Items3")})
         Me.ComboBox解开两音后的响应方式8_4.Name = "ComboBox解开两音后的响应方式8_4"

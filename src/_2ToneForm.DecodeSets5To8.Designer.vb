@@ -5,7 +5,7 @@ Partial Class _2ToneForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeDecodeSets5To8()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(_2ToneForm))
         Me.ComboBox两音的组合方式5_1.Items.AddRange(New Object() {resources.GetString("ComboBox两音的组合方式5_1.Items"), resources.GetString("ComboBox两音的组合方式5_1.Items1"), resources.GetString("ComboBox两音的组合方式5_1.Items2"), resources.GetString("ComboBox两音的组合方式5_1.Items3"), resources.GetString("ComboBox两音的组合方式5_1.Items4"), resources.GetString("ComboBox两音的组合方式5_1.Items5"), resources.GetString("ComboBox两音的组合方式5_1.Items6"), resources.GetString("ComboBox两音的组合方式5_1.Items7"), resources.GetString("ComboBox两音的组合方式5_1.Items8"), resources.GetString("ComboBox两音的组合方式5_1.Items9"), resources.GetString("ComboBox两音的组合方式5_1.Items10"), resources.GetString("ComboBox两音的组合方式5_1.Items11"), resources.GetString("ComboBox两音的组合方式5_1.Items12"), resources.GetString("ComboBox两音的组合方式5_1.Items13"), resources.GetString("ComboBox两音的组合方式5_1.Items14"), resources.GetString("ComboBox两音的组合方式5_1.Items15")})
         Me.ComboBox两音的组合方式5_1.Name = "ComboBox两音的组合方式5_1"

@@ -1,4 +1,0 @@
-Partial Public Class MDIParent1
-    Inherits System.Windows.Forms.Form
-
-End Class
