@@ -305,7 +305,7 @@ Partial Public Class ChannelEditForm
             Else
                 TextBox信道名称.Enabled = True
                 TextBox信道名称.Text = RTrim(System.Text.Encoding.ASCII.GetString(EEPROM_Byte, Address + 26, 6)) '信道名称
-                If ChannelMsg.CHStatus_Read(i, &H1FC0) Then
+                If ChannelMsg.CHStatus_Read(i, C_EEPROM_ADD_CH_ScanList) Then
                     CheckBox扫描添加.Checked = True
                 Else
                     CheckBox扫描添加.Checked = False

@@ -357,7 +357,7 @@ Public Class ChannelMsg
                 F = True
             End If
         Else
-            If CHStatus_Read(i, &H1F80) Then
+            If CHStatus_Read(i, C_EEPROM_ADD_CH_SaveList) Then
                 If "" <> Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1))) Then
                     F = True
                 End If
@@ -379,7 +379,7 @@ Public Class ChannelMsg
             If i > 511 Then
                 ChannelMsgDataGridView.Item("Column扫描添加", i).Value = Column扫描添加.Items.Item(1)
             Else
-                If CHStatus_Read(i, &H1FC0) Then
+                If CHStatus_Read(i, C_EEPROM_ADD_CH_ScanList) Then
                     ChannelMsgDataGridView.Item("Column扫描添加", i).Value = Column扫描添加.Items.Item(0)
                 Else
                     ChannelMsgDataGridView.Item("Column扫描添加", i).Value = Column扫描添加.Items.Item(1)
@@ -423,19 +423,19 @@ Public Class ChannelMsg
             If Me.Column扫描添加.Items.IndexOf(ChannelMsgDataGridView.Item("Column扫描添加", i).Value) <> 0 Then
                 If i > 511 Then
                 Else
-                    CHStatusList_Write(i, "删除", &H1FC0)
+                    CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_ScanList)
                 End If
             Else
                 If i > 511 Then
                 Else
-                    CHStatusList_Write(i, "添加", &H1FC0)
+                    CHStatusList_Write(i, "添加", C_EEPROM_ADD_CH_ScanList)
                 End If
             End If
             EEPROM_Byte(Address + 14) = (EEPROM_Byte(Address + 14) And (Not (Bit4 Or Bit5))) Or (Me.Column带宽.Items.IndexOf(ChannelMsgDataGridView.Item("Column带宽", i).Value) << 4)
             EEPROM_Byte(Address + 12) = (EEPROM_Byte(Address + 12) And (Not (Bit4 Or Bit5 Or Bit6))) Or (Me.Column可选信令.Items.IndexOf(ChannelMsgDataGridView.Item("Column可选信令", i).Value) << 4)
             If i > 511 Then
             Else
-                CHStatusList_Write(i, "添加", &H1F80)
+                CHStatusList_Write(i, "添加", C_EEPROM_ADD_CH_SaveList)
             End If
 
         Else
@@ -444,8 +444,8 @@ Public Class ChannelMsg
             Next
             If i > 511 Then
             Else
-                CHStatusList_Write(i, "删除", &H1F80)
-                CHStatusList_Write(i, "删除", &H1FC0)
+                CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_SaveList)
+                CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_ScanList)
             End If
         End If
     End Sub
@@ -741,7 +741,7 @@ Public Class ChannelMsg
     ''' bit means deleted. Channel 19 uses Address+2, bit value 8.
     ''' </summary>
     Public Sub CHStatusList_Write(ByVal CHNo As Integer, ByVal COM As String, ByVal Address As Integer)
-        Dim l1() As Byte = New Byte(7) {1, 2, 4, 8, 16, 32, 64, 128}
+        Dim l1() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
         Address = Address + (CHNo >> 3)
         If COM = "添加" Then
             EEPROM_Byte(Address) = EEPROM_Byte(Address) And (Not l1(CHNo And &H7S))
@@ -754,7 +754,7 @@ Public Class ChannelMsg
     ''' Returns True when the channel's bit is clear.
     ''' </summary>
     Public Function CHStatus_Read(ByVal CHNo As Integer, ByVal Address As Integer) As Boolean
-        Dim l1() As Byte = New Byte(7) {1, 2, 4, 8, 16, 32, 64, 128}
+        Dim l1() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
         Address = Address + (CHNo >> 3)
         If (EEPROM_Byte(Address) And l1(CHNo And &H7)) <> 0 Then
             Return False
@@ -768,9 +768,9 @@ Public Class ChannelMsg
     Public Function Get_CHAddress(ByVal i As Integer)
         Dim chaddr As Integer
         If i > 511 Then
-            chaddr = ((i - 512) * 32) + &H1F00S
+            chaddr = ((i - 512) * 32) + C_EEPROM_ADD_CH_Band_A_CALL
         Else
-            chaddr = (i * 32) + &H2000S
+            chaddr = (i * 32) + C_EEPROM_ADD_CH_0
         End If
         Return chaddr
     End Function

@@ -1,7 +1,7 @@
 Public Class InputPasswordForm
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        MSCommTimeOut = 40
+        MSCommTimeOut = C_MSCommTimeOut_Frame
         Rw_PasswordStr = TextBox1.Text
         MSCommStatus = 2
         ReceivedCount = CType(5, UInteger)

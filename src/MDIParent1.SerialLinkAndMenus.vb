@@ -51,7 +51,7 @@ Partial Public Class MDIParent1
 
         ' The tick counts set here and in the receive handler are the only way a silent radio ends
         ' a session.
-        MSCommTimeOut = 60
+        MSCommTimeOut = C_MSCommTimeOut_Tx_Connect
         MSCommReconnectionCount = 0
         ChangeCOM_Count = 0
         MSCommStatus = 0
@@ -102,7 +102,7 @@ Partial Public Class MDIParent1
                     ' Any 5-byte reply other than the connect acknowledgement causes the connect
                     ' command to be sent again.
                     If JudgeArrayDataIsSame(Rx_Connect_OK, ReceivedDataBuf) Then
-                        MSCommTimeOut = 40
+                        MSCommTimeOut = C_MSCommTimeOut_Frame
                         ChangeCOM_CNT = 0
                         MSCommStatus = 1
                         ' The band information reply is 21 bytes long.
@@ -122,7 +122,7 @@ Partial Public Class MDIParent1
                         Case JudgeArrayDataIsSame(Rx_GetBandMsg, ReceivedDataBuf)
                             Dim CanReaOrWriteEnter As Boolean = False
 
-                            MSCommTimeOut = 40
+                            MSCommTimeOut = C_MSCommTimeOut_Frame
 
                             Select Case MscommCom
                                 Case "Write"
@@ -162,7 +162,7 @@ Partial Public Class MDIParent1
                         ' A correct password continues with the first block. A wrong one moves to
                         ' state 6, which the timer ends.
                         Case JudgeArrayDataIsSame(Rx_Password_OK, ReceivedDataBuf)
-                            MSCommTimeOut = 40
+                            MSCommTimeOut = C_MSCommTimeOut_Frame
                             MSCommStatus = 3
 
                             Select Case MscommCom
@@ -181,7 +181,7 @@ Partial Public Class MDIParent1
                     Select Case MscommCom
                         Case "Write", "Write_Password"
                             If JudgeArrayDataIsSame(Rx_CRC_DATA_OK, ReceivedDataBuf) Then
-                                MSCommTimeOut = 40
+                                MSCommTimeOut = C_MSCommTimeOut_Frame
                                 Rw_EEPROM_Add_Length_ListIndex += 1
                                 ' After the last block, the finish command is sent and a 5-byte
                                 ' acknowledgement is expected.
@@ -208,7 +208,7 @@ Partial Public Class MDIParent1
                             ' the checksum matches. Anything else re-requests the same block by
                             ' resending the 8-byte read frame, without advancing the list index.
                             If ReceivedDataBuf(6) = SendDataBuf(6) AndAlso CRC_Byte_Index < ReceivedCount AndAlso Get_CRC_Data(ReceivedDataBuf) = ReceivedDataBuf(CRC_Byte_Index) Then
-                                MSCommTimeOut = 40
+                                MSCommTimeOut = C_MSCommTimeOut_Frame
                                 WriteDataToPC_EEPROM_Byte()
                                 Rw_EEPROM_Add_Length_ListIndex += 1
                                 If Rw_EEPROM_Add_Length_ListIndex >= Rw_EEPROM_Add_Length_ListSum Then
@@ -252,11 +252,11 @@ Partial Public Class MDIParent1
                     ' The image file holds 32768 lines, each one byte written as two hex digits.
                     ' Only the first 896 bytes are replaced by the data just read. The rest of the
                     ' file is written back unchanged.
-                    Dim gprsData(65536 \ 2) As Byte
+                    Dim gprsData(C_EEPROM_SUM) As Byte
                     Dim Reader As StreamReader = File.OpenText(Application.StartupPath + "\default_data.zalridor")
                     Dim Loop1 As Integer
 
-                    For Loop1 = 0 To 65536 \ 2 - 1
+                    For Loop1 = 0 To C_EEPROM_SUM - 1
                         gprsData(Loop1) = CByte("&h" + Reader.ReadLine())
                     Next
                     Reader.Close()
@@ -267,7 +267,7 @@ Partial Public Class MDIParent1
 
                     Dim Writer As StreamWriter = File.CreateText(Application.StartupPath + "\default_data.zalridor")
 
-                    For Loop1 = 0 To 32768 - 1
+                    For Loop1 = 0 To C_EEPROM_SUM - 1
                         ' A single byte formats as two uppercase hex digits with no separator, the
                         ' same form the read loop parses.
                         Writer.WriteLine(BitConverter.ToString(gprsData, Loop1, 1))
@@ -305,7 +305,7 @@ Partial Public Class MDIParent1
                         ChannelMsg.Msgbox_Msg("连接对讲机失败!", "Connection radios failed!")
 
                     Else
-                        MSCommTimeOut = 60
+                        MSCommTimeOut = C_MSCommTimeOut_Tx_Connect
                         SerialPort1.Write(Tx_Connect, 0, Tx_Connect.Length)
                     End If
                 Else
@@ -346,7 +346,7 @@ Partial Public Class MDIParent1
                         SerialPort1.PortName = ComForm.ComboBox1.Text
                         SerialPort1.Open()
 
-                        MSCommTimeOut = 60
+                        MSCommTimeOut = C_MSCommTimeOut_Tx_Connect
                         MSCommReconnectionCount = 0
                         SerialPort1.Write(Tx_Connect, 0, Tx_Connect.Length)
 

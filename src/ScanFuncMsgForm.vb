@@ -32,7 +32,7 @@ Public Class ScanFuncMsgForm
         combo.Items.Clear()
         For i As Integer = 0 To 511
             Dim Address As Integer = ChannelMsg.Get_CHAddress(i)
-            If ChannelMsg.CHStatus_Read(i, &H1F80) AndAlso "" <> ChannelMsg.Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1))) Then
+            If ChannelMsg.CHStatus_Read(i, C_EEPROM_ADD_CH_SaveList) AndAlso "" <> ChannelMsg.Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1))) Then
                 combo.Items.Add(i.ToString)
             End If
         Next

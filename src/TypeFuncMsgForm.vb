@@ -12,7 +12,7 @@ Partial Public Class TypeFuncMsgForm
     Public Sub TypeFuncMsgForm_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         Dim s As Integer
         ' First block starts at &HF00. Every offset below is relative to s.
-        s = &HF00
+        s = C_EEPROM_ADD_TypeFunc
         MDIParent1.GetControl_U8_Data(ComboBox静噪等级_A, s + &H0, AllBit, 0)
         MDIParent1.GetControl_U8_Data(ComboBox静噪等级_B, s + &H1, AllBit, 0)
         MDIParent1.GetControl_U8_Data(ComboBox超时定时器TOT, s + &H3, AllBit, 0)
