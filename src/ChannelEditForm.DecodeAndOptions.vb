@@ -48,7 +48,6 @@ Partial Public Class ChannelEditForm
     End Sub
 
     Private Sub ComboBox亚音解码_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox亚音解码.SelectedValueChanged
-        Dim i As Integer
         ' Skipped while the form is loading, so filling the controls from channel data neither
         ' rewrites entries nor saves them back.
         If ChannelEditFormLoader = True Then
@@ -71,7 +70,6 @@ Partial Public Class ChannelEditForm
     End Sub
 
     Private Sub ComboBox亚音解码类型_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox亚音解码类型.SelectionChangeCommitted
-        Dim str As String
         ' A decode type below 2 with reverse off makes lockout option 2 invalid, so it falls back
         ' to 0.
         If ComboBox亚音解码类型.SelectedIndex < 2 Then
@@ -95,7 +93,6 @@ Partial Public Class ChannelEditForm
     End Sub
 
     Private Sub ComboBox可选信令_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox可选信令.SelectionChangeCommitted
-        Dim str As String
         ChangeSignal(ComboBox可选信令.SelectedIndex, True)
         SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
         ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
@@ -123,7 +120,6 @@ Partial Public Class ChannelEditForm
     End Sub
 
     Private Sub ComboBox发射功率_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox发射功率.SelectionChangeCommitted
-        Dim str As String
         SetData_EditCHMsg(ComboBox编辑信道号.SelectedIndex)
         ChannelMsg.GetStr_CHMsg(ComboBox编辑信道号.SelectedIndex)
     End Sub

@@ -8,94 +8,94 @@ Partial Public Class ChannelEditForm
         ' Both frequency fields must be non-empty for the channel to be written; otherwise it is
         ' cleared.
         Dim flag As Boolean = False
-        Dim m As Integer = ChannelMsg.Get_CHAddress(i)
+        Dim Address As Integer = ChannelMsg.Get_CHAddress(i)
         If Not TextBoxRxFreq.Text = "" Then
             If Not "" = TextBoxTxFreq.Text Then
                 flag = True
             End If
         End If
         If flag Then
-            EEPROM_Byte(m + 15) = ChannelMsg.Get_FreqRangID(CDbl(TextBoxRxFreq.Text))        '设置 频段设置
+            EEPROM_Byte(Address + 15) = ChannelMsg.Get_FreqRangID(CDbl(TextBoxRxFreq.Text))        '设置 频段设置
             ' Bits 0 and 1 of bytes 11 and 12 hold the step flag of the receive and transmit
             ' frequency. The other writes to these bytes use masks without those bits, so the
             ' flags survive.
-            EEPROM_Byte(m + 11) = (EEPROM_Byte(m + 11) And (Not (Bit0 Or Bit1))) _
+            EEPROM_Byte(Address + 11) = (EEPROM_Byte(Address + 11) And (Not (Bit0 Or Bit1))) _
                                    Or ChannelMsg.Get_FreqStepFlag(CDbl(TextBoxRxFreq.Text))      '设置频率步进标志
-            ChannelMsg.Set_FreqData(m + 0, TextBoxRxFreq.Text)           '设置 接收频率
-            EEPROM_Byte(m + 12) = (EEPROM_Byte(m + 12) And (Not (Bit0 Or Bit1))) _
+            ChannelMsg.Set_FreqData(Address + 0, TextBoxRxFreq.Text)           '设置 接收频率
+            EEPROM_Byte(Address + 12) = (EEPROM_Byte(Address + 12) And (Not (Bit0 Or Bit1))) _
                                  Or ChannelMsg.Get_FreqStepFlag(CDbl(TextBoxTxFreq.Text))      '设置频率步进标志
-            ChannelMsg.Set_FreqData(m + 3, TextBoxTxFreq.Text)           '设置 发射频率
+            ChannelMsg.Set_FreqData(Address + 3, TextBoxTxFreq.Text)           '设置 发射频率
 
             ' The shift passed with each mask is its lowest bit, e.g. Bit4 Or Bit5 with 4, Bit2 Or
             ' Bit3 with 2. Fields sharing a byte must keep disjoint masks.
-            MDIParent1.GetControl_U8_Data(ComboBoxStep, m + 6, AllBit, 0)                              '设置频率步进
-            MDIParent1.GetControl_U8_Data(ComboBox亚音解码类型, m + 7, Bit4 Or Bit5, 4)                '设置亚音解码类型
+            MDIParent1.GetControl_U8_Data(ComboBoxStep, Address + 6, AllBit, 0)                              '设置频率步进
+            MDIParent1.GetControl_U8_Data(ComboBox亚音解码类型, Address + 7, Bit4 Or Bit5, 4)                '设置亚音解码类型
             ' The tone type is stored before the tone data, and the data call is given the same
             ' type index.
-            Set_CHEdit_CTC_DCS_Data(m + 7, ComboBox亚音解码.Text, ComboBox亚音解码类型.SelectedIndex)  '设置亚音解码数据
+            Set_CHEdit_CTC_DCS_Data(Address + 7, ComboBox亚音解码.Text, ComboBox亚音解码类型.SelectedIndex)  '设置亚音解码数据
 
-            MDIParent1.GetControl_U8_Data(ComboBox亚音编码类型, m + 9, Bit4 Or Bit5, 4)               '设置亚音编码类型
-            Set_CHEdit_CTC_DCS_Data(m + 9, ComboBox亚音编码.Text, ComboBox亚音编码类型.SelectedIndex)      '设置亚音编码数据
-            MDIParent1.GetControl_U8_Data(CheckBox尾音消除, m + 9, Bit6, 0)                              '设置尾音消除
+            MDIParent1.GetControl_U8_Data(ComboBox亚音编码类型, Address + 9, Bit4 Or Bit5, 4)               '设置亚音编码类型
+            Set_CHEdit_CTC_DCS_Data(Address + 9, ComboBox亚音编码.Text, ComboBox亚音编码类型.SelectedIndex)      '设置亚音编码数据
+            MDIParent1.GetControl_U8_Data(CheckBox尾音消除, Address + 9, Bit6, 0)                              '设置尾音消除
 
-            MDIParent1.GetControl_U8_Data(CheckBox耳语, m + 11, Bit7, 0)                                '设置耳语
-            MDIParent1.GetControl_U8_Data(ComboBoxSP不静音, m + 11, Bit4 Or Bit5, 4)                '设置SP 不静音 
-            MDIParent1.GetControl_U8_Data(ComboBox繁忙信道锁定, m + 11, Bit2 Or Bit3, 2)               '设置繁忙信道锁定
+            MDIParent1.GetControl_U8_Data(CheckBox耳语, Address + 11, Bit7, 0)                                '设置耳语
+            MDIParent1.GetControl_U8_Data(ComboBoxSP不静音, Address + 11, Bit4 Or Bit5, 4)                '设置SP 不静音 
+            MDIParent1.GetControl_U8_Data(ComboBox繁忙信道锁定, Address + 11, Bit2 Or Bit3, 2)               '设置繁忙信道锁定
 
-            MDIParent1.GetControl_U8_Data(CheckBoxPTTID暂停, m + 12, Bit7, 0)                       '设置PTTID暂停
-            MDIParent1.GetControl_U8_Data(ComboBox可选信令, m + 12, Bit4 Or Bit5 Or Bit6, 4)         '可选信令
-            MDIParent1.GetControl_U8_Data(CheckBox发射禁止, m + 12, Bit2, 0)                                               '发射禁止
+            MDIParent1.GetControl_U8_Data(CheckBoxPTTID暂停, Address + 12, Bit7, 0)                       '设置PTTID暂停
+            MDIParent1.GetControl_U8_Data(ComboBox可选信令, Address + 12, Bit4 Or Bit5 Or Bit6, 4)         '可选信令
+            MDIParent1.GetControl_U8_Data(CheckBox发射禁止, Address + 12, Bit2, 0)                                               '发射禁止
 
-            MDIParent1.GetControl_U8_Data(CheckBoxPTTID静音, m + 13, Bit6, 0)                       '设置PTTID 静音
-            MDIParent1.GetControl_U8_Data(ComboBox发射功率, m + 13, Bit4 Or Bit5, 4)                '设置发射功率
-            MDIParent1.GetControl_U8_Data(ComboBoxPTTID, m + 13, Bit2 Or Bit3, 2)                   '设置PTTID 模式
+            MDIParent1.GetControl_U8_Data(CheckBoxPTTID静音, Address + 13, Bit6, 0)                       '设置PTTID 静音
+            MDIParent1.GetControl_U8_Data(ComboBox发射功率, Address + 13, Bit4 Or Bit5, 4)                '设置发射功率
+            MDIParent1.GetControl_U8_Data(ComboBoxPTTID, Address + 13, Bit2 Or Bit3, 2)                   '设置PTTID 模式
 
-            MDIParent1.GetControl_U8_Data(CheckBox倒频, m + 14, Bit7, 0)                            '设置倒频
-            MDIParent1.GetControl_U8_Data(CheckBox脱网, m + 14, Bit6, 0)                            '设置脱网
-            MDIParent1.GetControl_U8_Data(ComboBox带宽, m + 14, Bit4 Or Bit5, 4)                        '设置带宽选择
-            MDIParent1.GetControl_U8_Data(ComboBoxSFT, m + 14, Bit2 Or Bit3, 2)               '设置25k 12.5kHz SFT选择
+            MDIParent1.GetControl_U8_Data(CheckBox倒频, Address + 14, Bit7, 0)                            '设置倒频
+            MDIParent1.GetControl_U8_Data(CheckBox脱网, Address + 14, Bit6, 0)                            '设置脱网
+            MDIParent1.GetControl_U8_Data(ComboBox带宽, Address + 14, Bit4 Or Bit5, 4)                        '设置带宽选择
+            MDIParent1.GetControl_U8_Data(ComboBoxSFT, Address + 14, Bit2 Or Bit3, 2)               '设置25k 12.5kHz SFT选择
 
-            MDIParent1.GetControl_U8_Data(ComboBox两音系统参数, m + 16, AllBit, 0)          '设置双音系统参数
-            MDIParent1.GetControl_U8_Data(ComboBox五音系统参数, m + 17, AllBit, 0)          '设置五音系统参数
-            MDIParent1.GetControl_U8_Data(ComboBox呼叫, m + 18, AllBit, 0)                  '设置呼叫     
+            MDIParent1.GetControl_U8_Data(ComboBox两音系统参数, Address + 16, AllBit, 0)          '设置双音系统参数
+            MDIParent1.GetControl_U8_Data(ComboBox五音系统参数, Address + 17, AllBit, 0)          '设置五音系统参数
+            MDIParent1.GetControl_U8_Data(ComboBox呼叫, Address + 18, AllBit, 0)                  '设置呼叫     
 
-            GetDTMFID_Code(m + 20, TextBoxID代码.Text)                                     '设置DTMF/DTMF-ANI 编码
+            GetDTMFID_Code(Address + 20, TextBoxID代码.Text)                                     '设置DTMF/DTMF-ANI 编码
             ' PadRight(6) guarantees six characters so GetBytes never runs past a short name;
             ' longer names keep only their first six characters. ASCII encoding turns any other
-            ' character into "?". The name fills bytes m+26 to m+31, the end of the 32-byte
+            ' character into "?". The name fills bytes Address+26 to Address+31, the end of the 32-byte
             ' record.
-            Encoding.ASCII.GetBytes(TextBox信道名称.Text.PadRight(6), 0, 6, EEPROM_Byte, m + 26)   '设置 通道标签(通道名称
+            Encoding.ASCII.GetBytes(TextBox信道名称.Text.PadRight(6), 0, 6, EEPROM_Byte, Address + 26)   '设置 通道标签(通道名称
 
             If CheckBox扫描添加.Checked Then
                 ' Channels above 511 have no entry in the status lists, so only the record is
                 ' written for them.
                 If i > 511 Then
                 Else
-                    ChannelMsg.CHStatusList_Write(i, "添加", 8128)           '设置 后扫描 信道状态列表
+                    ChannelMsg.CHStatusList_Write(i, "添加", C_EEPROM_ADD_CH_ScanList)           '设置 后扫描 信道状态列表
                 End If
             Else
                 If i > 511 Then
                 Else
-                    ChannelMsg.CHStatusList_Write(i, "删除", 8128)           '设置 后扫描 信道状态列表
+                    ChannelMsg.CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_ScanList)           '设置 后扫描 信道状态列表
                 End If
             End If
-            ' Every channel with both frequencies is added to the list at 8064, whatever the scan
-            ' box says; the list at 8128 follows the scan box.
+            ' Every channel with both frequencies is added to the present list whatever the scan box
+            ' says; the scan list follows the scan box.
             If i > 511 Then
             Else
-                ChannelMsg.CHStatusList_Write(i, "添加", 8064)           '设置 后扫描 信道状态列表
+                ChannelMsg.CHStatusList_Write(i, "添加", C_EEPROM_ADD_CH_SaveList)           '设置 后扫描 信道状态列表
             End If
         Else
             ' Either frequency empty clears the whole 32-byte record, so a channel never keeps
             ' stale tones or flags without frequencies.
             Dim j As Integer
             For j = 0 To 31
-                EEPROM_Byte(m + j) = 0
+                EEPROM_Byte(Address + j) = 0
             Next
             If i > 511 Then
             Else
-                ChannelMsg.CHStatusList_Write(i, "删除", 8064)           '设置 后扫描 信道状态列表
-                ChannelMsg.CHStatusList_Write(i, "删除", 8128)           '设置 后扫描 信道状态列表
+                ChannelMsg.CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_SaveList)           '设置 后扫描 信道状态列表
+                ChannelMsg.CHStatusList_Write(i, "删除", C_EEPROM_ADD_CH_ScanList)           '设置 后扫描 信道状态列表
             End If
         End If
     End Sub

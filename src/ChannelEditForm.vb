@@ -209,14 +209,14 @@ Partial Public Class ChannelEditForm
     '获取 呼号数据
     Public Function GetDTMFID_Text(ByVal address As Integer, ByVal Sum As Integer)
         Dim str As String = ""
-        Dim strtemp As String
+        Dim Pair As String
         For i As Integer = 0 To 4 Step 1
             ' Each byte gives two hex digits, so five bytes hold up to ten DTMF digits; nibble E
             ' stands for * and F for #.
-            strtemp = BitConverter.ToString(EEPROM_Byte, i + address, 1)
-            strtemp = strtemp.Replace("E", "*")
-            strtemp = strtemp.Replace("F", "#")
-            str &= strtemp
+            Pair = BitConverter.ToString(EEPROM_Byte, i + address, 1)
+            Pair = Pair.Replace("E", "*")
+            Pair = Pair.Replace("F", "#")
+            str &= Pair
         Next
         ' Only the first Sum characters are returned. Sum is the stored length byte, so it must
         ' not exceed 10.
@@ -233,10 +233,10 @@ Partial Public Class ChannelEditForm
         text = text.PadRight(10, "0")
         text = text.Replace("*", "E")
         text = text.Replace("#", "F")
-        Dim strtemp As String
+        Dim Pair As String
         For i As Integer = 0 To 4 Step 1
-            strtemp = text.Substring(i * 2, 2)
-            EEPROM_Byte(address + i) = CByte("&h" & strtemp)
+            Pair = text.Substring(i * 2, 2)
+            EEPROM_Byte(address + i) = CByte("&h" & Pair)
         Next
     End Sub
 
@@ -253,7 +253,7 @@ Partial Public Class ChannelEditForm
                 Bvalid = True
             End If
         Else
-            If ChannelMsg.CHStatus_Read(i, 8064) Then  '可用信道
+            If ChannelMsg.CHStatus_Read(i, C_EEPROM_ADD_CH_SaveList) Then  '可用信道
                 If "" <> ChannelMsg.Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, EEPROM_Byte(Address + 11) And (Bit0 Or Bit1)) Then  '  有效频道数据
                     Bvalid = True
                 End If

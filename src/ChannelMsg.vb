@@ -180,25 +180,19 @@ Public Class ChannelMsg
     ''' DropDown style allows tones not in the list. MaxLength 5 fits "D023N" and "254.1".
     ''' </summary>
     Private Sub ChannelMsgDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ChannelMsgDataGridView.EditingControlShowing
-        Dim Co1 As DataGridViewTextBoxEditingControl
-        Dim Co2 As DataGridViewComboBoxEditingControl
         ' The grid reuses its editing controls, so a filter added for one column is taken off first.
         RemoveHandler e.Control.KeyPress, AddressOf Cells_KeyPress
         RemoveHandler e.Control.KeyPress, AddressOf ComboBoxCells_KeyPress
         If Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("ColumnRxFreq", 0).ColumnIndex Or Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("ColumnTxFreq", 0).ColumnIndex Then
-            Co1 = New DataGridViewTextBoxEditingControl
-            Co1 = e.Control
-            Co1 = e.Control
-            AddHandler Co1.KeyPress, AddressOf Cells_KeyPress
+            Dim FreqEditBox As DataGridViewTextBoxEditingControl = e.Control
+            AddHandler FreqEditBox.KeyPress, AddressOf Cells_KeyPress
             Exit Sub
         End If
         If Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("Column亚音解码", 0).ColumnIndex Or Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex = Me.ChannelMsgDataGridView.Item("Column亚音编码", 0).ColumnIndex Then
-            Co2 = New DataGridViewComboBoxEditingControl
-            Co2 = e.Control
-            Co2.DropDownStyle = ComboBoxStyle.DropDown
-            Co2.MaxLength = 5
-            Co2 = e.Control
-            AddHandler Co2.KeyPress, AddressOf ComboBoxCells_KeyPress
+            Dim ToneEditBox As DataGridViewComboBoxEditingControl = e.Control
+            ToneEditBox.DropDownStyle = ComboBoxStyle.DropDown
+            ToneEditBox.MaxLength = 5
+            AddHandler ToneEditBox.KeyPress, AddressOf ComboBoxCells_KeyPress
             Exit Sub
         End If
     End Sub
@@ -321,16 +315,16 @@ Public Class ChannelMsg
     ''' Clicking any cell of an empty channel jumps to the RX cell and starts editing.
     ''' </summary>
     Private Sub ChannelMsgDataGridView_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ChannelMsgDataGridView.CellMouseClick
-        Dim l1 As Integer
-        Dim l2 As Integer
-        l1 = ChannelMsgDataGridView.Item("Column更多", 0).ColumnIndex
-        l2 = Me.ChannelMsgDataGridView.CurrentCell.RowIndex
-        If l1 = Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex Then
+        Dim MoreColumn As Integer
+        Dim RowNo As Integer
+        MoreColumn = ChannelMsgDataGridView.Item("Column更多", 0).ColumnIndex
+        RowNo = Me.ChannelMsgDataGridView.CurrentCell.RowIndex
+        If MoreColumn = Me.ChannelMsgDataGridView.CurrentCell.ColumnIndex Then
             ChannelEditForm.ChannelEditForm_Load(sender, e)
             MDIParent1.SafeLoadWindowByName(ChannelEditForm)
         Else
-            If "" = Me.ChannelMsgDataGridView.Item("ColumnRxFreq", l2).Value Then
-                Me.ChannelMsgDataGridView.CurrentCell = Me.ChannelMsgDataGridView.Rows(l2).Cells(0)
+            If "" = Me.ChannelMsgDataGridView.Item("ColumnRxFreq", RowNo).Value Then
+                Me.ChannelMsgDataGridView.CurrentCell = Me.ChannelMsgDataGridView.Rows(RowNo).Cells(0)
                 Me.ChannelMsgDataGridView.BeginEdit(True)
             End If
         End If
@@ -398,7 +392,7 @@ Public Class ChannelMsg
     Public Sub SetData_CHMsg(ByVal i As Integer)
         Dim F As Boolean
         Dim Address As Integer
-        Dim l As Integer
+        Dim j As Integer
         F = False
         Address = Get_CHAddress(i)
         If ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value <> "" Then
@@ -439,8 +433,8 @@ Public Class ChannelMsg
             End If
 
         Else
-            For l = 0 To 32 - 1
-                EEPROM_Byte(Address + l) = 0
+            For j = 0 To 32 - 1
+                EEPROM_Byte(Address + j) = 0
             Next
             If i > 511 Then
             Else
@@ -454,27 +448,27 @@ Public Class ChannelMsg
     ''' 2 CTCSS, 3 DCS). The low nibble plus the second byte form a 12-bit value.
     ''' </summary>
     Public Function Get_CTC_DCS_Str(ByVal Address As Integer)
-        Dim l3 As Double
+        Dim ToneValue As Double
         Dim ToneStr As String
-        Dim l1 As Integer
-        Dim l2 As Integer
-        l1 = (EEPROM_Byte(Address + 0) And (Bit4 Or Bit5)) >> 4
-        If l1 = 0 Then ' No Tone
+        Dim ToneMode As Integer
+        Dim DcsOctal As Integer
+        ToneMode = (EEPROM_Byte(Address + 0) And (Bit4 Or Bit5)) >> 4
+        If ToneMode = 0 Then ' No Tone
             ToneStr = Column亚音编码.Items.Item(0)
         Else
-            l3 = (EEPROM_Byte(Address + 0) And &HF) * 256 + EEPROM_Byte(Address + 1)
-            If l1 = 3 Then
+            ToneValue = (EEPROM_Byte(Address + 0) And &HF) * 256 + EEPROM_Byte(Address + 1)
+            If ToneMode = 3 Then
                 ' For DCS the 9-bit value is printed in octal and reread as decimal digits. Stored
                 ' &H013 gives "23", so the result is "D023N", or "D023I" when Bit7 is set.
-                l2 = Microsoft.VisualBasic.Oct(CLng(l3) And &H1FFS)
+                DcsOctal = Microsoft.VisualBasic.Oct(CLng(ToneValue) And &H1FFS)
                 If (EEPROM_Byte(Address + 0) And Bit7) Then 'I
-                    ToneStr = "D" + String.Format("{0:D3}", l2) + "I"
+                    ToneStr = "D" + String.Format("{0:D3}", DcsOctal) + "I"
                 Else
-                    ToneStr = "D" + String.Format("{0:D3}", l2) + "N"
+                    ToneStr = "D" + String.Format("{0:D3}", DcsOctal) + "N"
                 End If
             Else
                 ' For TONE and CTCSS the value is in tenths of a hertz, so 885 gives "88.5".
-                ToneStr = String.Format("{0:###.0}", l3 / 10)
+                ToneStr = String.Format("{0:###.0}", ToneValue / 10)
             End If
         End If
         ' Decoded tones not in the lists are appended to both, so any stored value can be shown.
@@ -493,7 +487,7 @@ Public Class ChannelMsg
     ''' second byte is &amp;HEC.
     ''' </summary>
     Public Sub Set_CTC_DCS_Data(ByVal Address As Integer, ByVal ToneStr As String, ByVal ToneMode As Integer)
-        Dim l3 As Double
+        Dim ToneValue As Double
         If Not Column亚音编码.Items.Contains(ToneStr) Then
             Column亚音编码.Items.Add(ToneStr)
             If Not Column亚音解码.Items.Contains(ToneStr) Then
@@ -505,10 +499,10 @@ Public Class ChannelMsg
             EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) And &HF0
             EEPROM_Byte(Address + 1) = EEPROM_Byte(Address + 1) And &H0
         ElseIf ToneMode = 3 Then 'DCS
-            l3 = ToneStr.Substring(1, 3)
-            l3 = "&H" + Microsoft.VisualBasic.Hex("&O" & l3)
-            EEPROM_Byte(Address + 0) = (EEPROM_Byte(Address + 0) And &HF0) Or ((CLng(l3) And &HF00S) >> 8)
-            EEPROM_Byte(Address + 1) = CLng(l3) And &HFFS
+            ToneValue = ToneStr.Substring(1, 3)
+            ToneValue = "&H" + Microsoft.VisualBasic.Hex("&O" & ToneValue)
+            EEPROM_Byte(Address + 0) = (EEPROM_Byte(Address + 0) And &HF0) Or ((CLng(ToneValue) And &HF00S) >> 8)
+            EEPROM_Byte(Address + 1) = CLng(ToneValue) And &HFFS
 
             If "I" = ToneStr.Substring(4, 1) Then
                 EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) Or Bit7
@@ -518,13 +512,13 @@ Public Class ChannelMsg
         Else ' CTC
             ' An unparsable CTCSS string is stored as 67.0. 254.1 becomes 2541, or &H9ED.
             Try
-                l3 = CDbl(ToneStr)
+                ToneValue = CDbl(ToneStr)
             Catch ex As Exception
-                l3 = 67
+                ToneValue = 67
             End Try
-            l3 = l3 * 10
-            EEPROM_Byte(Address + 0) = (EEPROM_Byte(Address + 0) And &HF0) Or ((CLng(l3) And &HF00S) >> 8)
-            EEPROM_Byte(Address + 1) = CLng(l3) And &HFFS
+            ToneValue = ToneValue * 10
+            EEPROM_Byte(Address + 0) = (EEPROM_Byte(Address + 0) And &HF0) Or ((CLng(ToneValue) And &HF00S) >> 8)
+            EEPROM_Byte(Address + 1) = CLng(ToneValue) And &HFFS
         End If
     End Sub
     ''' <summary>
@@ -534,21 +528,21 @@ Public Class ChannelMsg
     ''' </summary>
     Public Function Get_RxFreqStr(ByVal Address As Integer, ByVal FreqRangID As Integer, ByVal CHStepIndex As Integer)
         Dim CHStepData() As Double = New Double(2) {5 * 10 ^ 3, 6.25 * 10 ^ 3, 2.5 * 10 ^ 3}
-        Dim l1 As Double
+        Dim Freq As Double
         Dim strFreq As String
         strFreq = ""
-        l1 = EEPROM_Byte(Address + 0) * 65536
-        l1 = l1 + EEPROM_Byte(Address + 1) * 256
-        l1 = l1 + EEPROM_Byte(Address + 2) * 1
+        Freq = EEPROM_Byte(Address + 0) * 65536
+        Freq = Freq + EEPROM_Byte(Address + 1) * 256
+        Freq = Freq + EEPROM_Byte(Address + 2) * 1
 
         ' A step index of 3 falls back to 5 kHz.
         If CHStepIndex > 2 Then
             CHStepIndex = 0
         End If
-        l1 = l1 * CHStepData(CHStepIndex)
-        l1 = CLng(l1) \ 10
-        If RxFreqRang(FreqRangID, 1) >= l1 And l1 >= RxFreqRang(FreqRangID, 0) Then
-            strFreq = String.Format("{0:#00.00000}", l1 / (10 ^ 5))
+        Freq = Freq * CHStepData(CHStepIndex)
+        Freq = CLng(Freq) \ 10
+        If RxFreqRang(FreqRangID, 1) >= Freq And Freq >= RxFreqRang(FreqRangID, 0) Then
+            strFreq = String.Format("{0:#00.00000}", Freq / (10 ^ 5))
         Else
             strFreq = ""
         End If
@@ -560,19 +554,19 @@ Public Class ChannelMsg
     ''' </summary>
     Public Function Get_TxFreqStr(ByVal Address As Integer, ByVal FreqRangID As Integer, ByVal CHStepIndex As Integer)
         Dim CHStepData() As Double = New Double(2) {5 * 10 ^ 3, 6.25 * 10 ^ 3, 2.5 * 10 ^ 3}
-        Dim l1 As Double
+        Dim Freq As Double
         Dim strFreq As String
         strFreq = ""
-        l1 = EEPROM_Byte(Address + 0) * 65536
-        l1 = l1 + EEPROM_Byte(Address + 1) * 256
-        l1 = l1 + EEPROM_Byte(Address + 2) * 1
+        Freq = EEPROM_Byte(Address + 0) * 65536
+        Freq = Freq + EEPROM_Byte(Address + 1) * 256
+        Freq = Freq + EEPROM_Byte(Address + 2) * 1
         If CHStepIndex > 2 Then
             CHStepIndex = 0
         End If
-        l1 = l1 * CHStepData(CHStepIndex)
-        l1 = CLng(l1) \ 10
-        If RxFreqRang(FreqRangID, 1) - RxFreqRang(FreqRangID, 0) >= l1 And l1 >= 0 Then
-            strFreq = String.Format("{0:##0.00000}", l1 / (10 ^ 5))
+        Freq = Freq * CHStepData(CHStepIndex)
+        Freq = CLng(Freq) \ 10
+        If RxFreqRang(FreqRangID, 1) - RxFreqRang(FreqRangID, 0) >= Freq And Freq >= 0 Then
+            strFreq = String.Format("{0:##0.00000}", Freq / (10 ^ 5))
         Else
             strFreq = ""
         End If
@@ -584,21 +578,21 @@ Public Class ChannelMsg
     ''' Unparsable text stores zero.
     ''' </summary>
     Public Sub Set_FreqData(ByVal Address As Integer, ByVal FreqStr As String)
-        Dim l1 As Integer
-        Dim l2 As Double
+        Dim StepIndex As Integer
+        Dim Freq As Double
         Dim CHStepData() As Double = New Double(2) {5 * 10 ^ 3, 6.25 * 10 ^ 3, 2.5 * 10 ^ 3}
         Try
-            l2 = CDbl(FreqStr)
+            Freq = CDbl(FreqStr)
         Catch ex As Exception
-            l2 = 0
+            Freq = 0
         End Try
-        l1 = Get_FreqStepFlag(l2)
-        l2 = l2 * 10 ^ 6
+        StepIndex = Get_FreqStepFlag(Freq)
+        Freq = Freq * 10 ^ 6
 
-        l2 = CLng(l2) \ CLng(CHStepData(l1))
-        EEPROM_Byte(Address + 0) = (CLng(l2) And &HFF0000L) >> 16
-        EEPROM_Byte(Address + 1) = (CLng(l2) And &HFF00L) >> 8
-        EEPROM_Byte(Address + 2) = (CLng(l2) And &HFFS) >> 0
+        Freq = CLng(Freq) \ CLng(CHStepData(StepIndex))
+        EEPROM_Byte(Address + 0) = (CLng(Freq) And &HFF0000L) >> 16
+        EEPROM_Byte(Address + 1) = (CLng(Freq) And &HFF00L) >> 8
+        EEPROM_Byte(Address + 2) = (CLng(Freq) And &HFFS) >> 0
     End Sub
 
     ''' <summary>
@@ -607,13 +601,13 @@ Public Class ChannelMsg
     ''' it returns 1. Values on no grid return 0.
     ''' </summary>
     Public Function Get_FreqStepFlag(ByVal Freq As Double)
-        Dim l1 As UInt32
-        l1 = CUInt(Freq * 10 ^ 6)
-        If l1 Mod 5000 = 0 Then
+        Dim FreqHz As UInt32
+        FreqHz = CUInt(Freq * 10 ^ 6)
+        If FreqHz Mod 5000 = 0 Then
             Return 0
-        ElseIf l1 Mod 6250 = 0 Then
+        ElseIf FreqHz Mod 6250 = 0 Then
             Return 1
-        ElseIf l1 Mod 2500 = 0 Then
+        ElseIf FreqHz Mod 2500 = 0 Then
             Return 2
         End If
         Return 0
@@ -625,14 +619,14 @@ Public Class ChannelMsg
     ''' </summary>
     Public Function Get_FreqRangID(ByVal Freq As Double)
         Dim FreqRangFlg() As Byte = New Byte(6) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6}
-        Dim l2 As UInt32
-        Dim l1 As UInt32
-        l2 = CUInt(Freq * 10 ^ 5)
-        For l1 = 0 To 6
-            If RxFreqRang(l1, 1) >= l2 And l2 >= RxFreqRang(l1, 0) Then
-                If EEPROM_Byte(12) And FreqRangFlg(l1) Then
+        Dim Freq10Hz As UInt32
+        Dim RangID As UInt32
+        Freq10Hz = CUInt(Freq * 10 ^ 5)
+        For RangID = 0 To 6
+            If RxFreqRang(RangID, 1) >= Freq10Hz And Freq10Hz >= RxFreqRang(RangID, 0) Then
+                If EEPROM_Byte(12) And FreqRangFlg(RangID) Then
                 Else
-                    Return l1
+                    Return RangID
                 End If
 
             End If
@@ -645,28 +639,28 @@ Public Class ChannelMsg
     ''' multiple below, so 146.0012 becomes "146.00000".
     ''' </summary>
     Public Function JudgeInputRxFreq(ByVal InputFreq As String, ByVal msg As Boolean)
-        Dim l1 As Double
-        Dim l3 As Int32
-        Dim l4 As UInt32
-        Dim l2 As Integer
+        Dim Freq As Double
+        Dim Steps As Int32
+        Dim FreqHz As UInt32
+        Dim RangID As Integer
         Dim strFreq As String
         strFreq = ""
         Try
-            l1 = CDbl(InputFreq)
-            l2 = Get_FreqRangID(l1)
-            If Not l2 = -1 Then
-                l4 = CUInt(l1 * 10 ^ 6)
-                If l4 Mod 6250 = 0 Then
-                ElseIf l4 Mod 5000 = 0 Then
-                ElseIf l4 Mod 2500 = 0 Then
+            Freq = CDbl(InputFreq)
+            RangID = Get_FreqRangID(Freq)
+            If Not RangID = -1 Then
+                FreqHz = CUInt(Freq * 10 ^ 6)
+                If FreqHz Mod 6250 = 0 Then
+                ElseIf FreqHz Mod 5000 = 0 Then
+                ElseIf FreqHz Mod 2500 = 0 Then
                 Else
-                    l3 = l4 \ 5000
-                    If l4 Mod 5000 > 10000 Then
-                        l3 = l3 + 1
+                    Steps = FreqHz \ 5000
+                    If FreqHz Mod 5000 > 10000 Then
+                        Steps = Steps + 1
                     End If
-                    l4 = CType(l3 * 5000, UInt32)
+                    FreqHz = CType(Steps * 5000, UInt32)
                 End If
-                strFreq = String.Format("{0:#00.00000}", l4 / (10 ^ 6))
+                strFreq = String.Format("{0:#00.00000}", FreqHz / (10 ^ 6))
             Else
                 If msg Then Msgbox_Msg("频率超出范围", "frequency out of range,out of range")
                 strFreq = ""
@@ -683,35 +677,35 @@ Public Class ChannelMsg
     ''' gives "", which SetData_CHMsg treats as an empty channel.
     ''' </summary>
     Public Function JudgeInputTxFreq(ByVal RxFreq As String, ByVal InputFreq As String, ByVal msg As Boolean)
-        Dim l1 As Double
-        Dim l3 As Int32
-        Dim l4 As UInt32
-        Dim l2 As Integer
-        Dim l6 As UInt32
-        Dim l5 As UInt32
+        Dim Offset As Double
+        Dim Steps As Int32
+        Dim RangWidth As UInt32
+        Dim RangID As Integer
+        Dim Offset10Hz As UInt32
+        Dim MinOffset As UInt32
         Dim strFreq As String
         Dim rx As Double
         strFreq = ""
         Try
             rx = CDbl(RxFreq)
-            l1 = CDbl(InputFreq)
-            l2 = Get_FreqRangID(rx)
-            If Not l2 = -1 Then
-                l4 = RxFreqRang(l2, 1) - RxFreqRang(l2, 0)
-                l5 = 0
-                l6 = CUInt(l1 * 10 ^ 5)
-                If l4 >= l6 And l6 >= l5 Then
-                    If l6 Mod 625 = 0 Then
-                    ElseIf l6 Mod 500 = 0 Then
-                    ElseIf l6 Mod 250 = 0 Then
+            Offset = CDbl(InputFreq)
+            RangID = Get_FreqRangID(rx)
+            If Not RangID = -1 Then
+                RangWidth = RxFreqRang(RangID, 1) - RxFreqRang(RangID, 0)
+                MinOffset = 0
+                Offset10Hz = CUInt(Offset * 10 ^ 5)
+                If RangWidth >= Offset10Hz And Offset10Hz >= MinOffset Then
+                    If Offset10Hz Mod 625 = 0 Then
+                    ElseIf Offset10Hz Mod 500 = 0 Then
+                    ElseIf Offset10Hz Mod 250 = 0 Then
                     Else
-                        l3 = l6 \ 500
-                        If l6 Mod 500 > 1000 Then
-                            l3 = l3 + 1
+                        Steps = Offset10Hz \ 500
+                        If Offset10Hz Mod 500 > 1000 Then
+                            Steps = Steps + 1
                         End If
-                        l6 = CType(l3 * 500, UInt32)
+                        Offset10Hz = CType(Steps * 500, UInt32)
                     End If
-                    strFreq = String.Format("{0:##0.00000}", l6 / (10 ^ 5))
+                    strFreq = String.Format("{0:##0.00000}", Offset10Hz / (10 ^ 5))
                 Else
                     If msg Then Msgbox_Msg("频率超出范围", "frequency out of range,out of range")
                     strFreq = "0.00000"
@@ -741,12 +735,12 @@ Public Class ChannelMsg
     ''' bit means deleted. Channel 19 uses Address+2, bit value 8.
     ''' </summary>
     Public Sub CHStatusList_Write(ByVal CHNo As Integer, ByVal COM As String, ByVal Address As Integer)
-        Dim l1() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
+        Dim BitValue() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
         Address = Address + (CHNo >> 3)
         If COM = "添加" Then
-            EEPROM_Byte(Address) = EEPROM_Byte(Address) And (Not l1(CHNo And &H7S))
+            EEPROM_Byte(Address) = EEPROM_Byte(Address) And (Not BitValue(CHNo And &H7S))
         ElseIf COM = "删除" Then
-            EEPROM_Byte(Address) = EEPROM_Byte(Address) Or l1(CHNo And &H7S)
+            EEPROM_Byte(Address) = EEPROM_Byte(Address) Or BitValue(CHNo And &H7S)
         End If
 
     End Sub
@@ -754,9 +748,9 @@ Public Class ChannelMsg
     ''' Returns True when the channel's bit is clear.
     ''' </summary>
     Public Function CHStatus_Read(ByVal CHNo As Integer, ByVal Address As Integer) As Boolean
-        Dim l1() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
+        Dim BitValue() As Byte = New Byte(7) {Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7}
         Address = Address + (CHNo >> 3)
-        If (EEPROM_Byte(Address) And l1(CHNo And &H7)) <> 0 Then
+        If (EEPROM_Byte(Address) And BitValue(CHNo And &H7)) <> 0 Then
             Return False
         End If
         Return True
@@ -809,7 +803,7 @@ Public Class ChannelMsg
     ''' to 5 and the tone fields only through SetData_CHMsg.
     ''' </summary>
     Public Sub Init_Channel(ByVal Freq As String, ByVal i As Integer)
-        Dim l1 As Integer
+        Dim Address As Integer
 
         Me.ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value = Freq
         Me.ChannelMsgDataGridView.Item("Column差频方向", i).Value = Me.Column差频方向.Items.Item(0)
@@ -827,30 +821,30 @@ Public Class ChannelMsg
         Me.ChannelMsgDataGridView.Item("Column扫描添加", i).Value = Me.Column扫描添加.Items.Item(0)
         Me.ChannelMsgDataGridView.Item("Column带宽", i).Value = Me.Column带宽.Items.Item(0)
         Me.ChannelMsgDataGridView.Item("Column可选信令", i).Value = Me.Column可选信令.Items.Item(0)
-        l1 = Get_CHAddress(i)
-        EEPROM_Byte(l1 + 6) = &H6
-        EEPROM_Byte(l1 + 9) = (EEPROM_Byte(l1 + 9) Or Bit6)
-        EEPROM_Byte(l1 + 11) = &H0
-        EEPROM_Byte(l1 + 12) = &H0
-        EEPROM_Byte(l1 + 13) = &H0
-        EEPROM_Byte(l1 + 14) = &H0
-        EEPROM_Byte(l1 + 15) = &H0  '- -频率范围ID
-        EEPROM_Byte(l1 + 16) = &H1
-        EEPROM_Byte(l1 + 17) = &H0
-        EEPROM_Byte(l1 + 18) = &H0
-        EEPROM_Byte(l1 + 19) = &H0
-        EEPROM_Byte(l1 + 20) = &H0
-        EEPROM_Byte(l1 + 21) = &H0
-        EEPROM_Byte(l1 + 22) = &H0
-        EEPROM_Byte(l1 + 23) = &H0
-        EEPROM_Byte(l1 + 24) = &H0
-        EEPROM_Byte(l1 + 25) = &H0
-        EEPROM_Byte(l1 + 26) = &H2D
-        EEPROM_Byte(l1 + 27) = &H2D
-        EEPROM_Byte(l1 + 28) = &H2D
-        EEPROM_Byte(l1 + 29) = &H2D
-        EEPROM_Byte(l1 + 30) = &H2D
-        EEPROM_Byte(l1 + 31) = &H2D
+        Address = Get_CHAddress(i)
+        EEPROM_Byte(Address + 6) = &H6
+        EEPROM_Byte(Address + 9) = (EEPROM_Byte(Address + 9) Or Bit6)
+        EEPROM_Byte(Address + 11) = &H0
+        EEPROM_Byte(Address + 12) = &H0
+        EEPROM_Byte(Address + 13) = &H0
+        EEPROM_Byte(Address + 14) = &H0
+        EEPROM_Byte(Address + 15) = &H0  '- -频率范围ID
+        EEPROM_Byte(Address + 16) = &H1
+        EEPROM_Byte(Address + 17) = &H0
+        EEPROM_Byte(Address + 18) = &H0
+        EEPROM_Byte(Address + 19) = &H0
+        EEPROM_Byte(Address + 20) = &H0
+        EEPROM_Byte(Address + 21) = &H0
+        EEPROM_Byte(Address + 22) = &H0
+        EEPROM_Byte(Address + 23) = &H0
+        EEPROM_Byte(Address + 24) = &H0
+        EEPROM_Byte(Address + 25) = &H0
+        EEPROM_Byte(Address + 26) = &H2D
+        EEPROM_Byte(Address + 27) = &H2D
+        EEPROM_Byte(Address + 28) = &H2D
+        EEPROM_Byte(Address + 29) = &H2D
+        EEPROM_Byte(Address + 30) = &H2D
+        EEPROM_Byte(Address + 31) = &H2D
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()

@@ -167,15 +167,15 @@ Public Class DtmfForm
     ''' shown. Bytes 12 3E with Sum 4 give "123*".
     ''' </summary>
     Public Function GetDTMF_Text(ByVal address As Integer, ByVal Sum As Integer)
-        Dim Str3 As String
-        Dim i As Integer, j As Integer
+        Dim Pair As String
+        Dim i As Integer
         Dim strText As String = ""
         For i = 0 To 23
-            Str3 = BitConverter.ToString(EEPROM_Byte, i + address, 1)
-            Str3 = Str3.Replace("E", "*")
-            Str3 = Str3.Replace("F", "#")
+            Pair = BitConverter.ToString(EEPROM_Byte, i + address, 1)
+            Pair = Pair.Replace("E", "*")
+            Pair = Pair.Replace("F", "#")
 
-            strText = strText & Str3
+            strText = strText & Pair
         Next
         Return RTrim(strText.Substring(0, Sum))
     End Function
@@ -186,8 +186,8 @@ Public Class DtmfForm
     ''' these 12.
     ''' </summary>
     Public Sub GetDTMF_Code(ByVal address As Integer, ByVal text As String)
-        Dim Str3 As String
-        Dim i As Integer, j As Integer
+        Dim Pair As String
+        Dim i As Integer
         Dim strText As String = ""
 
         ' Padding happens before # is turned into F, so the padding and # are both F in memory.
@@ -197,10 +197,10 @@ Public Class DtmfForm
         text = text.Replace("#", "F")
 
         For i = 0 To 11
-            Str3 = text.Substring(i * 2, 2)
+            Pair = text.Substring(i * 2, 2)
             ' The pair is read as a hex literal, so only 0-9 and A-F may reach here. The key
             ' filters keep typed input to that set, and Get_DTMF_Chars pasted input.
-            EEPROM_Byte(address + i) = "&h" & (Str3)
+            EEPROM_Byte(address + i) = "&h" & (Pair)
         Next
 
     End Sub

@@ -29,7 +29,7 @@ Partial Public Class MDIParent1
 
         SerialPort1.Write(SendDataBuf, 0, 8)
     End Sub
-    Public Function MSCcomm_StartInit(ByVal MscommComStr As String, ByVal AddressList(,) As UInteger) As Boolean
+    Public Function MSComm_StartInit(ByVal MscommComStr As String, ByVal AddressList(,) As UInteger) As Boolean
         Try
             ' A port that is already open is refused, with the same message as an open failure.
             If SerialPort1.IsOpen = False Then
@@ -120,7 +120,7 @@ Partial Public Class MDIParent1
                 Case 1
                     Select Case True
                         Case JudgeArrayDataIsSame(Rx_GetBandMsg, ReceivedDataBuf)
-                            Dim CanReaOrWriteEnter As Boolean = False
+                            Dim PasswordRequired As Boolean = False
 
                             MSCommTimeOut = C_MSCommTimeOut_Frame
 
@@ -130,11 +130,11 @@ Partial Public Class MDIParent1
                                     ' asked for before any block is sent. Read mode uses bit 5.
                                     ' Password operations never take this path.
                                     If ReceivedDataBuf(15) And Bit6 Then
-                                        CanReaOrWriteEnter = True
+                                        PasswordRequired = True
                                     End If
                                 Case "Read"
                                     If ReceivedDataBuf(15) And Bit5 Then
-                                        CanReaOrWriteEnter = True
+                                        PasswordRequired = True
                                     End If
                                 Case "Write_Password"
 
@@ -144,7 +144,7 @@ Partial Public Class MDIParent1
 
                             ' State 7 stops the timer and opens the password input dialog.
                             ' Otherwise the first block is requested at once.
-                            If CanReaOrWriteEnter Then
+                            If PasswordRequired Then
                                 MSCommStatus = 7
                             Else
                                 MSCommStatus = 3
@@ -252,17 +252,17 @@ Partial Public Class MDIParent1
                     ' The image file holds 32768 lines, each one byte written as two hex digits.
                     ' Only the first 896 bytes are replaced by the data just read. The rest of the
                     ' file is written back unchanged.
-                    Dim gprsData(C_EEPROM_SUM) As Byte
+                    Dim DefaultData(C_EEPROM_SUM) As Byte
                     Dim Reader As StreamReader = File.OpenText(Application.StartupPath + "\default_data.zalridor")
                     Dim Loop1 As Integer
 
                     For Loop1 = 0 To C_EEPROM_SUM - 1
-                        gprsData(Loop1) = CByte("&h" + Reader.ReadLine())
+                        DefaultData(Loop1) = CByte("&h" + Reader.ReadLine())
                     Next
                     Reader.Close()
 
                     For Loop1 = 0 To 896 - 1
-                        gprsData(Loop1) = EEPROM_Byte(Loop1)
+                        DefaultData(Loop1) = EEPROM_Byte(Loop1)
                     Next
 
                     Dim Writer As StreamWriter = File.CreateText(Application.StartupPath + "\default_data.zalridor")
@@ -270,7 +270,7 @@ Partial Public Class MDIParent1
                     For Loop1 = 0 To C_EEPROM_SUM - 1
                         ' A single byte formats as two uppercase hex digits with no separator, the
                         ' same form the read loop parses.
-                        Writer.WriteLine(BitConverter.ToString(gprsData, Loop1, 1))
+                        Writer.WriteLine(BitConverter.ToString(DefaultData, Loop1, 1))
                     Next
 
                     Writer.Close()
@@ -406,7 +406,7 @@ Partial Public Class MDIParent1
         SafeLoadWindowByName(MsgForm)
     End Sub
     Private Sub 对讲机信息RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 对讲机信息RToolStripMenuItem.Click
-        SafeLoadWindowByName(SofeMsgForm)
+        SafeLoadWindowByName(RadioInfoForm)
     End Sub
     Private Sub 机型信息MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 机型信息MToolStripMenuItem.Click
         SafeLoadWindowByName(TypeMsgForm)
@@ -417,7 +417,7 @@ Partial Public Class MDIParent1
     Private Sub 更改密码CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 更改密码CToolStripMenuItem.Click
         ' Changing the password starts by reading the stored password block. When the read
         ' completes, the timer opens the password form.
-        If MSCcomm_StartInit("Read_Password", RPassword_EEPROM_Add_Lendgth_List) Then
+        If MSComm_StartInit("Read_Password", RPassword_EEPROM_Add_Length_List) Then
         End If
     End Sub
     Private Sub changeLanguage(ByVal languageName As String)
@@ -438,7 +438,7 @@ Partial Public Class MDIParent1
             LanguageHelper.SetLanguage(languageName, PasswordForm)
             LanguageHelper.SetLanguage(languageName, RadioMsgForm)
             LanguageHelper.SetLanguage(languageName, ScanFuncMsgForm)
-            LanguageHelper.SetLanguage(languageName, SofeMsgForm)
+            LanguageHelper.SetLanguage(languageName, RadioInfoForm)
             LanguageHelper.SetLanguage(languageName, SOSMsgForm)
             LanguageHelper.SetLanguage(languageName, TypeFuncMsgForm)
             LanguageHelper.SetLanguage(languageName, TypeMsgForm)

@@ -53,7 +53,7 @@ Partial Public Class MDIParent1
         Panel1.Visible = TreeViewToolStripMenuItem.Checked
     End Sub
 
-    '如果选择下拉框由于添加数目已经前删除了，那么点击关闭，会出错，及时这样，把所有的GetContol_Data(ChannelMsg.Text_序号, CrT070UNLOCKA + (i * U32_STEP_CT070UNLOCK))一定要放在控件触发事件；or一定要放在关闭窗口之前执行；could执行时一定要判断控件的状态，或先写一个控件的控件; or不一定，在选择时，如果是允许，大不了会加一个在表格里有的，没影响；如果不允许，那么选择时的控件的状态应置空或0
+    '如果选择下拉框由于添加数目已经前删除了，那么点击关闭，会出错，及时这样，把所有的GetControl_Data(ChannelMsg.Text_序号, CrT070UNLOCKA + (i * U32_STEP_CT070UNLOCK))一定要放在控件触发事件；or一定要放在关闭窗口之前执行；could执行时一定要判断控件的状态，或先写一个控件的控件; or不一定，在选择时，如果是允许，大不了会加一个在表格里有的，没影响；如果不允许，那么选择时的控件的状态应置空或0
 
     Private Sub EditMenuListTreeView_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles EditMenuListTreeView.NodeMouseClick
         Select Case e.Node.Name '，from Nodes collection
@@ -79,7 +79,7 @@ Partial Public Class MDIParent1
             Case "节点10"
                 SafeLoadWindowByName(MsgForm)
             Case "节点11"
-                SafeLoadWindowByName(SofeMsgForm)
+                SafeLoadWindowByName(RadioInfoForm)
             Case Else
         End Select
 
@@ -89,26 +89,26 @@ Partial Public Class MDIParent1
 
         ' Node names stay "节点N" in both languages, so EditMenuListTreeView_NodeMouseClick matches
         ' by Name whatever the display text.
-        Dim SofeToolTreeViewChinese(,) As String = {{"ZALRIDOR-68D", "节点0"}, {"信道信息", "节点1"}, {"整机信息", "节点2"}, {"扫描信息", "节点3"}, {"提示音", "节点4"}, {"双音多频", "节点5"}, {"两音", "节点6"}, {"五音", "节点7"}, {"紧急报警信息", "节点8"}, {"收音机存储信道", "节点9"}, {"嵌入信息", "节点10"}, {"对讲机信息", "节点11"}}
+        Dim TreeNodesChinese(,) As String = {{"ZALRIDOR-68D", "节点0"}, {"信道信息", "节点1"}, {"整机信息", "节点2"}, {"扫描信息", "节点3"}, {"提示音", "节点4"}, {"双音多频", "节点5"}, {"两音", "节点6"}, {"五音", "节点7"}, {"紧急报警信息", "节点8"}, {"收音机存储信道", "节点9"}, {"嵌入信息", "节点10"}, {"对讲机信息", "节点11"}}
 
-        Dim SofeToolTreeViewEnglish(,) As String = {{"ZALRIDOR-68D", "节点0"}, {"Channel Information", "节点1"}, {"Optional Features", "节点2"}, {"Scan Information", "节点3"}, {"Alert Tone", "节点4"}, {"DTMF", "节点5"}, {"2-Tone", "节点6"}, {"5-Tone", "节点7"}, {"Emergency Information", "节点8"}, {"Receiver Only Memory", "节点9"}, {"Embedded Message", "节点10"}, {"Radio Information", "节点11"}}
+        Dim TreeNodesEnglish(,) As String = {{"ZALRIDOR-68D", "节点0"}, {"Channel Information", "节点1"}, {"Optional Features", "节点2"}, {"Scan Information", "节点3"}, {"Alert Tone", "节点4"}, {"DTMF", "节点5"}, {"2-Tone", "节点6"}, {"5-Tone", "节点7"}, {"Emergency Information", "节点8"}, {"Receiver Only Memory", "节点9"}, {"Embedded Message", "节点10"}, {"Radio Information", "节点11"}}
         Dim i As Integer
         EditMenuListTreeView.Nodes.Clear()
         If Language = "zh-CN" Then
-            EditMenuListTreeView.Nodes.Add(SofeToolTreeViewChinese(0, 0))
-            EditMenuListTreeView.Nodes(0).Name = SofeToolTreeViewChinese(0, 1)
+            EditMenuListTreeView.Nodes.Add(TreeNodesChinese(0, 0))
+            EditMenuListTreeView.Nodes(0).Name = TreeNodesChinese(0, 1)
             EditMenuListTreeView.SelectedNode = EditMenuListTreeView.Nodes(0)
             For i = 1 To 11
-                EditMenuListTreeView.SelectedNode.Nodes.Add(SofeToolTreeViewChinese(i, 0))
-                EditMenuListTreeView.SelectedNode.Nodes(i - 1).Name = SofeToolTreeViewChinese(i, 1)
+                EditMenuListTreeView.SelectedNode.Nodes.Add(TreeNodesChinese(i, 0))
+                EditMenuListTreeView.SelectedNode.Nodes(i - 1).Name = TreeNodesChinese(i, 1)
             Next
         Else
-            EditMenuListTreeView.Nodes.Add(SofeToolTreeViewEnglish(0, 0))
-            EditMenuListTreeView.Nodes(0).Name = SofeToolTreeViewEnglish(0, 1)
+            EditMenuListTreeView.Nodes.Add(TreeNodesEnglish(0, 0))
+            EditMenuListTreeView.Nodes(0).Name = TreeNodesEnglish(0, 1)
             EditMenuListTreeView.SelectedNode = EditMenuListTreeView.Nodes(0)
             For i = 1 To 11
-                EditMenuListTreeView.SelectedNode.Nodes.Add(SofeToolTreeViewEnglish(i, 0))
-                EditMenuListTreeView.SelectedNode.Nodes(i - 1).Name = SofeToolTreeViewEnglish(i, 1)
+                EditMenuListTreeView.SelectedNode.Nodes.Add(TreeNodesEnglish(i, 0))
+                EditMenuListTreeView.SelectedNode.Nodes(i - 1).Name = TreeNodesEnglish(i, 1)
             Next
         End If
         ' Feature bits of the byte at address 10 are Bit5 for five-tone, Bit4 for two-tone and
@@ -192,7 +192,7 @@ Partial Public Class MDIParent1
         If JudgeIsFormLoaded(SOSMsgForm) Then SOSMsgForm.SOSMsgForm_Load(sender, e)
         If JudgeIsFormLoaded(TypeFuncMsgForm) Then TypeFuncMsgForm.TypeFuncMsgForm_Load(sender, e)
         If JudgeIsFormLoaded(MsgForm) Then MsgForm.MsgForm_Load(sender, e)
-        If JudgeIsFormLoaded(SofeMsgForm) Then SofeMsgForm.SofeMsgForm_Load(sender, e)
+        If JudgeIsFormLoaded(RadioInfoForm) Then RadioInfoForm.RadioInfoForm_Load(sender, e)
     End Sub
     Sub AllForm_SaveData(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If JudgeIsFormLoaded(_2ToneForm) Then _2ToneForm._2ToneForm_Deactivate(sender, e)
@@ -222,7 +222,7 @@ Partial Public Class MDIParent1
     End Sub
 
     '还可以写成更加灵活的多参数方式, address address1 bit  address3........，对于address，address1 address2....其连续性可用循环控制；address address1 address2....在数组表内不连续的设计一张二维数组
-    Sub GetContol_Data(ByVal object_x As Control, ByVal address As Integer)    'set值
+    Sub GetControl_Data(ByVal object_x As Control, ByVal address As Integer)    'set值
         If TypeOf (object_x) Is ComboBox Then
             ' Item 0 and any text not in the list are both stored as 0, so item 0 stands for the
             ' value 0 whatever its text. Any other text is converted to the byte value.
@@ -236,7 +236,7 @@ Partial Public Class MDIParent1
     End Sub
 
     '有两套算法，但结果一样，都成立只是GetControl_U8_Data（写）和SetControl_U8_Data（读）的算法，就统一了直，判断控件的性质，只需判断一次
-    Sub Judge_SetControl_SetControl_U8_Data(ByVal object_x As Control, ByVal address As Integer, ByVal AndBit As Byte, ByVal Right_No As Integer)    'get值
+    Sub Judge_SetControl_U8_Data(ByVal object_x As Control, ByVal address As Integer, ByVal AndBit As Byte, ByVal Right_No As Integer)    'get值
         If TypeOf (object_x) Is ComboBox Then
             ' FindString matches a prefix, not the whole item. If no item starts with the stored
             ' byte's decimal text, the whole byte is zeroed before decoding, not just the AndBit

@@ -8,7 +8,7 @@ Public Class MSCommReadForm
     ''' Starts the read; if the transfer cannot start, the dialog closes at once.
     ''' </summary>
     Private Sub Button读频_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button读频.Click
-        If MDIParent1.MSCcomm_StartInit("Read", R_EEPROM_Add_Lendgth_List) = True Then
+        If MDIParent1.MSComm_StartInit("Read", R_EEPROM_Add_Length_List) = True Then
             Timer1.Enabled = True
             Button读频.Enabled = False
             ProgressBar1.Value = 0

@@ -24,7 +24,7 @@ Public Class MSCommWriteForm
         ' This runs before the transfer starts, so whatever it saves is in place when the write
         ' begins.
         MDIParent1.AllForm_SaveData(sender, e)
-        If MDIParent1.MSCcomm_StartInit("Write", W_EEPROM_Add_Lendgth_List) = True Then
+        If MDIParent1.MSComm_StartInit("Write", W_EEPROM_Add_Length_List) = True Then
             Timer1.Enabled = True
             Button写频.Enabled = False
             ProgressBar1.Value = 0

@@ -17,7 +17,7 @@ Public Class PasswordForm
         Encoding.ASCII.GetBytes(TextBox读密码.Text.PadRight(16), 0, 16, EEPROM_Byte, &H40)
         Encoding.ASCII.GetBytes(TextBox写密码.Text.PadRight(16), 0, 16, EEPROM_Byte, &H50)
         Me.Close()
-        MDIParent1.MSCcomm_StartInit("Write_Password", WPassword_EEPROM_Add_Lendgth_List)
+        MDIParent1.MSComm_StartInit("Write_Password", WPassword_EEPROM_Add_Length_List)
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click

@@ -130,8 +130,8 @@ Partial Public Class TypeFuncMsgForm
         ' The saved channel index is little-endian, with the low byte at 0x0F70 and the high byte
         ' at 0x0F71. For example, 0x05 then 0x01 give 261. A channel that fails the CHStatus_Read
         ' check against &H1FC0 falls back to index 0.
-        Dim ReadCloseSaveMessagebox As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-        If ReadCloseSaveMessagebox = True Then
+        Dim InScanList As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+        If InScanList = True Then
         Else
             ComboBox对讲机信道号_A.SelectedIndex = 0
         End If
@@ -139,8 +139,8 @@ Partial Public Class TypeFuncMsgForm
         ComboBox对讲机信道号_B.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 3)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 2)))
         ' Channel B uses the same little-endian pair at 0x0F72 and 0x0F73 and the same fallback to
         ' index 0.
-        ReadCloseSaveMessagebox = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-        If ReadCloseSaveMessagebox = True Then
+        InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+        If InScanList = True Then
         Else
             ComboBox对讲机信道号_B.SelectedIndex = 0
         End If
@@ -209,14 +209,14 @@ Partial Public Class TypeFuncMsgForm
     ''' afterwards because its rules read the selected channels' records.
     ''' </summary>
     Private Sub ComboBox对讲机信道号_A_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox对讲机信道号_A.SelectionChangeCommitted
-        Dim ReadCloseSaveMessagebox As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-        If ReadCloseSaveMessagebox = True Then
+        Dim InScanList As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+        If InScanList = True Then
         Else
             Dim EEPROM_Address As Integer = &HF70
             ''''  0x0F70 保存信道号_A  
             ComboBox对讲机信道号_A.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 1)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 0)))
-            ReadCloseSaveMessagebox = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-            If ReadCloseSaveMessagebox = True Then
+            InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+            If InScanList = True Then
             Else
                 ComboBox对讲机信道号_A.SelectedIndex = 0
             End If
@@ -235,14 +235,14 @@ Partial Public Class TypeFuncMsgForm
     ''' Same rule as channel A, using the saved pair at 0x0F72 and 0x0F73.
     ''' </summary>
     Private Sub ComboBox对讲机信道号_B_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox对讲机信道号_B.SelectionChangeCommitted
-        Dim ReadCloseSaveMessagebox As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-        If ReadCloseSaveMessagebox = True Then
+        Dim InScanList As Boolean = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+        If InScanList = True Then
         Else
             Dim EEPROM_Address As Integer = &HF70
             ''''  0x0F72 保存信道号_B  
             ComboBox对讲机信道号_B.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 3)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 2)))
-            ReadCloseSaveMessagebox = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
-            If ReadCloseSaveMessagebox = True Then
+            InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
+            If InScanList = True Then
             Else
                 ComboBox对讲机信道号_B.SelectedIndex = 0
             End If

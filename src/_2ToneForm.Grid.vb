@@ -2,7 +2,7 @@ Partial Public Class _2ToneForm
     Inherits System.Windows.Forms.Form
 
     Private Sub DataGridView1_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
-        Dim strtemp As String
+        Dim FreqText As String
         Dim i As Integer = DataGridView1.CurrentCell.RowIndex
         Dim j As Integer = DataGridView1.CurrentCell.ColumnIndex
 
@@ -12,18 +12,18 @@ Partial Public Class _2ToneForm
 
                     ' A row whose first frequency passes and whose second is empty gets default
                     ' timings; a first frequency that fails clears the whole row.
-                    strtemp = JudgeInputBeepFreq(DataGridView1.Item("Column第一个音频率", i).Value, &HB45, &H7D00)
-                    DataGridView1.Item("Column第一个音频率", i).Value = strtemp
+                    FreqText = JudgeInputBeepFreq(DataGridView1.Item("Column第一个音频率", i).Value, &HB45, &H7D00)
+                    DataGridView1.Item("Column第一个音频率", i).Value = FreqText
                     If DataGridView1.Item("Column第二个音频率", i).Value = "" Then
-                        If strtemp = "" Then
+                        If FreqText = "" Then
                             Clr_2ToneEnMsg(i)
                         Else
-                            Init_2ToneEnMsg(strtemp, i)
+                            Init_2ToneEnMsg(FreqText, i)
                         End If
                     Else
                         ' When the second frequency is already set, a failed first value takes the
                         ' second one instead, so the row keeps a frequency.
-                        If strtemp = "" Then
+                        If FreqText = "" Then
                             DataGridView1.Item("Column第一个音频率", i).Value = DataGridView1.Item("Column第二个音频率", i).Value
                         End If
                     End If
@@ -50,17 +50,13 @@ Partial Public Class _2ToneForm
         RemoveHandler e.Control.KeyPress, AddressOf Cells_KeyPress
         RemoveHandler e.Control.KeyPress, AddressOf Text_Cells_KeyPress
         If DataGridView1.CurrentCell.ColumnIndex = DataGridView1.Item("Column第一个音频率", 0).ColumnIndex Or DataGridView1.CurrentCell.ColumnIndex = DataGridView1.Item("Column第二个音频率", 0).ColumnIndex Then
-            Dim blubberbox As New DataGridViewTextBoxEditingControl
-            blubberbox = CType(e.Control, DataGridViewTextBoxEditingControl)
-            blubberbox = CType(e.Control, DataGridViewTextBoxEditingControl)
-            blubberbox.ImeMode = ImeMode.Disable
-            AddHandler blubberbox.KeyPress, AddressOf Cells_KeyPress
+            Dim FreqEditBox As DataGridViewTextBoxEditingControl = e.Control
+            FreqEditBox.ImeMode = ImeMode.Disable
+            AddHandler FreqEditBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf DataGridView1.CurrentCell.ColumnIndex = DataGridView1.Item("Column别名", 0).ColumnIndex Then
-            Dim blubberbox2 As New DataGridViewTextBoxEditingControl
-            blubberbox2 = CType(e.Control, DataGridViewTextBoxEditingControl)
-            blubberbox2 = CType(e.Control, DataGridViewTextBoxEditingControl)
-            blubberbox2.ImeMode = ImeMode.Disable
-            AddHandler blubberbox2.KeyPress, AddressOf Text_Cells_KeyPress
+            Dim AliasEditBox As DataGridViewTextBoxEditingControl = e.Control
+            AliasEditBox.ImeMode = ImeMode.Disable
+            AddHandler AliasEditBox.KeyPress, AddressOf Text_Cells_KeyPress
         End If
     End Sub
 
@@ -134,31 +130,31 @@ Partial Public Class _2ToneForm
     ''' or shows a message and returns "" when it is out of range or unreadable.
     ''' </summary>
     Function JudgeInputBeepFreq(ByVal StrFreq As String, ByVal Min As Integer, ByVal Max As Integer)
-        Dim temp1 As Double
-        Dim strFreq1 As String = ""
+        Dim Freq As Double
+        Dim Result As String = ""
 
         Try
             ' Text that is not a number throws here and goes to the Catch, so it returns "".
-            temp1 = CType(StrFreq, Double)
+            Freq = CType(StrFreq, Double)
 
             ' Works in tenths, rounded to the nearest; a negative input overflows UInteger and is
             ' also caught. Example: "500.04" gives 5000, "1000" gives 10000.
-            Dim temp2 As UInteger = temp1 * 10
-            If Max >= temp2 And temp2 >= Min Then
+            Dim FreqTenths As UInteger = Freq * 10
+            If Max >= FreqTenths And FreqTenths >= Min Then
                 ' The callers pass 2885..32000, so 288.5 to 3200.0 passes; "1000" comes back as
                 ' "1000.0".
-                strFreq1 = String.Format("{0:#000.0}", temp2 / 10)
+                Result = String.Format("{0:#000.0}", FreqTenths / 10)
             Else
                 ChannelMsg.Msgbox_Msg("频率超出范围", "frequency out of range,out of range")
-                strFreq1 = ""
+                Result = ""
             End If
 
         Catch ex As Exception
             ChannelMsg.Msgbox_Msg("频率超出范围", "frequency out of range,out of range")
-            strFreq1 = ""
+            Result = ""
         End Try
 
-        Return strFreq1
+        Return Result
     End Function
 
     ''' <summary>

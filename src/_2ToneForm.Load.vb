@@ -86,16 +86,16 @@ Partial Public Class _2ToneForm
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式1_1, address + 9, AllBit, 0)
         ' The beep byte goes through the Judge_ variant, unlike the mode and response bytes around
         ' it.
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音1_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音1_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式1_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式1_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音1_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音1_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式1_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式1_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音1_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音1_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式1_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式1_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音1_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音1_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音2"
         ' Blocks are 0x20 apart, so set n starts at 0x400 + (n-1)*0x20. Set 8 at 0x4E0 ends at
@@ -123,16 +123,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式2_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式2_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音2_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音2_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式2_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式2_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音2_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音2_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式2_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式2_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音2_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音2_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式2_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式2_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音2_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音2_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音3"
         address = &H440
@@ -158,16 +158,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式3_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式3_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音3_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音3_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式3_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式3_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音3_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音3_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式3_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式3_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音3_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音3_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式3_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式3_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音3_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音3_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音4"
         address = &H460
@@ -193,16 +193,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式4_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式4_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音4_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音4_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式4_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式4_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音4_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音4_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式4_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式4_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音4_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音4_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式4_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式4_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音4_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音4_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音5"
         address = &H480
@@ -228,16 +228,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式5_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式5_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音5_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音5_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式5_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式5_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音5_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音5_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式5_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式5_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音5_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音5_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式5_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式5_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音5_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音5_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音6"
         address = &H4A0
@@ -263,16 +263,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式6_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式6_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音6_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音6_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式6_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式6_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音6_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音6_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式6_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式6_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音6_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音6_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式6_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式6_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音6_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音6_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音7"
         address = &H4C0
@@ -298,16 +298,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式7_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式7_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音7_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音7_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式7_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式7_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音7_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音7_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式7_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式7_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音7_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音7_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式7_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式7_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音7_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音7_4, address + 19, AllBit, 0)
 #End Region
 #Region "两音8"
         address = &H4E0
@@ -333,16 +333,16 @@ Partial Public Class _2ToneForm
         End Try
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式8_1, address + 8, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式8_1, address + 9, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音8_1, address + 10, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音8_1, address + 10, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式8_2, address + 11, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式8_2, address + 12, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音8_2, address + 13, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音8_2, address + 13, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式8_3, address + 14, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式8_3, address + 15, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音8_3, address + 16, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音8_3, address + 16, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox两音的组合方式8_4, address + 17, AllBit, 0)
         MDIParent1.SetControl_U8_Data(ComboBox解开两音后的响应方式8_4, address + 18, AllBit, 0)
-        MDIParent1.Judge_SetControl_SetControl_U8_Data(ComboBox提示音8_4, address + 19, AllBit, 0)
+        MDIParent1.Judge_SetControl_U8_Data(ComboBox提示音8_4, address + 19, AllBit, 0)
 
 #End Region
 #Region "32组自定义两音"

@@ -197,7 +197,7 @@ Module publicva
     ''' bytes. EEPROM_Byte bytes from &amp;H6000 up never appear in this map. Adding, removing or
     ''' reordering rows shifts every later row number.
     ''' </summary>
-    Public R_EEPROM_Add_Lendgth_List(,) As UInteger = {{0, &H40}, _
+    Public R_EEPROM_Add_Length_List(,) As UInteger = {{0, &H40}, _
                                                        {&H40, &H40}, _
                                                        {&H80, &H40}, _
                                                        {&HC0, &H40}, _
@@ -587,7 +587,7 @@ Module publicva
     ''' Row n here covers the same bytes as read-map row n + 16. For example, write row 44 is
     ''' &amp;HF00, the same as read row 60. It ends at &amp;H6000 like the read map.
     ''' </summary>
-    Public W_EEPROM_Add_Lendgth_List(,) As UInteger = {{&H400, &H40}, _
+    Public W_EEPROM_Add_Length_List(,) As UInteger = {{&H400, &H40}, _
                                                        {&H440, &H40}, _
                                                        {&H480, &H40}, _
                                                        {&H4C0, &H40}, _
@@ -960,14 +960,14 @@ Module publicva
     ''' Password read map: two 64-byte blocks covering &amp;H0000 to &amp;H007F. These bytes lie
     ''' inside the 1024 bytes the write map skips.
     ''' </summary>
-    Public RPassword_EEPROM_Add_Lendgth_List(,) As UInteger = {{0, &H40}, _
+    Public RPassword_EEPROM_Add_Length_List(,) As UInteger = {{0, &H40}, _
                                                                {&H40, &H40}}
     ''' <summary>
     ''' Same two blocks as the password read map, but a separate array, so editing one leaves the
     ''' other as it is. Among the maps here, this is the only write map that covers &amp;H0000 to
     ''' &amp;H007F.
     ''' </summary>
-    Public WPassword_EEPROM_Add_Lendgth_List(,) As UInteger = {{0, &H40}, _
+    Public WPassword_EEPROM_Add_Length_List(,) As UInteger = {{0, &H40}, _
                                                                {&H40, &H40}}
 
     ''' <summary>

@@ -215,9 +215,9 @@ Public Class ProgramTests
         Ui.Run(Sub()
                    NewImage()
                    F.MDIParent1.对讲机信息RToolStripMenuItem.PerformClick()
-                   Assert.Equal("136-174MHz", F.SofeMsgForm.TextBoxRxBand_1.Text)
-                   Assert.Equal("066-088MHz", F.SofeMsgForm.TextBoxTxBand_7.Text)
-                   F.SofeMsgForm.Close()
+                   Assert.Equal("136-174MHz", F.RadioInfoForm.TextBoxRxBand_1.Text)
+                   Assert.Equal("066-088MHz", F.RadioInfoForm.TextBoxTxBand_7.Text)
+                   F.RadioInfoForm.Close()
                    Assert.False(F.MDIParent1.对讲机信息RToolStripMenuItem.Checked)
                End Sub)
     End Sub

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class SofeMsgForm
+Partial Class RadioInfoForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -19,7 +19,7 @@ Partial Class SofeMsgForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SofeMsgForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RadioInfoForm))
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.CheckBoxRxBand_7 = New System.Windows.Forms.CheckBox
         Me.CheckBoxTxBand_7 = New System.Windows.Forms.CheckBox
@@ -401,7 +401,7 @@ Partial Class SofeMsgForm
         Me.Button3.Name = "Button3"
         Me.Button3.UseVisualStyleBackColor = True
         '
-        'SofeMsgForm
+        'RadioInfoForm
         '
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -409,7 +409,7 @@ Partial Class SofeMsgForm
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Panel1)
-        Me.Name = "SofeMsgForm"
+        Me.Name = "RadioInfoForm"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)
