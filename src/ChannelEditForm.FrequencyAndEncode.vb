@@ -218,13 +218,13 @@ Partial Public Class ChannelEditForm
 
     End Sub
     Private Sub TextBoxRxFreq_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRxFreq.LostFocus
-        Dim str_fre As String
+        Dim FreqText As String
         If Not TextBoxRxFreq.Text = "" Then
 
-            str_fre = ChannelMsg.JudgeInputRxFreq(Me.TextBoxRxFreq.Text, False)
-            Me.TextBoxRxFreq.Text = str_fre
+            FreqText = ChannelMsg.JudgeInputRxFreq(Me.TextBoxRxFreq.Text, False)
+            Me.TextBoxRxFreq.Text = FreqText
             If "" = TextBoxTxFreq.Text Then
-                If str_fre = "" Then
+                If FreqText = "" Then
                     Me.TextBoxRxFreq.Text = ""
                     ' CHEditMsg_Init("") empties the transmit field too, which makes the store
                     ' below take the clearing branch.
@@ -234,7 +234,7 @@ Partial Public Class ChannelEditForm
                     ' With the transmit field still empty, it is seeded with "5.00000" when the
                     ' receive value is above 300, otherwise with "0.60000", before the record is
                     ' stored.
-                    If CDbl(str_fre) > 300 Then
+                    If CDbl(FreqText) > 300 Then
                         CHEditMsg_Init("5.00000")
                     Else
                         CHEditMsg_Init("0.60000")
@@ -245,7 +245,7 @@ Partial Public Class ChannelEditForm
                     ChangeSignal(ComboBox可选信令.SelectedIndex, False)
                 End If
             Else
-                If str_fre = "" Then
+                If FreqText = "" Then
                     Me.TextBoxRxFreq.Text = ""
                     CHEditMsg_Init(Me.TextBoxRxFreq.Text)
                     SetControl_Enable(False)
@@ -318,7 +318,7 @@ Partial Public Class ChannelEditForm
     End Sub
     Private Sub ComboBox亚音编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音编码.Validating
         Dim s As String
-        Dim re_value As Double
+        Dim ToneValue As Double
         s = ComboBox亚音编码.Text
         ' The length check keeps Substring from failing on empty text. Empty text goes to CDbl,
         ' throws, and restores the stored tone.
@@ -341,18 +341,18 @@ Partial Public Class ChannelEditForm
             End If
         Else
             Try
-                re_value = CDbl(s)
+                ToneValue = CDbl(s)
             Catch ex As Exception
                 ComboBox亚音编码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + 9)
                 Exit Sub
             End Try
             ' Numeric tones outside 63 to 254.1 are replaced by the stored tone. Accepted values
             ' get one decimal, e.g. 100 becomes "100.0" and 88.5 stays "88.5".
-            If re_value > 254.1 Or re_value < 63 Then
+            If ToneValue > 254.1 Or ToneValue < 63 Then
                 ComboBox亚音编码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + 9)
                 Exit Sub
             Else
-                s = String.Format("{0:###.0}", re_value)
+                s = String.Format("{0:###.0}", ToneValue)
                 ComboBox亚音编码.Text = s
                 ComboBox亚音编码_SelectedValueChanged(sender, e)
             End If

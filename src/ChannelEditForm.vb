@@ -126,7 +126,7 @@ Partial Public Class ChannelEditForm
 
     Public Function Get_CHEdit_CTC_DCS_Str(ByVal Address As Integer)
         Dim ToneMode As Integer
-        Dim F_Value As Double
+        Dim ToneValue As Double
         Dim DCSvalueDec As Integer
         Dim DCSvaluestr As String
         ToneMode = (EEPROM_Byte(Address + 0) And (Bit4 Or Bit5)) >> 4  '突码模式
@@ -136,18 +136,18 @@ Partial Public Class ChannelEditForm
             ' Tone value is 12 bits: the low nibble of the first byte is the high part and the
             ' second byte the low part. CTCSS is stored in tenths of a hertz, so 0x375 (885) shows
             ' as "88.5".
-            F_Value = ((EEPROM_Byte(Address + 0) And &HF) * 256 + EEPROM_Byte(Address + 1))
+            ToneValue = ((EEPROM_Byte(Address + 0) And &HF) * 256 + EEPROM_Byte(Address + 1))
             If (ToneMode = 3) Then
                 ' Oct returns octal digits as text, and assigning them to an Integer reads them as
                 ' decimal: a code of 0x13 (19) gives "23", shown as D023N.
-                DCSvalueDec = Oct(F_Value And &H1FF)    '转8进制，控制9bit 
+                DCSvalueDec = Oct(ToneValue And &H1FF)    '转8进制，控制9bit 
                 If (EEPROM_Byte(Address + 0) And Bit7) <> 0 Then
                     DCSvaluestr = "D" & String.Format("{0:D3}", DCSvalueDec) & "I"
                 Else
                     DCSvaluestr = "D" & String.Format("{0:D3}", DCSvalueDec) & "N"
                 End If
             Else
-                DCSvaluestr = String.Format("{0:###.0}", F_Value / 10)       '保留1位小数     
+                DCSvaluestr = String.Format("{0:###.0}", ToneValue / 10)       '保留1位小数     
             End If
         End If
 
@@ -165,7 +165,7 @@ Partial Public Class ChannelEditForm
 
     ' 设置信道 亚音数据
     Public Sub Set_CHEdit_CTC_DCS_Data(ByVal Address As Integer, ByVal ToneStr As String, ByVal ToneMode As Integer)
-        Dim F_Value As Double
+        Dim ToneValue As Double
         If Not ComboBox亚音解码.Items.Contains(ToneStr) Then
             ComboBox亚音解码.Items.Add(ToneStr)
             If Not ComboBox亚音编码.Items.Contains(ToneStr) Then
@@ -181,12 +181,12 @@ Partial Public Class ChannelEditForm
         ElseIf ToneMode = 3 Then
             ' ToneStr must be "D", three octal digits, then "I" or "N". "D023N" becomes &O023 =
             ' 19, rewritten as the hex text "13" and read back as 19.
-            F_Value = ToneStr.Substring(1, 3)
-            F_Value = "&H" + Hex("&O" & F_Value)    '转16进制格式  
+            ToneValue = ToneStr.Substring(1, 3)
+            ToneValue = "&H" + Hex("&O" & ToneValue)    '转16进制格式  
             ' And binds tighter than Or, so the mode and flag bits in the high nibble are kept and
             ' only the low nibble takes bits 8-11 of the value.
-            EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) And &HF0 Or ((F_Value And &HF00) >> 8)
-            EEPROM_Byte(Address + 1) = (F_Value And &HFF)
+            EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) And &HF0 Or ((ToneValue And &HF00) >> 8)
+            EEPROM_Byte(Address + 1) = (ToneValue And &HFF)
             If "I" = ToneStr.Substring(4, 1) Then
                 EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) Or Bit7
             Else
@@ -195,14 +195,14 @@ Partial Public Class ChannelEditForm
         Else
             ' Text that is not a number is stored as 67.0, i.e. 670 (0x29E).
             Try
-                F_Value = CDbl(ToneStr) '转double 类型
+                ToneValue = CDbl(ToneStr) '转double 类型
             Catch ex As Exception
-                F_Value = 67
+                ToneValue = 67
             End Try
             ' 88.5 becomes 885: low nibble 3, second byte 0x75.
-            F_Value *= 10
-            EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) And &HF0 Or ((F_Value And &HF00) >> 8)
-            EEPROM_Byte(Address + 1) = (F_Value And &HFF)
+            ToneValue *= 10
+            EEPROM_Byte(Address + 0) = EEPROM_Byte(Address + 0) And &HF0 Or ((ToneValue And &HF00) >> 8)
+            EEPROM_Byte(Address + 1) = (ToneValue And &HFF)
         End If
     End Sub
 

@@ -340,24 +340,24 @@ Public Class ChannelMsg
     ''' bandwidth, +15 low nibble range ID.
     ''' </summary>
     Public Sub GetStr_CHMsg(ByVal i As Integer)
-        Dim F As Boolean
+        Dim Shown As Boolean
         Dim Address As Integer
-        F = False
+        Shown = False
         Address = Get_CHAddress(i)
         ' Call and VFO rows have no status bits. They are shown whenever their stored RX frequency
         ' decodes in range.
         If i > 511 Then
             If "" <> Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1))) Then
-                F = True
+                Shown = True
             End If
         Else
             If CHStatus_Read(i, C_EEPROM_ADD_CH_SaveList) Then
                 If "" <> Get_RxFreqStr(Address, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1))) Then
-                    F = True
+                    Shown = True
                 End If
             End If
         End If
-        If F Then
+        If Shown Then
             ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value = Get_RxFreqStr(Address + 0, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 11) And (Bit0 Or Bit1)))
             ChannelMsgDataGridView.Item("Column差频方向", i).Value = Column差频方向.Items.Item((EEPROM_Byte(Address + 14) And (Bit2 Or Bit3)) >> 2)
             ChannelMsgDataGridView.Item("ColumnTxFreq", i).Value = Get_TxFreqStr(Address + 3, EEPROM_Byte(Address + 15) And &HF, (EEPROM_Byte(Address + 12) And (Bit0 Or Bit1)))
@@ -390,17 +390,17 @@ Public Class ChannelMsg
     ''' 32 bytes are zeroed and, for channels 0 to 511, it is marked deleted in both bitmaps.
     ''' </summary>
     Public Sub SetData_CHMsg(ByVal i As Integer)
-        Dim F As Boolean
+        Dim Programmed As Boolean
         Dim Address As Integer
         Dim j As Integer
-        F = False
+        Programmed = False
         Address = Get_CHAddress(i)
         If ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value <> "" Then
             If "" <> ChannelMsgDataGridView.Item("ColumnTxFreq", i).Value Then
-                F = True
+                Programmed = True
             End If
         End If
-        If F Then
+        If Programmed Then
             '---------------------------------------------- -频率编码
             EEPROM_Byte(Address + 15) = CByte(Get_FreqRangID(ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value))
             EEPROM_Byte(Address + 11) = (EEPROM_Byte(Address + 11) And (Not (Bit0 Or Bit1))) Or Get_FreqStepFlag(ChannelMsgDataGridView.Item("ColumnRxFreq", i).Value)

@@ -25,7 +25,7 @@ Public Class LanguageHelper
             Dim res As New ComponentModel.ComponentResourceManager(frm.GetType)
             ' "$this" is the resource key for the form's own properties, such as its caption.
             res.ApplyResources(frm, "$this")
-            ApplyResouce(frm, res)
+            ApplyResource(frm, res)
             Return True
         Catch ex As Exception
             Return False
@@ -35,59 +35,59 @@ Public Class LanguageHelper
     ''' Walks every control below the given one and applies resources by control name, so each Name
     ''' must match its designer key.
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentModel.ComponentResourceManager)
         For Each c As Control In control.Controls
             res.ApplyResources(c, c.Name)
             If TypeOf c Is TabControl Then
                 ' The cast selects the TabControl overload at compile time; the generic recursion
                 ' below still visits the same control's children as well.
-                ApplyResouce(CType(c, TabControl), res) '递归查找TabControl
+                ApplyResource(CType(c, TabControl), res) '递归查找TabControl
             End If
             If TypeOf c Is DataGridView Then
-                ApplyResouce(CType(c, DataGridView), res)  '递归查找DataGridView
+                ApplyResource(CType(c, DataGridView), res)  '递归查找DataGridView
             End If
             ' A ToolStrip and the types derived from it match here; their items are not in
             ' Controls, so they need their own walk.
             If TypeOf c Is ToolStrip Then
-                ApplyResouce(CType(c, ToolStrip), res) '递归查找ToolStrip
+                ApplyResource(CType(c, ToolStrip), res) '递归查找ToolStrip
             End If
             If TypeOf c Is ComboBox Then
-                ApplyResouce(CType(c, ComboBox), res) '递归查找ComboBox
+                ApplyResource(CType(c, ComboBox), res) '递归查找ComboBox
             End If
-            ApplyResouce(c, res)       '递归查找子窗体
+            ApplyResource(c, res)       '递归查找子窗体
         Next
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentModel.ComponentResourceManager)
         If toolstrip.Items.Count > 0 Then
             For Each item As ToolStripItem In toolstrip.Items
-                ApplyResouce(item, resources)
+                ApplyResource(item, resources)
             Next
         End If
     End Sub
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentModel.ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
         ' Drop-down items can nest to any depth, so menus are walked recursively.
         If item.GetType.IsSubclassOf(GetType(ToolStripDropDownItem)) Then
             Dim child As ToolStripDropDownItem = CType(item, ToolStripDropDownItem)
             If child.DropDownItems.Count > 0 Then
                 For Each itm As ToolStripItem In child.DropDownItems
-                    ApplyResouce(itm, resources)
+                    ApplyResource(itm, resources)
                 Next
             End If
         End If
     End Sub
-    Private Shared Sub ApplyResouce(ByVal datagridview As DataGridView, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal datagridview As DataGridView, ByVal resources As ComponentModel.ComponentResourceManager)
         If datagridview.Columns.Count > 0 Then
             For Each col As DataGridViewColumn In datagridview.Columns
-                ApplyResouce(col, resources)
+                ApplyResource(col, resources)
             Next
         End If
     End Sub
-    Private Shared Sub ApplyResouce(ByVal item As DataGridViewColumn, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As DataGridViewColumn, ByVal resources As ComponentModel.ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
     End Sub
-    Private Shared Sub ApplyResouce(ByVal combobox As ComboBox, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal combobox As ComboBox, ByVal resources As ComponentModel.ComponentResourceManager)
         ' A list that the code fills has no "Name.Items" key and keeps its items.
         If combobox.Items.Count > 0 AndAlso resources.GetString(combobox.Name & ".Items") IsNot Nothing Then
             For i As Integer = 0 To combobox.Items.Count - 1
@@ -103,15 +103,15 @@ Public Class LanguageHelper
             Next
         End If
     End Sub
-    Private Shared Sub ApplyResouce(ByVal tabcontrol As TabControl, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal tabcontrol As TabControl, ByVal resources As ComponentModel.ComponentResourceManager)
         If tabcontrol.TabCount > 0 Then
             resources.ApplyResources(tabcontrol, tabcontrol.Name)
             For Each tb As TabPage In tabcontrol.TabPages
-                ApplyResouce(tb, resources)
+                ApplyResource(tb, resources)
             Next
         End If
     End Sub
-    Private Shared Sub ApplyResouce(ByVal item As TabPage, ByVal resources As ComponentModel.ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As TabPage, ByVal resources As ComponentModel.ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
     End Sub
 End Class

@@ -3,14 +3,14 @@ Public Class MSCommWriteForm
     Private Sub MSCommWriteForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim Ko As UInteger
+        Dim Percent As UInteger
         ' Long arithmetic keeps Index*100 from overflowing Integer, and the division truncates,
         ' e.g. 37 of 120 gives 3700\120 = 30%.
-        Ko = CUInt((Rw_EEPROM_Add_Length_ListIndex * 100L) \ Rw_EEPROM_Add_Length_ListSum)
+        Percent = CUInt((Rw_EEPROM_Add_Length_ListIndex * 100L) \ Rw_EEPROM_Add_Length_ListSum)
         ' Clamped so the bar and label never show more than 100.
-        If Ko > 100 Then Ko = 100
-        ProgressBar1.Value = CInt(Ko)
-        Label1.Text = Ko & "%"
+        If Percent > 100 Then Percent = 100
+        ProgressBar1.Value = CInt(Percent)
+        Label1.Text = Percent & "%"
 
         ' The timer is stopped first so the cancel path runs only once.
         If F_MSCommStop = True Then

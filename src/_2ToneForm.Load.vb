@@ -346,39 +346,39 @@ Partial Public Class _2ToneForm
 
 #End Region
 #Region "32组自定义两音"
-        Dim temp As Integer
+        Dim Entry As Integer
         ' Each custom pair is 16 bytes. Entry 31 starts at 0x500 + 31*16 = 0x6F0 and ends at
         ' 0x6FF, just below the settings block at 0x700.
         address = &H500
-        For temp = 0 To 31 Step 1
+        For Entry = 0 To 31 Step 1
             ' An entry counts as set only when its first frequency raw value is between 2885 and
             ' 32000, that is 288.5 to 3200.0 after dividing by 10. Any other value clears the row.
-            If (32000 >= MDIParent1.Get_2ByteToU16_L_H(address + 0 + temp * 16) And MDIParent1.Get_2ByteToU16_L_H(address + 0 + temp * 16) >= 2885) Then
+            If (32000 >= MDIParent1.Get_2ByteToU16_L_H(address + 0 + Entry * 16) And MDIParent1.Get_2ByteToU16_L_H(address + 0 + Entry * 16) >= 2885) Then
                 ' "#000.0" always gives one decimal and at least three whole digits: raw 2885
                 ' shows "288.5" and raw 32000 shows "3200.0".
-                Me.DataGridView1.Item("Column第一个音频率", temp).Value = String.Format("{0:#000.0}", MDIParent1.Get_2ByteToU16_L_H(address + 0 + temp * 16) / 10)
+                Me.DataGridView1.Item("Column第一个音频率", Entry).Value = String.Format("{0:#000.0}", MDIParent1.Get_2ByteToU16_L_H(address + 0 + Entry * 16) / 10)
                 ' The second frequency uses the same tenths scale, read at +2.
-                Me.DataGridView1.Item("Column第二个音频率", temp).Value = String.Format("{0:#000.0}", MDIParent1.Get_2ByteToU16_L_H(address + 2 + temp * 16) / 10)
+                Me.DataGridView1.Item("Column第二个音频率", Entry).Value = String.Format("{0:#000.0}", MDIParent1.Get_2ByteToU16_L_H(address + 2 + Entry * 16) / 10)
                 ' Duration bytes are stored 5 above the list index, so byte 5 selects Items(0) and
                 ' byte 8 selects Items(3); a byte below 5 also selects Items(0).
-                Me.DataGridView1.Item("Column第一个音持续时间", temp).Value = Me.Column第一个音持续时间.Items(Math.Max(EEPROM_Byte(address + 4 + temp * 16) - 5, 0))
-                Me.DataGridView1.Item("Column第二个音持续时间", temp).Value = Me.Column第二个音持续时间.Items(Math.Max(EEPROM_Byte(address + 5 + temp * 16) - 5, 0))
+                Me.DataGridView1.Item("Column第一个音持续时间", Entry).Value = Me.Column第一个音持续时间.Items(Math.Max(EEPROM_Byte(address + 4 + Entry * 16) - 5, 0))
+                Me.DataGridView1.Item("Column第二个音持续时间", Entry).Value = Me.Column第二个音持续时间.Items(Math.Max(EEPROM_Byte(address + 5 + Entry * 16) - 5, 0))
                 ' The gap byte is used directly as the list index, with no offset.
-                Me.DataGridView1.Item("Column音频间隔时间", temp).Value = Me.Column音频间隔时间.Items(EEPROM_Byte(address + 6 + temp * 16))
+                Me.DataGridView1.Item("Column音频间隔时间", Entry).Value = Me.Column音频间隔时间.Items(EEPROM_Byte(address + 6 + Entry * 16))
                 ' A long-tone byte below 5 falls back to the first item (OFF); byte 5 and up is
                 ' stored as list index plus 4, so byte - 4 gives the item saved.
-                If EEPROM_Byte(address + 7 + temp * 16) < 5 Then
-                    Me.DataGridView1.Item("Column长音持续时间", temp).Value = Me.Column长音持续时间.Items(0)
+                If EEPROM_Byte(address + 7 + Entry * 16) < 5 Then
+                    Me.DataGridView1.Item("Column长音持续时间", Entry).Value = Me.Column长音持续时间.Items(0)
                 Else
-                    Me.DataGridView1.Item("Column长音持续时间", temp).Value = Me.Column长音持续时间.Items(EEPROM_Byte(address + 7 + temp * 16) - 4)
+                    Me.DataGridView1.Item("Column长音持续时间", Entry).Value = Me.Column长音持续时间.Items(EEPROM_Byte(address + 7 + Entry * 16) - 4)
                 End If
                 ' The alias is the last 8 bytes of the entry, +8 to +15. Decoding as ASCII turns
                 ' bytes above 0x7F into '?', and RTrim strips trailing spaces only.
-                Me.DataGridView1.Item("Column别名", temp).Value = RTrim(System.Text.Encoding.ASCII.GetString(EEPROM_Byte, address + 8 + temp * 16, 8))
+                Me.DataGridView1.Item("Column别名", Entry).Value = RTrim(System.Text.Encoding.ASCII.GetString(EEPROM_Byte, address + 8 + Entry * 16, 8))
             Else
                 ' A row whose frequency is out of range is cleared, so a previous value is not
                 ' left in the grid.
-                Clr_2ToneEnMsg(temp)
+                Clr_2ToneEnMsg(Entry)
             End If
         Next
 #End Region
