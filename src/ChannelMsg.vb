@@ -658,7 +658,7 @@ Public Class ChannelMsg
                     If FreqHz Mod 5000 > 10000 Then
                         Steps = Steps + 1
                     End If
-                    FreqHz = CType(Steps * 5000, UInt32)
+                    FreqHz = Steps * 5000
                 End If
                 strFreq = String.Format("{0:#00.00000}", FreqHz / (10 ^ 6))
             Else
@@ -703,7 +703,7 @@ Public Class ChannelMsg
                         If Offset10Hz Mod 500 > 1000 Then
                             Steps = Steps + 1
                         End If
-                        Offset10Hz = CType(Steps * 500, UInt32)
+                        Offset10Hz = Steps * 500
                     End If
                     strFreq = String.Format("{0:##0.00000}", Offset10Hz / (10 ^ 5))
                 Else

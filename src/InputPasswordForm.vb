@@ -4,7 +4,7 @@ Public Class InputPasswordForm
         MSCommTimeOut = C_MSCommTimeOut_Frame
         Rw_PasswordStr = TextBox1.Text
         MSCommStatus = 2
-        ReceivedCount = CType(5, UInteger)
+        ReceivedCount = 5
         SendDataBuf(0) = 2
         SendDataBuf(1) = 35
         SendDataBuf(2) = 227

@@ -45,7 +45,7 @@ Partial Public Class MDIParent1
         Get_FreqRang()  '此函数须在设置窗口打开后，否则会出错
 
         ' Month and day are not zero padded.
-        LastProgrammeTime = CStr(Now.Year) & "-" & CStr(Now.Month) & "-" & CStr(Now.Day)  '记录上次编程的时间，不能放进设置那个窗口的函数，否则编程信息在选择第一个信道时未在前面两个窗口初始化的
+        LastProgrammeTime = Now.Year & "-" & Now.Month & "-" & Now.Day  '记录上次编程的时间，不能放进设置那个窗口的函数，否则编程信息在选择第一个信道时未在前面两个窗口初始化的
         '并从文件中读取，这样会会新建文件，并把今日的日期问作为上次编程的时间，不合理
     End Sub
 

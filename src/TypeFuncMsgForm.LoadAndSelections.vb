@@ -126,7 +126,7 @@ Partial Public Class TypeFuncMsgForm
 
         ' 通道设置ChannelMsg初始化
         ''''  0x0F70 对讲机信道号_A  
-        ComboBox对讲机信道号_A.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 1)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 0)))
+        ComboBox对讲机信道号_A.SelectedIndex = EEPROM_Byte(EEPROM_Address + 1) * 256 + EEPROM_Byte(EEPROM_Address + 0)
         ' The saved channel index is little-endian, with the low byte at 0x0F70 and the high byte
         ' at 0x0F71. For example, 0x05 then 0x01 give 261. A channel that fails the CHStatus_Read
         ' check against &H1FC0 falls back to index 0.
@@ -136,7 +136,7 @@ Partial Public Class TypeFuncMsgForm
             ComboBox对讲机信道号_A.SelectedIndex = 0
         End If
         ''''  0x0F72 对讲机信道号_B  
-        ComboBox对讲机信道号_B.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 3)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 2)))
+        ComboBox对讲机信道号_B.SelectedIndex = EEPROM_Byte(EEPROM_Address + 3) * 256 + EEPROM_Byte(EEPROM_Address + 2)
         ' Channel B uses the same little-endian pair at 0x0F72 and 0x0F73 and the same fallback to
         ' index 0.
         InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
@@ -214,7 +214,7 @@ Partial Public Class TypeFuncMsgForm
         Else
             Dim EEPROM_Address As Integer = &HF70
             ''''  0x0F70 保存信道号_A  
-            ComboBox对讲机信道号_A.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 1)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 0)))
+            ComboBox对讲机信道号_A.SelectedIndex = EEPROM_Byte(EEPROM_Address + 1) * 256 + EEPROM_Byte(EEPROM_Address + 0)
             InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_A.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
             If InScanList = True Then
             Else
@@ -240,7 +240,7 @@ Partial Public Class TypeFuncMsgForm
         Else
             Dim EEPROM_Address As Integer = &HF70
             ''''  0x0F72 保存信道号_B  
-            ComboBox对讲机信道号_B.SelectedIndex = CInt(publicva.EEPROM_Byte((EEPROM_Address + 3)) * 256 + publicva.EEPROM_Byte((EEPROM_Address + 2)))
+            ComboBox对讲机信道号_B.SelectedIndex = EEPROM_Byte(EEPROM_Address + 3) * 256 + EEPROM_Byte(EEPROM_Address + 2)
             InScanList = ChannelMsg.CHStatus_Read(ComboBox对讲机信道号_B.SelectedIndex, C_EEPROM_ADD_CH_ScanList)
             If InScanList = True Then
             Else
