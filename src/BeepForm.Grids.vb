@@ -6,7 +6,7 @@ Partial Public Class BeepForm
     ''' row's partner column, then resets both columns in every later row.
     ''' </summary>
     Private Sub DataGridView1_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
-        Dim FilledValue, RowNumber, ColumnNumber As Integer
+        Dim LaterRow, RowNumber, ColumnNumber As Integer
         Dim Changed As Boolean
         ' Indexes are zero-based. Column 0 is Column1_1 and column 1 is Column2_1.
         RowNumber = DataGridView1.CurrentCell.RowIndex
@@ -46,11 +46,11 @@ Partial Public Class BeepForm
             ' Clears every row after the edited one, up to row index 13. An edit on row 2 clears
             ' rows 3 to 13, which is 11 rows. An edit on row 13 runs the loop zero times, since 14
             ' is past 13. Each grid is expected to hold rows 0 through 13.
-            For FilledValue = (RowNumber + 1) To 13
+            For LaterRow = (RowNumber + 1) To 13
                 ' Both columns go back to Items(0). A later row therefore stays locked by the
                 ' click rule until the row above it gets a real second choice.
-                DataGridView1.Item("Column1_1", FilledValue).Value = Column1_1.Items(0)
-                DataGridView1.Item("Column2_1", FilledValue).Value = Column2_1.Items(0)
+                DataGridView1.Item("Column1_1", LaterRow).Value = Column1_1.Items(0)
+                DataGridView1.Item("Column2_1", LaterRow).Value = Column2_1.Items(0)
             Next
         End If
     End Sub
@@ -87,7 +87,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 2 with Column1_2 and Column2_2.
     ''' </summary>
     Private Sub DataGridView2_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView2.CurrentCell.RowIndex
         ColumnNumber = DataGridView2.CurrentCell.ColumnIndex
@@ -116,9 +116,9 @@ Partial Public Class BeepForm
         If Changed = True Then
             ' Same cascade as grid 1: rows after the edited one, through index 13, go back to
             ' Items(0).
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView2.Item("Column1_2", FilledValue).Value = Column1_2.Items(0)
-                DataGridView2.Item("Column2_2", FilledValue).Value = Column2_2.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView2.Item("Column1_2", LaterRow).Value = Column1_2.Items(0)
+                DataGridView2.Item("Column2_2", LaterRow).Value = Column2_2.Items(0)
             Next
         End If
     End Sub
@@ -148,7 +148,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 3 with Column1_3 and Column2_3.
     ''' </summary>
     Private Sub DataGridView3_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView3.CurrentCell.RowIndex
         ColumnNumber = DataGridView3.CurrentCell.ColumnIndex
@@ -175,9 +175,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView3.Item("Column1_3", FilledValue).Value = Column1_3.Items(0)
-                DataGridView3.Item("Column2_3", FilledValue).Value = Column2_3.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView3.Item("Column1_3", LaterRow).Value = Column1_3.Items(0)
+                DataGridView3.Item("Column2_3", LaterRow).Value = Column2_3.Items(0)
             Next
         End If
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 4 with Column1_4 and Column2_4.
     ''' </summary>
     Private Sub DataGridView4_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView4.CurrentCell.RowIndex
         ColumnNumber = DataGridView4.CurrentCell.ColumnIndex
@@ -234,9 +234,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView4.Item("Column1_4", FilledValue).Value = Column1_4.Items(0)
-                DataGridView4.Item("Column2_4", FilledValue).Value = Column2_4.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView4.Item("Column1_4", LaterRow).Value = Column1_4.Items(0)
+                DataGridView4.Item("Column2_4", LaterRow).Value = Column2_4.Items(0)
             Next
         End If
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 5 with Column1_5 and Column2_5.
     ''' </summary>
     Private Sub DataGridView5_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView5.CurrentCell.RowIndex
         ColumnNumber = DataGridView5.CurrentCell.ColumnIndex
@@ -293,9 +293,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView5.Item("Column1_5", FilledValue).Value = Column1_5.Items(0)
-                DataGridView5.Item("Column2_5", FilledValue).Value = Column2_5.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView5.Item("Column1_5", LaterRow).Value = Column1_5.Items(0)
+                DataGridView5.Item("Column2_5", LaterRow).Value = Column2_5.Items(0)
             Next
         End If
     End Sub
@@ -325,7 +325,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 6 with Column1_6 and Column2_6.
     ''' </summary>
     Private Sub DataGridView6_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView6.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView6.CurrentCell.RowIndex
         ColumnNumber = DataGridView6.CurrentCell.ColumnIndex
@@ -352,9 +352,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView6.Item("Column1_6", FilledValue).Value = Column1_6.Items(0)
-                DataGridView6.Item("Column2_6", FilledValue).Value = Column2_6.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView6.Item("Column1_6", LaterRow).Value = Column1_6.Items(0)
+                DataGridView6.Item("Column2_6", LaterRow).Value = Column2_6.Items(0)
             Next
         End If
     End Sub
@@ -384,7 +384,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 7 with Column1_7 and Column2_7.
     ''' </summary>
     Private Sub DataGridView7_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView7.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView7.CurrentCell.RowIndex
         ColumnNumber = DataGridView7.CurrentCell.ColumnIndex
@@ -411,9 +411,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView7.Item("Column1_7", FilledValue).Value = Column1_7.Items(0)
-                DataGridView7.Item("Column2_7", FilledValue).Value = Column2_7.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView7.Item("Column1_7", LaterRow).Value = Column1_7.Items(0)
+                DataGridView7.Item("Column2_7", LaterRow).Value = Column2_7.Items(0)
             Next
         End If
     End Sub
@@ -443,7 +443,7 @@ Partial Public Class BeepForm
     ''' Same rules as DataGridView1_CellEndEdit, applied to grid 8 with Column1_8 and Column2_8.
     ''' </summary>
     Private Sub DataGridView8_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView8.CellEndEdit
-        Dim RowNumber, ColumnNumber, FilledValue As Integer
+        Dim RowNumber, ColumnNumber, LaterRow As Integer
         Dim Changed As Boolean
         RowNumber = DataGridView8.CurrentCell.RowIndex
         ColumnNumber = DataGridView8.CurrentCell.ColumnIndex
@@ -470,9 +470,9 @@ Partial Public Class BeepForm
         End If
 
         If Changed = True Then
-            For FilledValue = (RowNumber + 1) To 13
-                DataGridView8.Item("Column1_8", FilledValue).Value = Column1_8.Items(0)
-                DataGridView8.Item("Column2_8", FilledValue).Value = Column2_8.Items(0)
+            For LaterRow = (RowNumber + 1) To 13
+                DataGridView8.Item("Column1_8", LaterRow).Value = Column1_8.Items(0)
+                DataGridView8.Item("Column2_8", LaterRow).Value = Column2_8.Items(0)
             Next
         End If
     End Sub
