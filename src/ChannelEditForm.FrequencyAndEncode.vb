@@ -324,7 +324,7 @@ Partial Public Class ChannelEditForm
         ' throws, and restores the stored tone.
         If s.Length > 0 AndAlso s.ToString.Substring(0, 1) = "D" Then
             ' A "D" code must be "D", three octal digits, then "N" or "I". Anything else is
-            ' replaced by the tone stored at byte m+9, and validation is not cancelled.
+            ' replaced by the tone stored at byte +9 of the channel, and validation is not cancelled.
             If s.ToString.Length <> 5 Then
                 ComboBox亚音编码.Text = Get_CHEdit_CTC_DCS_Str(ChannelMsg.Get_CHAddress(ComboBox编辑信道号.SelectedIndex) + 9)
                 Exit Sub
