@@ -118,12 +118,7 @@ Public Class DtmfForm
         ' A cleared cell holds no string, and pasted text passes no key filter.
         DataGridView1.Item("Column0", index).Value = Get_DTMF_Chars(DataGridView1.Item("Column0", index).Value & "")
         GetDTMF_Code(address + index * 16, DataGridView1.Item("Column0", index).Value)
-        Try
-            ' If the value cannot be read, length 0 is stored and the entry reads back empty.
-            EEPROM_Byte(address + index * 16 + 12) = DataGridView1.Item("Column0", index).Value.ToString.Length
-        Catch ex As Exception
-            EEPROM_Byte(address + index * 16 + 12) = 0
-        End Try
+        EEPROM_Byte(address + index * 16 + 12) = DataGridView1.Item("Column0", index).Value.ToString.Length
     End Sub
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
